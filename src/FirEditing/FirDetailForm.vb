@@ -140,10 +140,10 @@ Public Class FirDetailForm
     Public Sub SelectPaperSizeItem()
         ' Indexes 0 and 1 match the add order A4, A5 in Load. Any other value leaves nothing
         ' selected, and GetSocialMediaMessage then falls back to "A4".
-        If FrmDashboard.frm.PaperSizeIndex = 0 Then
+        If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
             CmbPaperSize.SelectedIndex = 0
 
-        ElseIf FrmDashboard.frm.PaperSizeIndex = 1 Then
+        ElseIf FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
             CmbPaperSize.SelectedIndex = 1
         End If
     End Sub

@@ -190,9 +190,9 @@ Partial Public Class FirEditForm2
 	''' back to the first size.
 	''' </summary>
 	Public Sub ApplyPaperSize()
-		If FrmDashboard.AppSettings.PaperSizeIndex = 0 Then
+		If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
 			cmb_PaperSize.SelectedIndex = 0
-		ElseIf FrmDashboard.AppSettings.PaperSizeIndex = 1 Then
+		ElseIf FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
 			cmb_PaperSize.SelectedIndex = 1
 		End If
 	End Sub
@@ -518,7 +518,7 @@ Partial Public Class FirEditForm2
 		' With no selection this falls back to the first paper size added in Load.
 		Dim selectedPaperSize As String = If(cmb_PaperSize?.SelectedItem?.ToString(), StringTable.CachedString1061())
 		' Only the transformed username is written into the page, never the plain name.
-		Dim hashedUsername As String = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(AppHelpers.Username))
+		Dim hashedUsername As String = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
 		' The font size, position and paper text each switch on the second paper size and default
 		' to the first.
 		Dim fontSize As String = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.GetCachedString2354(), StringTable.GetCachedString2353())

@@ -163,9 +163,9 @@ Namespace FirEditing
 
         Public Sub ApplyPaperSize()
             ' Index values other than 0 or 1 leave the current selection unchanged.
-            If FrmDashboard.aq.PaperSizeIndex = 0 Then
+            If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
                 cbPaperSizeSelected.SelectedIndex = 0
-            ElseIf FrmDashboard.aq.PaperSizeIndex = 1 Then
+            ElseIf FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
                 cbPaperSizeSelected.SelectedIndex = 1
             End If
         End Sub

@@ -193,9 +193,9 @@ Namespace FirEditing
         ''' </summary>
         Public Sub SelectPaperSize()
             ' Set the selected index of the ComboBox from the dashboard's paper size
-            If FrmDashboard.Main.PaperSizeIndex = 0 Then
+            If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
                 CmbBox_Paper_Size.SelectedIndex = 0
-            ElseIf FrmDashboard.Main.PaperSizeIndex = 1 Then
+            ElseIf FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
                 CmbBox_Paper_Size.SelectedIndex = 1
             End If
         End Sub

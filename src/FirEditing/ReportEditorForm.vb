@@ -226,11 +226,11 @@ Public Class ReportEditorForm
     ''' to the default size.
     ''' </summary>
     Public Sub SelectPaperSize()
-        If veldevel.FrmDashboard.Settings.PaperSizeIndex = 0 Then
+        If veldevel.FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
             CmbPaperSize.SelectedIndex = 0
             Return
         End If
-        If veldevel.FrmDashboard.Settings.PaperSizeIndex = 1 Then
+        If veldevel.FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
             CmbPaperSize.SelectedIndex = 1
         End If
     End Sub

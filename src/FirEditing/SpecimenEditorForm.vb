@@ -700,11 +700,11 @@ Public Class SpecimenEditorForm
     ''' and export then falls back to the first paper format.
     ''' </summary>
     Public Sub SelectDefaultPaperSize()
-        If FrmDashboard.Instance.PaperSizeIndex = 0 Then
+        If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
             ComboBox7.SelectedIndex = 0
             Return
         End If
-        If FrmDashboard.Instance.PaperSizeIndex = 1 Then
+        If FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
             ComboBox7.SelectedIndex = 1
         End If
     End Sub

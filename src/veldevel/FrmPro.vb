@@ -554,8 +554,8 @@ Namespace veldevel
 
             ' A stored index other than 0 or 1 leaves nothing selected, and BuildHtml then falls
             ' back to the first size.
-            If FrmDashboard.aq.PaperSizeIndex = 0 Then DgOldMr.SelectedIndex = 0
-            If FrmDashboard.aq.PaperSizeIndex = 1 Then DgOldMr.SelectedIndex = 1
+            If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then DgOldMr.SelectedIndex = 0
+            If FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then DgOldMr.SelectedIndex = 1
 
 
         End Sub

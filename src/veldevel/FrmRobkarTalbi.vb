@@ -112,9 +112,9 @@ Namespace veldevel
         End Sub
         Public Sub SelectPaperSize()
             ' Any index other than 0 or 1 leaves the combo with no selection.
-            If FrmDashboard.RightPanel.PaperSizeIndex = 0 Then
+            If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
                 cbopapersize.SelectedIndex = 0
-            ElseIf FrmDashboard.RightPanel.PaperSizeIndex = 1 Then
+            ElseIf FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
                 cbopapersize.SelectedIndex = 1
             End If
         End Sub

@@ -147,9 +147,9 @@ Public Class FrmWarrant
     ''' Only settings 0 and 1 select an item. Any other value leaves the combo without a selection.
     ''' </summary>
     Public Sub SelectPaperSize()
-        If FrmDashboard.AppSetting.PaperSizeIndex = 0 Then
+        If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
             CmbPapersize.SelectedIndex = 0
-        ElseIf FrmDashboard.AppSetting.PaperSizeIndex = 1 Then
+        ElseIf FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
             CmbPapersize.SelectedIndex = 1
         End If
     End Sub

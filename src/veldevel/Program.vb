@@ -6,7 +6,7 @@ Friend Module Program
     '''  The main entry point for the application.
     ''' </summary>
     <STAThread>
-    Private Sub Main(s As String())
+    Friend Sub Main(s As String())
         ' The switch matches in any position and any letter case; export runs before any window
         ' setup, and ExportAndExit ends the process.
         If s IsNot Nothing AndAlso s.Length > 0 AndAlso Array.Exists(s, Function(v) String.Equals(v, StringTable.GetString4133(), StringComparison.OrdinalIgnoreCase)) Then

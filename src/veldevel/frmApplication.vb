@@ -1026,9 +1026,9 @@ Namespace veldevel
         Public Sub SelectPaperSize()
             ' Only 0 and 1 are mapped, matching the two items added in Load. Any other value
             ' leaves no selection.
-            If FrmDashboard.Settings.PaperSizeIndex = 0 Then
+            If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
                 cmbPaperSize.SelectedIndex = 0
-            ElseIf FrmDashboard.Settings.PaperSizeIndex = 1 Then
+            ElseIf FrmDashboard.PrintSettings.PaperSizeIndex = 1 Then
                 cmbPaperSize.SelectedIndex = 1
             End If
         End Sub

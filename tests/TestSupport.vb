@@ -1,0 +1,66 @@
+Imports System.Reflection
+
+''' <summary>
+''' What the tests share: a fresh case database, and message boxes answered as a user would.
+''' </summary>
+Public Module TestSupport
+    ''' <summary>The texts of the message boxes that Answer closed.</summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>Deletes the data folder, so the next use creates the case database anew, and runs the SQL on it.</summary>
+    Public Sub FreshDatabase(Optional sql As String = "")
+        FirEditing.Database.Connection.Close()
+        FirEditing.Database.Connection = Nothing
+        Data.SQLite.SQLiteConnection.ClearAllPools()
+        Dim folder As String = FirEditing.Database.GetDataFolder()
+        For Each f In Directory.GetFiles(folder)
+            File.Delete(f)
+        Next
+        If sql <> "" Then Execute(sql)
+    End Sub
+
+    Public Sub Execute(sql As String)
+        Using c As New Data.SQLite.SQLiteConnection(FirEditing.Database.SpecimenConnectionString)
+            c.Open()
+            Using cmd As New Data.SQLite.SQLiteCommand(sql, c)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action; every message box or modal dialog it opens is closed with the given result
+    ''' and its text kept in Messages.
+    ''' </summary>
+    Public Sub Answer(action As Action, Optional result As DialogResult = DialogResult.OK)
+        Messages.Clear()
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.Modal Then
+                                       Messages.Add(String.Join(" ", AllText(f)))
+                                       f.DialogResult = result
+                                       f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Function AllText(c As Control) As IEnumerable(Of String)
+        Return {c.Text}.Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) AllText(x)))
+    End Function
+
+    ''' <summary>A field of the form, by name, whatever its access.</summary>
+    Public Function Field(Of T)(o As Object, name As String) As T
+        Dim f = o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase)
+        If f IsNot Nothing Then Return CType(f.GetValue(o), T)
+        Return CType(o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase).GetValue(o), T)
+    End Function
+End Module
