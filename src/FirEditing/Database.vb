@@ -1,5 +1,6 @@
 Imports System.Data.SQLite
 Imports System.IO
+Imports App.Strings
 
 Namespace FirEditing
 ''' <summary>
@@ -120,6 +121,176 @@ Public Module Database
                 Dim v As Object = cmd.ExecuteScalar()
                 Return If(v Is Nothing OrElse IsDBNull(v), Nothing, CStr(v))
             End Using
+        End Using
+    End Function
+    ''' <summary>The colours every form is styled with.</summary>
+    Public ReadOnly Property Theme As New ThemeColors With {
+        .AppBackColor = Color.WhiteSmoke, .PanelBackColor = Color.White, .TextForeColor = Color.Black,
+        .ButtonBackColor = Color.SteelBlue, .ButtonForeColor = Color.White,
+        .DgvBackColor = Color.White, .DgvForeColor = Color.Black, .DgvHeaderBackColor = Color.SteelBlue,
+        .DgvHeaderForeColor = Color.White, .DgvSelectionBackColor = Color.LightSteelBlue, .DgvSelectionForeColor = Color.Black}
+
+    ''' <summary>Save and update buttons.</summary>
+    Public Sub StylePrimaryButtons(f As Form, ParamArray buttons As Button())
+        StyleButtons(buttons, Theme.ButtonBackColor)
+    End Sub
+
+    ''' <summary>Export and preview buttons.</summary>
+    Public Sub StyleSecondaryButtons(f As Form, ParamArray buttons As Button())
+        StyleButtons(buttons, Color.SlateGray)
+    End Sub
+
+    ''' <summary>Buttons that put the FIR's details into the document.</summary>
+    Public Sub StyleFeedbackButtons(f As Form, ParamArray buttons As Button())
+        StyleButtons(buttons, Color.SeaGreen)
+    End Sub
+
+    Private Sub StyleButtons(buttons As IEnumerable(Of Button), backColor As Color)
+        For Each b In buttons
+            b.FlatStyle = FlatStyle.Flat
+            b.BackColor = backColor
+            b.ForeColor = Theme.ButtonForeColor
+            b.Cursor = Cursors.Hand
+        Next
+    End Sub
+
+    Public Class ControlStyler
+        ''' <summary>The theme's colours on the form, its buttons and its grids.</summary>
+        Public Shared Sub ApplyStyle(f As Form)
+            f.BackColor = Theme.AppBackColor
+            f.ForeColor = Theme.TextForeColor
+            Dim all As New List(Of Control)
+            Dim pending As New Stack(Of Control)(f.Controls.Cast(Of Control)())
+            While pending.Count > 0
+                Dim c As Control = pending.Pop()
+                all.Add(c)
+                For Each child As Control In c.Controls
+                    pending.Push(child)
+                Next
+            End While
+            StyleButtons(all.OfType(Of Button)(), Theme.ButtonBackColor)
+            For Each g In all.OfType(Of DataGridView)()
+                g.BackgroundColor = Theme.DgvBackColor
+                g.DefaultCellStyle.ForeColor = Theme.DgvForeColor
+                g.DefaultCellStyle.SelectionBackColor = Theme.DgvSelectionBackColor
+                g.DefaultCellStyle.SelectionForeColor = Theme.DgvSelectionForeColor
+                g.ColumnHeadersDefaultCellStyle.BackColor = Theme.DgvHeaderBackColor
+                g.ColumnHeadersDefaultCellStyle.ForeColor = Theme.DgvHeaderForeColor
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' Images and icons by name, from the folder "images" beside the program; a blank one when the file is not there.
+    ''' </summary>
+    Public Class ImageLoader
+        Private Shared Function FindFile(name As String) As String
+            Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images")
+            For Each candidate In {name, name & ".png", name & ".ico"}
+                Dim file As String = Path.Combine(folder, candidate)
+                If IO.File.Exists(file) Then Return file
+            Next
+            Return Nothing
+        End Function
+
+        Public Shared Function LoadImage(name As String) As Image
+            Dim file As String = FindFile(name)
+            Return If(file Is Nothing, New Bitmap(16, 16), Image.FromFile(file))
+        End Function
+
+        Public Shared Function LoadIcon(name As String) As Icon
+            Dim file As String = FindFile(name)
+            If file IsNot Nothing Then Return New Icon(file)
+            Using blank As New Bitmap(16, 16)
+                Return Icon.FromHandle(blank.GetHicon())
+            End Using
+        End Function
+    End Class
+
+    ''' <summary>A document box: wraps, shows no scroll bars and grows with its content.</summary>
+    Public Sub ConfigureRichTextBox(box As RichTextBox)
+        box.WordWrap = True
+        box.ScrollBars = RichTextBoxScrollBars.None
+        AddHandler box.ContentsResized, Sub(s, e) box.Height = Math.Max(box.Height, e.NewRectangle.Height + 10)
+    End Sub
+
+    ''' <summary>The wheel over the boxes scrolls the form.</summary>
+    Public Sub ConfigureScrolling(f As Form, boxes As RichTextBox())
+        f.AutoScroll = True
+        For Each box In boxes
+            AddHandler box.MouseWheel, Sub(s, e) f.AutoScrollPosition = New Point(-f.AutoScrollPosition.X, -f.AutoScrollPosition.Y - e.Delta)
+        Next
+    End Sub
+
+    Private _placeholderValues As Dictionary(Of String, String)
+
+    ''' <summary>Forgets the FIR values of the last ReplaceFirPlaceholders calls.</summary>
+    Public Sub ResetPlaceholders()
+        _placeholderValues = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Puts the FIR's number, station, date, complainant and district in place of their placeholders; the
+    ''' text is assigned only when something changed, since that wipes the box's formatting.
+    ''' </summary>
+    Public Sub ReplaceFirPlaceholders(box As RichTextBox, details As FirDetails)
+        If _placeholderValues Is Nothing Then
+            _placeholderValues = New Dictionary(Of String, String) From {
+                {StringTable.CachedString1106(), details.FIRNO}, {StringTable.CachedString1107(), details.PS},
+                {StringTable.CachedString1108(), details.FIRDATE}, {StringTable.CachedString1109(), details.MUDAI},
+                {StringTable.CachedString1110(), details.DISTRICT}}
+        End If
+        Dim text As String = box.Text
+        For Each pair In _placeholderValues
+            text = text.Replace(pair.Key, If(pair.Value, ""))
+        Next
+        If text <> box.Text Then box.Text = text
+    End Sub
+
+    Public Class MessageService
+        Public Shared Sub ShowInfo(message As String)
+            MessageBox.Show(message, StringTable.CachedString1117(), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Sub
+
+        Public Shared Sub ShowWarning(message As String)
+            MessageBox.Show(message, StringTable.GetString110(), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Sub
+    End Class
+
+    Public Class ErrorHandler
+        ''' <summary>
+        ''' Reports a save that broke a constraint (a name that is taken) and returns True; any other error
+        ''' returns False, and the caller shows its own message.
+        ''' </summary>
+        Public Shared Function TryHandle(ex As Exception, context As String) As Boolean
+            Dim sqlError = TryCast(ex, SQLiteException)
+            If sqlError Is Nothing OrElse sqlError.ResultCode <> SQLiteErrorCode.Constraint Then Return False
+            MessageBox.Show(ex.Message, context, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return True
+        End Function
+    End Class
+
+    Public Class FileLauncher
+        ''' <summary>Opens a document or program with the system's handler; a failure is shown as a warning.</summary>
+        Public Shared Sub OpenFile(file As String)
+            Try
+                Process.Start(New ProcessStartInfo(file) With {.UseShellExecute = True})
+            Catch ex As Exception
+                MessageService.ShowWarning(ex.Message)
+            End Try
+        End Sub
+    End Class
+
+    ''' <summary>The user's logo: the image named after the user, or a blank one.</summary>
+    Public Function LoadUserLogo(userName As String) As Bitmap
+        Return New Bitmap(ImageLoader.LoadImage(userName))
+    End Function
+
+    ''' <summary>The image as PNG in Base64, for an HTML data URI.</summary>
+    Public Function ToBase64(img As Image) As String
+        Using ms As New MemoryStream()
+            img.Save(ms, Imaging.ImageFormat.Png)
+            Return Convert.ToBase64String(ms.ToArray())
         End Using
     End Function
 End Module

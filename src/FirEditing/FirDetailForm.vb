@@ -50,9 +50,9 @@ Public Class FirDetailForm
 
     Public Sub New(ByVal s As DataGridViewRow, ByVal fir As FrmAddInfo, ByVal btnname As String)
         InitializeComponent()
-        SetButtonCurvature(Me, btnPreview)
-        SetButtonImageScaledCurvature(Me, btnPrintThisFirCopy, PrintButton)
-        SetButtonImageCurvature(Me, BtnFirPrintPreview)
+        StyleSecondaryButtons(Me, btnPreview)
+        StylePrimaryButtons(Me, btnPrintThisFirCopy, PrintButton)
+        StyleFeedbackButtons(Me, BtnFirPrintPreview)
         SelectedFirAddInfoUerControl = fir
         SelectedRowAddress = s
 
@@ -104,15 +104,15 @@ Public Class FirDetailForm
     End Sub
     Private Sub FRMSELECTFIRLETTER_Load(sender As Object, e As EventArgs)
         Me.Text = "पोलिस ठाणे"
-        btnPrintThisFirCopy.Image = Database.ImageLoader.GetImage(StringTable.GetString70())
-        PrintButton.Image = Database.ImageLoader.GetImage(StringTable.GetString71())
-        BtnFirCancel.Image = Database.ImageLoader.GetImage(StringTable.GetString72())
-        btnPreview.Image = Database.ImageLoader.GetImage(StringTable.CachedString1063())
-        BtnPhotoScan.Image = Database.ImageLoader.GetImage("ScanPhotobtn.png")
-        Me.Icon = Database.ImageLoader.GetIcon(StringTable.GetString73())
+        btnPrintThisFirCopy.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+        PrintButton.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        BtnFirCancel.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+        btnPreview.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+        BtnPhotoScan.Image = Database.ImageLoader.LoadImage("ScanPhotobtn.png")
+        Me.Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
         ' This lookup uses the transId set in the constructor. The re-reads below run after it, so
         ' they cannot change which record is loaded here.
-        MyFirDetails = GetFirDetailsByFirNumber(transId)
+        MyFirDetails = GetFirDetailsById(transId)
 
         If Not SelectedRowAddress Is Nothing Then
             transId = Convert.ToInt32(SelectedRowAddress.Cells("Transno").Value)
@@ -131,7 +131,7 @@ Public Class FirDetailForm
                 CmbSelectFirNo.DroppedDown = True
             End If
         End If
-        EnableFullTextSelectionOnFocus(RtxVicharKinava)
+        ConfigureRichTextBox(RtxVicharKinava)
         CmbPaperSize.Items.Add("A4")
         CmbPaperSize.Items.Add("A5")
         ' Must follow the Items.Add calls, because setting SelectedIndex on an empty combo throws.
@@ -182,9 +182,9 @@ Public Class FirDetailForm
 
             ' Uses the shared connection, which the Finally closes whether the read succeeds or
             ' fails.
-            OpenSqliteConnection()
+            OpenConnection()
 
-            Using cmd As New SQLiteCommand(query, Sqliteconn)
+            Using cmd As New SQLiteCommand(query, Connection)
                 Using dr As SQLiteDataReader = cmd.ExecuteReader()
                     While dr.Read()
                         Dim value As String = dr(0).ToString()
@@ -198,8 +198,8 @@ Public Class FirDetailForm
         Catch ex As Exception
             MessageBox.Show("Database Error: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Sqliteconn IsNot Nothing AndAlso Sqliteconn.State = ConnectionState.Open Then
-                Sqliteconn.Close()
+            If Connection IsNot Nothing AndAlso Connection.State = ConnectionState.Open Then
+                Connection.Close()
             End If
         End Try
     End Sub
@@ -252,10 +252,10 @@ Public Class FirDetailForm
     End Sub
     Private Sub PopulateRichTextBox(ByVal query As String, ByVal richTextBox As RichTextBox)
         Try
-            OpenSqliteConnection()
+            OpenConnection()
             richTextBox.Clear()
 
-            Using cmd As New SQLiteCommand(query, Sqliteconn)
+            Using cmd As New SQLiteCommand(query, Connection)
                 Using dr As SQLiteDataReader = cmd.ExecuteReader()
                     Dim builder As New StringBuilder()
                     ' Joins trimmed, non-blank first-column values with line breaks and no
@@ -287,8 +287,8 @@ Public Class FirDetailForm
             MessageBox.Show(StringTable.CachedString1083())
             Return
         End If
-        RefreshLocAndSignImages()
-        FillVicharTemplate(RtxVicharKinava, MyFirDetails)
+        ResetPlaceholders()
+        ReplaceFirPlaceholders(RtxVicharKinava, MyFirDetails)
         LoadInformationAndVichar()
     End Sub
     Private Sub LoadInformationAndVichar()

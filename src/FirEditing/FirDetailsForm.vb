@@ -61,9 +61,9 @@ Partial Public Class FirDetailsForm
 
         ' This call is required by the designer.
         InitializeComponent()
-        Database.ApplyFontToControls(Me, New Button() {btnsave})
-        Database.ApplyStyleToButtons(Me, New Button() {btndelete, btnbackpanel})
-        Database.ApplyTextBorderDesign(Me, New Button() {btnprint})
+        Database.StyleSecondaryButtons(Me, New Button() {btnsave})
+        Database.StylePrimaryButtons(Me, New Button() {btndelete, btnbackpanel})
+        Database.StyleFeedbackButtons(Me, New Button() {btnprint})
         NextFrmOpen_FirAddInfo = addInfoForm
         SelectedRows = row
         SelectedRow = row
@@ -126,16 +126,16 @@ Partial Public Class FirDetailsForm
         Call ScaleFont(Me, scale)
 
         Me.Text = StringTable.GetString703()
-        btndelete.Image = Database.ImageLoader.SMImage(StringTable.GetString70())
-        btnbackpanel.Image = Database.ImageLoader.SMImage(StringTable.GetString71())
-        btnaddinfo.Image = Database.ImageLoader.SMImage(StringTable.GetString72())
-        btnsave.Image = Database.ImageLoader.SMImage(StringTable.CachedString1063())
-        btnback.Image = Database.ImageLoader.SMImage(StringTable.CachedString1064())
-        btnedit.Image = Database.ImageLoader.SMImage(StringTable.GetString1422())
-        Me.Icon = Database.ImageLoader.LetImage(StringTable.GetString73())
+        btndelete.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+        btnbackpanel.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        btnaddinfo.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+        btnsave.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+        btnback.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1064())
+        btnedit.Image = Database.ImageLoader.LoadImage(StringTable.GetString1422())
+        Me.Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
         ' The lookup uses the FIRID set in the constructor, before the block below reads it again
         ' from the same row.
-        MyFirDetails = Database.SearchFIRColData(FIRID)
+        MyFirDetails = Database.GetFirDetailsById(FIRID)
 
         '--------------- FOR FIR Details -------------------
 
@@ -166,13 +166,13 @@ Partial Public Class FirDetailsForm
 
             End If
         End If
-        Database.additItextboxForitem(ettxtspecificallocalname)
-        Database.additItextboxForitem(etTxtNarrative)
-        Database.additItextboxForitem(etTxtProceedings)
-        Database.additItextboxForitem(etTxtFinalReport)
-        Database.additItextboxForitem(etTxtPhone)
-        Database.additItextboxForitem(etTxtNationality)
-        Database.additItextboxForitem(etTxtFather)
+        Database.ConfigureRichTextBox(ettxtspecificallocalname)
+        Database.ConfigureRichTextBox(etTxtNarrative)
+        Database.ConfigureRichTextBox(etTxtProceedings)
+        Database.ConfigureRichTextBox(etTxtFinalReport)
+        Database.ConfigureRichTextBox(etTxtPhone)
+        Database.ConfigureRichTextBox(etTxtNationality)
+        Database.ConfigureRichTextBox(etTxtFather)
         ' Items must be added before SelectPaperSize, because setting SelectedIndex on an empty
         ' list throws. The first item is the same default that BuildHtmlReport falls back to.
         cboPaperSize.Items.Add(StringTable.CachedString1061())
@@ -321,9 +321,9 @@ Partial Public Class FirDetailsForm
 
     Private Sub GetDisplayDataFromSQL(s As String, cbobox As ComboBox)
         Try
-            Call Database.SetInfoDataBase()
+            Call Database.OpenConnection()
 
-            Using cmd As New SQLiteCommand(s, Database.InfoConnection)
+            Using cmd As New SQLiteCommand(s, Database.Connection)
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
                     While reader.Read()
                         ' Get the data
@@ -340,7 +340,7 @@ Partial Public Class FirDetailsForm
         Finally
             ' The shared connection is closed only if it is open, so a failed open does not throw
             ' a second time.
-            If Database.InfoConnection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
+            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
                 Database.InfoConnection.Close()
             End If
         End Try
@@ -486,10 +486,10 @@ Partial Public Class FirDetailsForm
 
     Private Sub LoadTwoColumnText(s As String, firstBox As RichTextBox, secondBox As RichTextBox)
         Try
-            Database.SetInfoDataBase()
+            Database.OpenConnection()
             firstBox.Clear()
             secondBox.Clear()
-            Using cmd As New SQLiteCommand(s, Database.InfoConnection)
+            Using cmd As New SQLiteCommand(s, Database.Connection)
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
                     Dim firstText As New StringBuilder()
                     Dim secondText As New StringBuilder()
@@ -563,8 +563,8 @@ Partial Public Class FirDetailsForm
 
     Private Sub GetFIRDetailsValuesFromData(id As Integer)
         Try
-            Call Database.SetInfoDataBase()
-            Using cmd As New SQLiteCommand(StringTable.GetString1429(), Database.InfoConnection)
+            Call Database.OpenConnection()
+            Using cmd As New SQLiteCommand(StringTable.GetString1429(), Database.Connection)
 
                 cmd.Parameters.AddWithValue(StringTable.GetString98(), id)
 
@@ -589,7 +589,7 @@ Partial Public Class FirDetailsForm
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.InfoConnection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
+            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
                 Database.InfoConnection.Close()
             End If
         End Try
@@ -607,11 +607,11 @@ Partial Public Class FirDetailsForm
         ' failure.
         btndelete.Enabled = False
         Try
-            Call Database.SetInfoDataBase()
+            Call Database.OpenConnection()
 
             Dim concatenatedText As String = GetConcatenatedText()
 
-            Using cmd As New SQLiteCommand(StringTable.GetString1430(), Database.InfoConnection)
+            Using cmd As New SQLiteCommand(StringTable.GetString1430(), Database.Connection)
                 cmd.Parameters.AddWithValue(StringTable.GetString1431(), cboFirNo.Text)
 
                 cmd.Parameters.AddWithValue(StringTable.GetString1432(), concatenatedText)
@@ -630,7 +630,7 @@ Partial Public Class FirDetailsForm
             MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             btndelete.Enabled = True
-            If Database.InfoConnection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
+            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
                 Database.InfoConnection.Close()
             End If
         End Try
@@ -643,7 +643,7 @@ Partial Public Class FirDetailsForm
     End Function
     Private Sub UpdateAddInfo()
         Try
-            Call Database.SetInfoDataBase()
+            Call Database.OpenConnection()
 
 
             Dim concatenatedText As String = GetConcatenatedText()
@@ -654,7 +654,7 @@ Partial Public Class FirDetailsForm
             Dim addInfoId As Integer = Convert.ToInt32(SelectedRow.Cells(StringTable.GetCachedText458()).Value)
 
 
-            Using cmd As New SQLiteCommand(StringTable.GetString1433(), Database.InfoConnection)
+            Using cmd As New SQLiteCommand(StringTable.GetString1433(), Database.Connection)
                 cmd.Parameters.AddWithValue(StringTable.GetString1431(), cboFirNo.Text)
                 cmd.Parameters.AddWithValue(StringTable.GetString1432(), concatenatedText)
                 cmd.Parameters.AddWithValue(StringTable.GetString108(), FIRID)
@@ -672,7 +672,7 @@ Partial Public Class FirDetailsForm
 
             MessageBox.Show(StringTable.GetString113() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.InfoConnection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
+            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
                 Database.InfoConnection.Close()
             End If
         End Try
@@ -765,7 +765,7 @@ Partial Public Class FirDetailsForm
         Dim paperSize As String = If(cboPaperSize?.SelectedItem?.ToString(), StringTable.CachedString1061())
         ' Station info is applied before the HTML is built, so the report uses the current user's
         ' station.
-        Database.ApplyStationInfo(Database.GetStationInfo(Database.Username))
+        AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
         ' This is a two-way choice: any value other than the second paper option uses the first
         ' page size.
         Dim pageSize As String = If(paperSize = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())

@@ -32,8 +32,8 @@ Namespace FirEditing
 
         Public Sub New(ByVal row As DataGridViewRow, ByVal addInfoForm As FrmAddInfo, ByVal role As String)
             InitializeComponent()
-            Database.ApplyThemeToControls(Me, New Button() {btnSave})
-            Database.ApplyThemeToButtons(Me, New Button() {Button6})
+            Database.StyleSecondaryButtons(Me, New Button() {btnSave})
+            Database.StyleFeedbackButtons(Me, New Button() {Button6})
             _fAddInfo = addInfoForm
             _myRow = row
             Me.SelectedRow = row
@@ -107,7 +107,7 @@ Namespace FirEditing
             Button5.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1065())
             Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
 
-            MyFirDetails = Database.LoadFirDetails(GDID)
+            MyFirDetails = Database.GetFirDetailsById(GDID)
             If _myRow IsNot Nothing Then
                 GDID = Convert.ToInt32(_myRow.Cells(StringTable.GetString1006()).Value)
                 pageRID = Convert.ToInt32(_myRow.Cells(StringTable.GetCachedText434()).Value)
@@ -304,12 +304,12 @@ Namespace FirEditing
                 Exit Sub
             End If
 
-            Database.ResetFirDetails()
+            Database.ResetPlaceholders()
 
             ' Update RichTextBox controls with details from the selected record
-            Database.ApplyFirDetails(_bodyTextBox, MyFirDetails)
-            Database.ApplyFirDetails(_sectionTextBox, MyFirDetails)
-            Database.ApplyFirDetails(_detailsTextBox, MyFirDetails)
+            Database.ReplaceFirPlaceholders(_bodyTextBox, MyFirDetails)
+            Database.ReplaceFirPlaceholders(_sectionTextBox, MyFirDetails)
+            Database.ReplaceFirPlaceholders(_detailsTextBox, MyFirDetails)
             ReplaceLabelWithEnAndTextBox()
             ReplaceLabelWithEnAndTextBox1()
             ReplaceLabelWithEnAndTextBox3()
@@ -700,7 +700,7 @@ Namespace FirEditing
                     Using myCommand As New SQLiteCommand(StringTable.GetCachedString2191(), myConnection)
                         myCommand.Parameters.AddWithValue(StringTable.GetString277(), ComboBox1.Text)
                         If myCommand.ExecuteNonQuery() > 0 Then
-                            Database.MessageService.ShowMessage(StringTable.GetCachedString2192())
+                            Database.MessageService.ShowInfo(StringTable.GetCachedString2192())
                             ' Set DialogResult and close the form regardless
                             DialogResult = DialogResult.OK
                             Close()

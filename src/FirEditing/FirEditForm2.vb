@@ -7,14 +7,14 @@ Imports veldevel
 Namespace FirEditing
 Partial Public Class FirEditForm2
 	Inherits Form
-	Private firDet As AppHelpers.FirRecord
+	Private firDet As Database.FirDetails
 	Private fmain As FrmAddInfo
 
-	Public Property MyFirDetails() As AppHelpers.FirRecord
+	Public Property MyFirDetails() As Database.FirDetails
 		Get
 			Return firDet
 		End Get
-		Set(ByVal value As AppHelpers.FirRecord)
+		Set(ByVal value As Database.FirDetails)
 			firDet = value
 		End Set
 	End Property
@@ -46,8 +46,8 @@ Partial Public Class FirEditForm2
 
 		' This call is required by the designer.
 		InitializeComponent()
-		AppHelpers.DoubleBufferedDataGirdView(Me, New Button() {btnPrint})
-		AppHelpers.CheckedControls(Me, New Button() {btnSave, btnUPdate})
+		Database.StyleSecondaryButtons(Me, New Button() {btnPrint})
+		Database.StylePrimaryButtons(Me, New Button() {btnSave, btnUPdate})
 
 		' Add any initialization after the InitializeComponent() call.
 		Me.fmain = frmMain
@@ -86,7 +86,7 @@ Partial Public Class FirEditForm2
 		End If
 	End Sub
 
-	Private Sub ShowFirDetails(ByVal details As AppHelpers.FirRecord)
+	Private Sub ShowFirDetails(ByVal details As Database.FirDetails)
 		Me.MyFirDetails = details
 		If Me.MyFirDetails IsNot Nothing Then
 			txt_FIRNO.Text = MyFirDetails.FIRNO
@@ -111,13 +111,13 @@ Partial Public Class FirEditForm2
 		' and widths.
 		ScaleControls(Me, scaleFactor)
 		Me.Text = StringTable.GetString807()
-		btnSave.Image = AppHelpers.ImageLoader.ReadEmbaded(StringTable.GetString70())
-		btnUPdate.Image = AppHelpers.ImageLoader.ReadEmbaded(StringTable.GetString71())
-		btnNext.Image = AppHelpers.ImageLoader.ReadEmbaded(StringTable.GetString72())
-		btnPrint.Image = AppHelpers.ImageLoader.ReadEmbaded(StringTable.CachedString1063())
-		Me.Icon = AppHelpers.ImageLoader.ReadEmbadedIcon(StringTable.GetString73())
+		btnSave.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+		btnUPdate.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+		btnNext.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+		btnPrint.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+		Me.Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
 		' Uses the id set in the constructor; the branches below re-read it from the same row.
-		Me.MyFirDetails = AppHelpers.initializeFdetailsObject(rowIndexFromMainForm)
+		Me.MyFirDetails = Database.GetFirDetailsById(rowIndexFromMainForm)
 		If Me.btnOpenThroughMainForm IsNot Nothing Then
 			Me.rowIndexFromMainForm = Convert.ToInt32(btnOpenThroughMainForm.Cells(StringTable.GetString805()).Value)
 			Me.crimeIdFromMainForm = Convert.ToInt32(btnOpenThroughMainForm.Cells(StringTable.GetCachedText442()).Value)
@@ -273,11 +273,11 @@ Partial Public Class FirEditForm2
 	''' </summary>
 	Private Sub FetchControlData(ByVal query As String, ByVal textBox1 As RichTextBox, ByVal textBox2 As RichTextBox, ByVal textBox3 As RichTextBox)
 		Try
-			AppHelpers.AutoOpen()
+			Database.OpenConnection()
 			textBox1.Clear()
 			textBox2.Clear()
 			textBox3.Clear()
-			Using cmd As New SQLiteCommand(query, AppHelpers.DbInstance)
+			Using cmd As New SQLiteCommand(query, Database.Connection)
 				Using reader As SQLiteDataReader = cmd.ExecuteReader()
 					Dim col1 As New StringBuilder()
 					Dim col2 As New StringBuilder()
@@ -324,11 +324,11 @@ Partial Public Class FirEditForm2
 
 	Private Sub FetchControlData2(ByVal query As String, ByVal textBox1 As RichTextBox, ByVal textBox2 As RichTextBox, ByVal textBox3 As RichTextBox)
 		Try
-			AppHelpers.AutoOpen()
+			Database.OpenConnection()
 			textBox1.Clear()
 			textBox2.Clear()
 			textBox3.Clear()
-			Using cmd As New SQLiteCommand(query, AppHelpers.DbInstance)
+			Using cmd As New SQLiteCommand(query, Database.Connection)
 				Using reader As SQLiteDataReader = cmd.ExecuteReader()
 					Dim col1 As New StringBuilder()
 					Dim col2 As New StringBuilder()
@@ -420,8 +420,8 @@ Partial Public Class FirEditForm2
 
 	Private Sub PopulateExtraFields(ByVal materialIdAiMaddaId As Integer)
 		Try
-			AppHelpers.AutoOpen()
-			Using cmd As New SQLiteCommand(StringTable.GetCachedString2350(), AppHelpers.DbInstance)
+			Database.OpenConnection()
+			Using cmd As New SQLiteCommand(StringTable.GetCachedString2350(), Database.Connection)
 				cmd.Parameters.AddWithValue(StringTable.GetString98(), materialIdAiMaddaId)
 				Using reader As SQLiteDataReader = cmd.ExecuteReader()
 					' Only the first matching row is used.
@@ -442,7 +442,7 @@ Partial Public Class FirEditForm2
 		Catch ex As Exception
 			MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		Finally
-			If AppHelpers.DbInstance IsNot Nothing AndAlso AppHelpers.DbInstance.State = ConnectionState.Open Then AppHelpers.DbInstance.Close()
+			If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then Database.Connection.Close()
 		End Try
 	End Sub
 
@@ -458,11 +458,11 @@ Partial Public Class FirEditForm2
 		' Disabled during the insert to block repeat clicks; Finally re-enables it on every path.
 		btnSave.Enabled = False
 		Try
-			AppHelpers.AutoOpen()
+			Database.OpenConnection()
 			' The saved text has its tokens replaced by field values. Update stores txt_TRUTH
 			' unchanged.
 			Dim Query As String = FetchQueryData()
-			Using cmd = New SQLiteCommand(StringTable.GetCachedString2351(), AppHelpers.DbInstance)
+			Using cmd = New SQLiteCommand(StringTable.GetCachedString2351(), Database.Connection)
 				cmd.Parameters.AddWithValue(StringTable.GetString279(), Query)
 				cmd.Parameters.AddWithValue(StringTable.GetString108(), rowIndexFromMainForm)
 				cmd.ExecuteNonQuery()
@@ -474,7 +474,7 @@ Partial Public Class FirEditForm2
 			MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		Finally
 			btnSave.Enabled = True
-			If AppHelpers.DbInstance IsNot Nothing AndAlso AppHelpers.DbInstance.State = ConnectionState.Open Then AppHelpers.DbInstance.Close()
+			If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then Database.Connection.Close()
 		End Try
 	End Sub
 
@@ -490,11 +490,11 @@ Partial Public Class FirEditForm2
 
 	Private Sub btnUpdate_Click()
 		Try
-			AppHelpers.AutoOpen()
+			Database.OpenConnection()
 			' The crime id is read again from SelectedRow, which is set only when the form was
 			' opened for an existing row.
 			Dim wadiGardanIds As Integer = Convert.ToInt32(SelectedRow.Cells(StringTable.GetCachedText442()).Value)
-			Using cmd = New SQLiteCommand(StringTable.GetCachedString2352(), AppHelpers.DbInstance)
+			Using cmd = New SQLiteCommand(StringTable.GetCachedString2352(), Database.Connection)
 				cmd.Parameters.AddWithValue(StringTable.GetString279(), txt_TRUTH.Text)
 				cmd.Parameters.AddWithValue(StringTable.GetString108(), rowIndexFromMainForm)
 				cmd.Parameters.AddWithValue(StringTable.GetString98(), wadiGardanIds)
@@ -506,7 +506,7 @@ Partial Public Class FirEditForm2
 			Console.WriteLine(StringTable.GetString112() & exp.Message)
 			MessageBox.Show(StringTable.GetString113() & exp.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		Finally
-			If AppHelpers.DbInstance IsNot Nothing AndAlso AppHelpers.DbInstance.State = ConnectionState.Open Then AppHelpers.DbInstance.Close()
+			If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then Database.Connection.Close()
 		End Try
 	End Sub
 

@@ -54,9 +54,9 @@ Namespace FirEditing
 
         Public Sub New(gridRow As DataGridViewRow, addInfoForm As FrmAddInfo, userType As String)
             InitializeComponent()
-            Database.ffk(Me, New Button() {btnCancel})
-            Database.ffl(Me, New Button() {btnDel, CancelBtn})
-            Database.ffm(Me, New Button() {BtnSaveAndClose})
+            Database.StyleSecondaryButtons(Me, New Button() {btnCancel})
+            Database.StylePrimaryButtons(Me, New Button() {btnDel, CancelBtn})
+            Database.StyleFeedbackButtons(Me, New Button() {BtnSaveAndClose})
             Form8A = addInfoForm
             BatayeGayeRow = gridRow
             SelectedRow = gridRow
@@ -118,18 +118,18 @@ Namespace FirEditing
             ' Assign text to the form's title
             Me.Text = StringTable.GetString707()
             ' Set button images
-            btnDel.Image = Database.ImageLoader.fgl(StringTable.GetString70())
-            BtnClose.Image = Database.ImageLoader.fgl(StringTable.GetString72())
-            BtnSave.Image = Database.ImageLoader.fgl(StringTable.GetString1661())
-            btnCancel.Image = Database.ImageLoader.fgl(StringTable.CachedString1063())
-            btnCopy.Image = Database.ImageLoader.fgl(StringTable.GetString74())
-            btnApproved.Image = Database.ImageLoader.fgl(StringTable.GetString71())
-            btnNext.Image = Database.ImageLoader.fgl(StringTable.CachedString1065())
+            btnDel.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+            BtnClose.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+            BtnSave.Image = Database.ImageLoader.LoadImage(StringTable.GetString1661())
+            btnCancel.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+            btnCopy.Image = Database.ImageLoader.LoadImage(StringTable.GetString74())
+            btnApproved.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+            btnNext.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1065())
             ' Set form icon
-            Icon = Database.ImageLoader.fgm(StringTable.GetString73())
+            Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
             ' Loaded with the id set in the constructor, before the recomputation below.
             ' ShowFirDetails then shows these details.
-            MyFirDetails = Database.ffl(BatayeGayeFirId)
+            MyFirDetails = Database.GetFirDetailsById(BatayeGayeFirId)
             If BatayeGayeRow Is Nothing Then
                 BatayeGayeFirId = If(Form8A.SelectedRow IsNot Nothing, Convert.ToInt32(Form8A.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
                 ShowFirDetails(MyFirDetails)
@@ -151,11 +151,11 @@ Namespace FirEditing
             Dim heightPanel As Integer = ResultTextTriple.Height
             _bodyTextBox.Top = topPanel + heightPanel
 
-            Database.ffk(_summaryTextBox)
-            Database.ffk(_bodyTextBox)
-            Database.ffk(_notesTextBox)
+            Database.ConfigureRichTextBox(_summaryTextBox)
+            Database.ConfigureRichTextBox(_bodyTextBox)
+            Database.ConfigureRichTextBox(_notesTextBox)
 
-            Database.ffk(Me, New RichTextBox() {_bodyTextBox, ResultTextTriple})
+            Database.ConfigureScrolling(Me, New RichTextBox() {_bodyTextBox, ResultTextTriple})
             ' Runs after load, so the stored paper size overrides the default index 0 set in the
             ' constructor.
             ApplyPaperSize()
@@ -303,11 +303,11 @@ Namespace FirEditing
                 Return
             End If
 
-            Database.fge()
+            Database.ResetPlaceholders()
 
-            Database.ffk(_bodyTextBox, MyFirDetails)
-            Database.ffk(_summaryTextBox, MyFirDetails)
-            Database.ffk(_notesTextBox, MyFirDetails)
+            Database.ReplaceFirPlaceholders(_bodyTextBox, MyFirDetails)
+            Database.ReplaceFirPlaceholders(_summaryTextBox, MyFirDetails)
+            Database.ReplaceFirPlaceholders(_notesTextBox, MyFirDetails)
 
             ReplaceMudaaNumberWithRealValues()
             ReplaceAdhikariTextWithRealValues()
@@ -534,10 +534,10 @@ Namespace FirEditing
         ''' </summary>
         Private Sub LoadTextWithQuery(qry As String, rt As RichTextBox)
             Try
-                Database.ffk()
+                Database.OpenConnection()
                 rt.Clear()
 
-                Using cmd = New SQLiteCommand(qry, Database.fdf)
+                Using cmd = New SQLiteCommand(qry, Database.Connection)
                     Using reader As SQLiteDataReader = cmd.ExecuteReader()
                         Dim textBuilder As New StringBuilder()
                         Dim linesAdded = 0
@@ -568,9 +568,9 @@ Namespace FirEditing
         ''' </summary>
         Private Sub LoadDbComboBoxQry(qry As String, cb As ComboBox)
             Try
-                Database.ffk()
+                Database.OpenConnection()
 
-                Using cmd = New SQLiteCommand(qry, Database.fdf)
+                Using cmd = New SQLiteCommand(qry, Database.Connection)
                     Using reader As SQLiteDataReader = cmd.ExecuteReader()
                         While reader.Read()
                             Dim lbl As String = reader(0).ToString()
@@ -586,7 +586,7 @@ Namespace FirEditing
             Finally
                 ' Closes the shared connection even after an error, so later callers open it
                 ' again.
-                If Database.fdf IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
+                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
                     Database.fdf.Close()
                 End If
             End Try
@@ -673,7 +673,7 @@ Namespace FirEditing
             Catch ex As Exception
                 ' The exception goes to ErrorHandler.fgs first. The generic message appears only
                 ' when that call returns False.
-                If Not Database.ErrorHandler.fgs(ex, StringTable.GetString305()) Then
+                If Not Database.ErrorHandler.TryHandle(ex, StringTable.GetString305()) Then
                     MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             End Try
@@ -722,7 +722,7 @@ Namespace FirEditing
                         ' Zero affected rows leaves the form open with an error, so nothing is
                         ' closed on a missing name.
                         If cmd.ExecuteNonQuery() > 0 Then
-                            Database.MessageService.fgu(StringTable.jsg())
+                            Database.MessageService.ShowInfo(StringTable.jsg())
                             DialogResult = DialogResult.OK
                             Close()
                         Else
@@ -747,7 +747,7 @@ Namespace FirEditing
             Dim ucLines = ConvertTextToUrdu(If(_bodyTextBox.Text, StringTable.GetString246()).Replace(StringTable.GetCachedText631(), StringTable.GetCachedText633()).Replace(StringTable.GetCachedText632(), StringTable.GetCachedText633()).Split(New Char() {Chr(10)}, StringSplitOptions.None), AddressOf ConvertAndReplaceText)
 
             ' Sanitize Input Text
-            Dim userDisplayName = Database.ffk(Database.ffo(Database.Username))
+            Dim userDisplayName = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
 
             ' Prepare watermark text based on paper size
             Dim watermarkText = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())

@@ -60,9 +60,9 @@ Namespace FirEditing
 
             ' The filters are attached after InitializeComponent, because the controls must
             ' already exist.
-            Database.AddRestrictedCharacterFilter(Me, New Button() {Btn_Save})
-            Database.AddNumericOnlyFilterToTextBox(Me, New Button() {btn_Add, btn_search})
-            Database.AddNumericOnlyFilter(Me, New Button() {Button_Print_Preview})
+            Database.StyleSecondaryButtons(Me, New Button() {Btn_Save})
+            Database.StylePrimaryButtons(Me, New Button() {btn_Add, btn_search})
+            Database.StyleFeedbackButtons(Me, New Button() {Button_Print_Preview})
             _addInfoForm = addInfoForm
             _firRow = row
             SelectedRow = row
@@ -131,17 +131,17 @@ Namespace FirEditing
 
             Text = StringTable.GetString703()
 
-            btn_Add.Image = Database.ImageLoader.LoadResourceImage(StringTable.GetString70())
-            btn_search.Image = Database.ImageLoader.LoadResourceImage(StringTable.GetString71())
-            btn_Exit.Image = Database.ImageLoader.LoadResourceImage(StringTable.GetString72())
-            Btn_Save.Image = Database.ImageLoader.LoadResourceImage(StringTable.CachedString1063())
-            btn_Update.Image = Database.ImageLoader.LoadResourceImage(StringTable.CachedString1064())
-            btn_Delete.Image = Database.ImageLoader.LoadResourceImage(StringTable.GetString1422())
+            btn_Add.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+            btn_search.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+            btn_Exit.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+            Btn_Save.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+            btn_Update.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1064())
+            btn_Delete.Image = Database.ImageLoader.LoadImage(StringTable.GetString1422())
             Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
 
             ' This uses the _caseId set in the constructor, before the row values are read again
             ' below.
-            MyFirDetails = Database.FillFirDetails(_caseId)
+            MyFirDetails = Database.GetFirDetailsById(_caseId)
 
             If _firRow IsNot Nothing Then
                 _caseId = Convert.ToInt32(_firRow.Cells(StringTable.GetString813()).Value)
@@ -170,7 +170,7 @@ Namespace FirEditing
             End If
 
             ' Enable text wrapping in the RichTextBox
-            Database.EnableRichTextBoxTextWrapping(RichTxtbx_Certificate_Hindi)
+            Database.ConfigureRichTextBox(RichTxtbx_Certificate_Hindi)
 
             ' Items are added here, so SelectPaperSize must run after them. Index 0 and 1 follow
             ' this order.
@@ -322,7 +322,7 @@ Namespace FirEditing
         ''' </summary>
         Private Sub FillComboFromQuery(query As String, combo As ComboBox)
             Try
-                Database.EnsureConnectionIsOpen()
+                Database.OpenConnection()
 
                 Using command As New SQLiteCommand(query, Database.Connection)
                     Using reader As SQLiteDataReader = command.ExecuteReader()
@@ -399,8 +399,8 @@ Namespace FirEditing
                 Return
             End If
 
-            Database.LoadFirPlaceholders()
-            Database.ApplyFirDetails(RichTxtbx_Certificate_Hindi, MyFirDetails)
+            Database.ResetPlaceholders()
+            Database.ReplaceFirPlaceholders(RichTxtbx_Certificate_Hindi, MyFirDetails)
 
             ReplacePlaceholders()
         End Sub
@@ -487,7 +487,7 @@ Namespace FirEditing
         ''' </summary>
         Private Sub LoadTwoColumns(query As String, firstBox As RichTextBox, secondBox As RichTextBox)
             Try
-                Database.EnsureConnectionIsOpen()
+                Database.OpenConnection()
                 firstBox.Clear()
                 secondBox.Clear()
 
@@ -558,7 +558,7 @@ Namespace FirEditing
 
         Private Sub LoadCertificate(firId As Integer)
             Try
-                Database.EnsureConnectionIsOpen()
+                Database.OpenConnection()
 
                 Using command As New SQLiteCommand(StringTable.GetString1429(), Database.Connection)
                     command.Parameters.AddWithValue(StringTable.GetString98(), firId)
@@ -600,7 +600,7 @@ Namespace FirEditing
             ' it back on.
             btn_Add.Enabled = False
             Try
-                Database.EnsureConnectionIsOpen()
+                Database.OpenConnection()
 
                 Dim certificateText As String = BuildCertificateText()
 
@@ -639,7 +639,7 @@ Namespace FirEditing
 
         Private Sub UpdateCertificate()
             Try
-                Database.EnsureConnectionIsOpen()
+                Database.OpenConnection()
 
                 Dim certificateText As String = BuildCertificateText()
                 ' SelectedRow must be set, because the FIR id comes only from it.

@@ -9,7 +9,7 @@ Namespace FirEditing
             InitializeComponent()
 
             ' Add any initialization after the InitializeComponent() call.
-            Database.ApplyStyle(Me)
+            Database.ControlStyler.ApplyStyle(Me)
         End Sub
 
     End Class

@@ -32,7 +32,7 @@ Public Class RecordEditForm
     ''' </summary>
     Public Sub New(ByVal DgvSelectedItemId As DataGridViewRow, ByVal ActForm As veldevel.FrmAddInfo)
         InitializeComponent()
-        Database.InitializeButtonCursors(Me, New Button() {btnFrmSimpan, btnUpdateformact})
+        Database.StylePrimaryButtons(Me, New Button() {btnFrmSimpan, btnUpdateformact})
         SelectedRow = DgvSelectedItemId
         globalSelectedRow = DgvSelectedItemId
 
@@ -109,10 +109,10 @@ Public Class RecordEditForm
         FillTitleFromAutoComplete_Sub()
         LoadAddressItems_Sub()
 
-        btnFrmSimpan.Image = Database.ImageLoader.setImgListTo(StringTable.GetString70())
-        btnUpdateformact.Image = Database.ImageLoader.setImgListTo(StringTable.GetString71())
-        btnFrmBatal.Image = Database.ImageLoader.setImgListTo(StringTable.GetString72())
-        Me.Icon = Database.ImageLoader.setIconTo(StringTable.GetString73())
+        btnFrmSimpan.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+        btnUpdateformact.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        btnFrmBatal.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+        Me.Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
 
         ' These handlers are attached only after the fields were filled from the row or the
         ' database. The loaded address is therefore kept until the user changes a location list.
@@ -227,7 +227,7 @@ Public Class RecordEditForm
     ''' </summary>
     Private Sub LoadDataFromRegistry_Sub(ByVal sqlString As String, ByVal cmbBoxCreateData As ComboBox)
         Try
-            Database.EnsureConnectionOpenState()
+            Database.OpenConnection()
 
             Using Csql As New SQLiteCommand(sqlString, Database.Connection)
                 Using Dsql As SQLiteDataReader = Csql.ExecuteReader()
@@ -308,7 +308,7 @@ Public Class RecordEditForm
     ''' </summary>
     Private Sub LoadDataFromDatabase_Sub()
         Try
-            Database.EnsureConnectionOpenState()
+            Database.OpenConnection()
             Using Sqlcmd As New SQLiteCommand(StringTable.GetString269(), Database.Connection)
                 Sqlcmd.Parameters.AddWithValue(StringTable.GetString98(), globalSelectedID)
                 Using reader As SQLiteDataReader = Sqlcmd.ExecuteReader()
@@ -363,7 +363,7 @@ Public Class RecordEditForm
                 Return
             End If
 
-            Database.EnsureConnectionOpenState()
+            Database.OpenConnection()
 
             Using Sqlcmd As New SQLiteCommand(StringTable.GetString276(), Database.Connection)
                 ' Tambahkan parameter
@@ -425,7 +425,7 @@ Public Class RecordEditForm
                 Return
             End If
 
-            Database.EnsureConnectionOpenState()
+            Database.OpenConnection()
             ' The key is read again from the grid row, so SelectedRow must still be set when the
             ' update runs.
             Dim recordId As Integer = Convert.ToInt32(SelectedRow.Cells(StringTable.GetString254()).Value)

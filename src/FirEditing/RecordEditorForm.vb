@@ -65,8 +65,8 @@ Namespace FirEditing
             InitializeComponent()
             AddHandler Me.Load, AddressOf Form1_Load
             Me.KeyPreview = True
-            Database.disablebuttons(Me, New Button() {cancel})
-            Database.activatedeactivated(Me, New Button() {next1})
+            Database.StyleFeedbackButtons(Me, New Button() {cancel})
+            Database.StylePrimaryButtons(Me, New Button() {next1})
             addInfoForm = [as]
             selectedFirRow = s
             Me.SelectedRow = s
@@ -114,16 +114,16 @@ Namespace FirEditing
             ApplyZoom(1.2F)
             CenterContent()
 
-            clickexit.Image = Database.ImageLoader.Pics(StringTable.GetString72())
-            logs.Image = Database.ImageLoader.Pics(StringTable.GetString1661())
-            Button10.Image = Database.ImageLoader.Pics(StringTable.CachedString1064())
-            Print.Image = Database.ImageLoader.Pics(StringTable.GetString74())
-            TextPrint.Image = Database.ImageLoader.Pics(StringTable.GetString71())
-            Gheader.Image = Database.ImageLoader.Pics(StringTable.CachedString1065())
-            next1.Image = Database.ImageLoader.Pics(StringTable.GetString1662())
+            clickexit.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+            logs.Image = Database.ImageLoader.LoadImage(StringTable.GetString1661())
+            Button10.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1064())
+            Print.Image = Database.ImageLoader.LoadImage(StringTable.GetString74())
+            TextPrint.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+            Gheader.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1065())
+            next1.Image = Database.ImageLoader.LoadImage(StringTable.GetString1662())
             Me.Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
 
-            MyFirDetails = Database.GetFirDetailsByFirNum(selectedRowIndex)
+            MyFirDetails = Database.GetFirDetailsById(selectedRowIndex)
 
             If selectedFirRow Is Nothing Then
                 selectedRowIndex = If(addInfoForm.SelectedRow IsNot Nothing, Convert.ToInt32(addInfoForm.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
@@ -137,7 +137,7 @@ Namespace FirEditing
             UpdateScrollPanelSize()
             AddHandler TextEditor.TextChanged, AddressOf TextEditor_TextChanged
             AddHandler TextEditor.KeyPress, AddressOf TextEditor_KeyPress
-            Database.FormScreen(Me, New RichTextBox() {TextEditor, RichTextBox16, RichTextBox3})
+            Database.ConfigureScrolling(Me, New RichTextBox() {TextEditor, RichTextBox16, RichTextBox3})
             AdjustSpecificRichTextBox(RichTextBox12)
             ForceResizeAllControls()
             Dim b As Integer = RichTextBox12.Top
@@ -152,8 +152,8 @@ Namespace FirEditing
             scrollpanel2.Top = LabelTop + LabelHeight
             RichTextBox16.EnableAutoDragDrop = False
             TextEditor.EnableAutoDragDrop = False
-            Database.FormScreen(RichTextBox16)
-            Database.FormScreen(TextEditor)
+            Database.ConfigureRichTextBox(RichTextBox16)
+            Database.ConfigureRichTextBox(TextEditor)
             scrollpanel2.BringToFront()
 
             ScrollComplaint()
@@ -282,7 +282,7 @@ Namespace FirEditing
             isDragging2 = Not isDragging2
         End Sub
         Private Sub WordExport_Click(sender As Object, e As EventArgs)
-            Database.MessageService.Show(StringTable.GetCachedString3346() & Database.FirPath())
+            Database.MessageService.ShowInfo(StringTable.GetCachedString3346() & Database.GetDataFolder())
         End Sub
         Private Sub ToggleDragging2_Click(sender As Object, e As EventArgs)
 
@@ -511,10 +511,10 @@ Namespace FirEditing
                 Exit Sub
             End If
 
-            Database.PrepareSearch()
-            Database.FormScreen(TextEditor, MyFirDetails)
-            Database.FormScreen(RichTextBox36, MyFirDetails)
-            Database.FormScreen(RichTextBox35, MyFirDetails)
+            Database.ResetPlaceholders()
+            Database.ReplaceFirPlaceholders(TextEditor, MyFirDetails)
+            Database.ReplaceFirPlaceholders(RichTextBox36, MyFirDetails)
+            Database.ReplaceFirPlaceholders(RichTextBox35, MyFirDetails)
 
             ReplaceOccurrenceTextditials()
             ReplaceAccountTextditials()
@@ -816,7 +816,7 @@ Namespace FirEditing
                         setupcommand.Parameters.AddWithValue(StringTable.GetString278(), RichTextBox16.Text)
                         setupcommand.Parameters.AddWithValue(StringTable.GetString279(), TextEditor.Text)
                         setupcommand.ExecuteNonQuery()
-                        Database.MessageService.Show(StringTable.GetCachedString3351())
+                        Database.MessageService.ShowInfo(StringTable.GetCachedString3351())
                         Me.DialogResult = DialogResult.OK
                         Me.Close()
                     End Using
@@ -840,7 +840,7 @@ Namespace FirEditing
                         setupcommand.Parameters.AddWithValue(StringTable.GetString279(), TextEditor.Text)
                         If setupcommand.ExecuteNonQuery() > 0 Then
                             ' Update successful, show a success message
-                            Database.MessageService.Show(StringTable.GetCachedString3353())
+                            Database.MessageService.ShowInfo(StringTable.GetCachedString3353())
                         Else
                             MessageBox.Show(StringTable.CachedString1120(), StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End If
@@ -863,7 +863,7 @@ Namespace FirEditing
                         cmdeleteMY.Parameters.AddWithValue(StringTable.GetString277(), ComboBox2.Text)
                         If cmdeleteMY.ExecuteNonQuery() > 0 Then
                             ' Show a success message after deleting the record
-                            Database.MessageService.Show(StringTable.GetCachedString3355())
+                            Database.MessageService.ShowInfo(StringTable.GetCachedString3355())
                             Me.DialogResult = DialogResult.OK
                             Me.Close()
                         Else

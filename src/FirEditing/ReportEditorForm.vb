@@ -27,9 +27,9 @@ Public Class ReportEditorForm
 
     Public Sub New(s As DataGridViewRow, asd As veldevel.FrmAddInfo, By1 As String)
         InitializeComponent()
-        Database.ApplyCloseButtonImg(Me, {BtnClose})
-        Database.ApplyPrintButtonImg(Me, {BtnPreview, BtnPrintFIR})
-        Database.ApplyEditButtonImg(Me, {BtnEdit})
+        Database.StyleSecondaryButtons(Me, {BtnClose})
+        Database.StylePrimaryButtons(Me, {BtnPreview, BtnPrintFIR})
+        Database.StylePrimaryButtons(Me, {BtnEdit})
         Me.FrmAddInfo = asd
         Me.SelectedRow1 = s
         SelectedRow = s
@@ -71,14 +71,14 @@ Public Class ReportEditorForm
 
     Private Sub FrmPrintPmi_Load(s As Object, e As EventArgs)
         Text = StringTable.ReportWindowTitle()
-        BtnPreview.Image = Database.ImageLoader.ResizeImage(StringTable.GetString70())
-        BtnPrintFIR.Image = Database.ImageLoader.ResizeImage(StringTable.GetString71())
-        BtnReset.Image = Database.ImageLoader.ResizeImage(StringTable.GetString72())
-        BtnClose.Image = Database.ImageLoader.ResizeImage(StringTable.CachedString1063())
-        Icon = Database.ImageLoader.GetIcon(StringTable.GetString73())
+        BtnPreview.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+        BtnPrintFIR.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        BtnReset.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+        BtnClose.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+        Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
         ' The details are looked up with the CpId set in the constructor; the re-read below does
         ' not refresh MyFirDetails.
-        MyFirDetails = Database.FindFir(CpId)
+        MyFirDetails = Database.GetFirDetailsById(CpId)
         ' With no row passed in, FrmAddInfo must not be Nothing, because both this block and the
         ' constructor dereference it.
         If SelectedRow1 Is Nothing Then
@@ -89,9 +89,9 @@ Public Class ReportEditorForm
             ' Opens the list so a template can be picked straight away.
             If mode = StringTable.GetString336() Then CmbFirBofName.DroppedDown = True
         End If
-        Database.SetOwnDirection(RichTextBox6)
-        Database.SetOwnDirection(Filemore)
-        Database.SetOwnDirection(Me, {RichTextBox6, FileDate})
+        Database.ConfigureRichTextBox(RichTextBox6)
+        Database.ConfigureRichTextBox(Filemore)
+        Database.ConfigureScrolling(Me, {RichTextBox6, FileDate})
         ' Item order fixes the indexes: 0 is the default paper size and 1 the other.
         ' SelectPaperSize must run after both items are added, or setting SelectedIndex throws.
         CmbPaperSize.Items.Add(StringTable.CachedString1061())
@@ -124,8 +124,8 @@ Public Class ReportEditorForm
     Private Sub FetchAndPopulateComboBox(query As String, cmbControl As ComboBox)
         Try
             cmbControl.Items.Clear()
-            Database.DbConnection()
-            Using cmd As New SQLiteCommand(query, Database.FirConn)
+            Database.OpenConnection()
+            Using cmd As New SQLiteCommand(query, Database.Connection)
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
                     While reader.Read()
                         Dim item As String = reader(0).ToString()
@@ -139,7 +139,7 @@ Public Class ReportEditorForm
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Closes the shared FirConn even if another caller opened it.
-            If Database.FirConn IsNot Nothing AndAlso Database.FirConn.State = ConnectionState.Open Then Database.FirConn.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.FirConn.State = ConnectionState.Open Then Database.FirConn.Close()
         End Try
     End Sub
     Private Sub AutoFilDate(s As Object, e As EventArgs, query As String)
@@ -187,9 +187,9 @@ Public Class ReportEditorForm
     ''' </summary>
     Private Sub FetchIntoRichTextBox(query As String, target As RichTextBox)
         Try
-            Database.DbConnection()
+            Database.OpenConnection()
             target.Clear()
-            Using cmd As New SQLiteCommand(query, Database.FirConn)
+            Using cmd As New SQLiteCommand(query, Database.Connection)
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
                     Dim builder As New StringBuilder()
                     Dim count As Integer = 0
@@ -216,9 +216,9 @@ Public Class ReportEditorForm
             MessageBox.Show(StringTable.CachedString1083())
             Return
         End If
-        Database.RefreshFirCache()
-        Database.FillFirFields(RichTextBox6, MyFirDetails)
-        Database.FillFirFields(Filemore, MyFirDetails)
+        Database.ResetPlaceholders()
+        Database.ReplaceFirPlaceholders(RichTextBox6, MyFirDetails)
+        Database.ReplaceFirPlaceholders(Filemore, MyFirDetails)
         SetAumnaReplacements()
     End Sub
     ''' <summary>

@@ -71,9 +71,9 @@ Public Class SpecimenEditorForm
 
     Public Sub New(row As DataGridViewRow, parentForm As FrmAddInfo, actionName As String)
         InitializeComponent()
-        Database.ApplyTheme(Me, New Button() {BtnOk})
-        Database.ApplyAccentTheme(Me, New Button() {label13})
-        Database.ApplyLinkTheme(Me, New Button() {button28})
+        Database.StyleSecondaryButtons(Me, New Button() {BtnOk})
+        Database.StylePrimaryButtons(Me, New Button() {label13})
+        Database.StyleFeedbackButtons(Me, New Button() {button28})
         _Form1 = parentForm
         _OriginalRow = row
         SelectedRow = row
@@ -129,15 +129,15 @@ Public Class SpecimenEditorForm
         Dim ZoomLevel As Single = 1.1
         ZoomInControls(Me, ZoomLevel)
         Text = StringTable.GetCachedString3213()
-        btnClose.Image = Database.ImageLoader.GetResourceImage(StringTable.GetString72())
-        BtnOk.Image = Database.ImageLoader.GetResourceImage(StringTable.CachedString1063())
-        BtnBack.Image = Database.ImageLoader.GetResourceImage(StringTable.GetString74())
-        label13.Image = Database.ImageLoader.GetResourceImage(StringTable.GetString71())
-        button27.Image = Database.ImageLoader.GetResourceImage(StringTable.CachedString1065())
-        Icon = Database.ImageLoader.GetResourceIcon(StringTable.GetString73())
+        btnClose.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+        BtnOk.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+        BtnBack.Image = Database.ImageLoader.LoadImage(StringTable.GetString74())
+        label13.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        button27.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1065())
+        Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
         ' Details are fetched with the serial worked out in the constructor. The serial recomputed
         ' below does not reload them.
-        MyFirDetails = Database.GetFirDetailsFromDb(FirSerial)
+        MyFirDetails = Database.GetFirDetailsById(FirSerial)
         If _OriginalRow Is Nothing Then
 
             If _Form1.SelectedRow IsNot Nothing Then
@@ -164,7 +164,7 @@ Public Class SpecimenEditorForm
         ' This must run after the two items above are added, since it selects index 0 or 1.
         SelectDefaultPaperSize()
 
-        Database.ApplyToForm(Me, New RichTextBox() {ContentBox})
+        Database.ConfigureScrolling(Me, New RichTextBox() {ContentBox})
 
         ' Runs after zooming and theming, so the bottoms it measures are the final scaled ones.
         Panel_on_Paint()
@@ -389,8 +389,8 @@ Public Class SpecimenEditorForm
             Return
         End If
 
-        Database.LastWorkingDate()
-        Database.FillTextBoxWithDetails(ContentBox, MyFirDetails)
+        Database.ResetPlaceholders()
+        Database.ReplaceFirPlaceholders(ContentBox, MyFirDetails)
         ReplaceBracketedFields()
         ReplaceBracketedFields1()
 
@@ -634,7 +634,7 @@ Public Class SpecimenEditorForm
             End Using
         Catch ex As Exception
             ' The generic message appears only when Alertforupdate returns False.
-            If Not Database.ErrorHandler.Alertforupdate(ex, StringTable.GetString307()) Then
+            If Not Database.ErrorHandler.TryHandle(ex, StringTable.GetString307()) Then
                 MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         End Try
@@ -715,7 +715,7 @@ Public Class SpecimenEditorForm
         ' line. Empty lines stay as empty entries and keep their place in the join.
         Dim lines As String() = ContentBox.Text.Split(New Char() {ControlChars.Lf}, StringSplitOptions.None).Select(AddressOf EncodeLine).ToArray()
         Dim body As String = String.Join(StringTable.GetCachedText634(), lines.Take(lines.Length))
-        Database.BuildSignature(Database.GetUserDisplayName(Database.Username))
+        AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
         Dim pageStyle As String = If(paperFormat = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
         Return StringTable.GetCachedString3220() &
             If(paperFormat = StringTable.CachedString1070(), StringTable.CachedString1127(), StringTable.CachedString1061()) &

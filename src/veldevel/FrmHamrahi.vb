@@ -30,7 +30,7 @@ Public Class FrmHamrahi
     Public Sub New(ByVal s As DataGridViewRow, ByVal f As FrmAddInfo)
         ' This call is required by the designer.
         InitializeComponent()
-        Database.GroupedByPanelButtonsSetMouseMove(Me, New Button() {btnAdd, btnOk})
+        Database.StylePrimaryButtons(Me, New Button() {btnAdd, btnOk})
 
         SelectedRow = s
         _row = s
@@ -51,7 +51,7 @@ Public Class FrmHamrahi
         AddHandler btnExit.Click, AddressOf btnExit_Click
         AddHandler Load, AddressOf FrmHamrahi_Load
 
-        Database.ControlStyler.SetPerAdjustSizeForm(Me)
+        Database.ControlStyler.ApplyStyle(Me)
         ' Convert.ToInt32 throws here if either cell holds a value it cannot convert.
         If SelectedRow IsNot Nothing Then
             _recordId = Convert.ToInt32(SelectedRow.Cells(StringTable.GetString1038()).Value)
@@ -68,11 +68,11 @@ Public Class FrmHamrahi
     ''' boxes are Sorted, so items appear in string order rather than query order.
     ''' </summary>
     Private Sub FrmHamrahi_Load(sender As Object, e As EventArgs)
-        Me.btnAdd.Image = Database.ImageLoader.LoadingImageBtn(StringTable.GetString70())
-        Me.btnOk.Image = Database.ImageLoader.LoadingImageBtn(StringTable.GetString71())
-        Me.btnExit.Image = Database.ImageLoader.LoadingImageBtn(StringTable.GetString72())
-        Icon = Database.ImageLoader.LoadingIcon(StringTable.GetString73())
-        Me.btnCancel.Image = Database.ImageLoader.LoadingImageBtn(StringTable.GetString74())
+        Me.btnAdd.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+        Me.btnOk.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        Me.btnExit.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+        Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
+        Me.btnCancel.Image = Database.ImageLoader.LoadImage(StringTable.GetString74())
         Text = StringTable.GetString720()
 
         ClearComboItems()

@@ -14,7 +14,7 @@ Public Class FrmInkishaf
     Private MybtnID As Integer
     Public Sub New(ByVal row As DataGridViewRow, masterForm As FrmAddInfo)
         InitializeComponent()
-        Database.ApplyTheme(Me, {btnAdd, btnEdit})
+        Database.StylePrimaryButtons(Me, {btnAdd, btnEdit})
         SelectedRow = row
         selectedRowData = row
         master = masterForm
@@ -39,9 +39,9 @@ Public Class FrmInkishaf
     End Sub
 
     Private Sub FrmInkishafLoad(ByVal sender As Object, ByVal e As EventArgs)
-        btnAdd.Image = Database.ImageLoader.LoadImageFromFile(StringTable.GetString70())
-        btnEdit.Image = Database.ImageLoader.LoadImageFromFile(StringTable.GetString71())
-        btnCancel.Image = Database.ImageLoader.LoadImageFromFile(StringTable.GetString72())
+        btnAdd.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+        btnEdit.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        btnCancel.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
         Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
         ' This clears the box, including the designer's default text. In edit mode LoadResultText
         ' then fills it again, replacing the text loaded in the constructor.
@@ -82,7 +82,7 @@ Public Class FrmInkishaf
     Private Sub rTextBoxLoadData(ByVal query As String, ByVal dataRichTextBox As RichTextBox)
         Try
             Database.OpenConnection()
-            Using cmd As New SQLiteCommand(query, Database.Conn)
+            Using cmd As New SQLiteCommand(query, Database.Connection)
                 Using dr As SQLiteDataReader = cmd.ExecuteReader()
                     Dim result As New System.Text.StringBuilder()
                     While dr.Read()
@@ -97,7 +97,7 @@ Public Class FrmInkishaf
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.Conn IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
+            If Database.Connection IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
                 Database.Conn.Close()
             End If
         End Try
@@ -125,7 +125,7 @@ Public Class FrmInkishaf
     Private Sub GetNText()
         Try
             Database.OpenConnection()
-            Using command As New SQLiteCommand(StringTable.GetSelectTextQuery(), Database.Conn)
+            Using command As New SQLiteCommand(StringTable.GetSelectTextQuery(), Database.Connection)
                 command.Parameters.AddWithValue(StringTable.GetString98(), MybtnID)
                 Using reader As SQLiteDataReader = command.ExecuteReader()
                     ' When no row matches the ID, the box is emptied rather than keeping the
@@ -154,7 +154,7 @@ Public Class FrmInkishaf
                 Return
             End If
             Database.OpenConnection()
-            Using command As New SQLiteCommand(StringTable.GetInsertQuery(), Database.Conn)
+            Using command As New SQLiteCommand(StringTable.GetInsertQuery(), Database.Connection)
                 command.Parameters.AddWithValue(StringTable.GetTextParameter(), rTextBoxResult.Text)
                 command.Parameters.AddWithValue(StringTable.GetString108(), InkishafID)
                 command.ExecuteNonQuery()
@@ -169,7 +169,7 @@ Public Class FrmInkishaf
             MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             btnAdd.Enabled = True
-            If Database.Conn IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
+            If Database.Connection IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
                 Database.Conn.Close()
             End If
             If Not success Then
@@ -190,7 +190,7 @@ Public Class FrmInkishaf
             ' The ID is read from SelectedRow at save time, so it follows any reassignment of the
             ' public property.
             Dim rowBtnID = Convert.ToInt32(SelectedRow.Cells(StringTable.GetCachedText409()).Value)
-            Using command As New SQLiteCommand(StringTable.GetUpdateQuery(), Database.Conn)
+            Using command As New SQLiteCommand(StringTable.GetUpdateQuery(), Database.Connection)
                 command.Parameters.AddWithValue(StringTable.GetTextParameter(), rTextBoxResult.Text)
                 command.Parameters.AddWithValue(StringTable.GetString98(), rowBtnID)
 
@@ -205,7 +205,7 @@ Public Class FrmInkishaf
             Console.WriteLine(StringTable.GetString112() & ex.Message)
             MessageBox.Show(StringTable.GetString113() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.Conn IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
+            If Database.Connection IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
                 Database.Conn.Close()
             End If
             If Not success Then

@@ -11,7 +11,7 @@ Public Class FrmMobileIMEI
 
     Public Sub New(s As DataGridViewRow, ByVal fr2 As FrmAddInfo)
         Me.InitializeComponent()
-        Database.StyleForm(Me, {CmdSave, CmdCancel})
+        Database.StylePrimaryButtons(Me, {CmdSave, CmdCancel})
         Text = StringTable.GetString2728()
         SelectedRow = s
         newrow = s
@@ -22,10 +22,10 @@ Public Class FrmMobileIMEI
         RemoveHandler CmdCancel.Click, AddressOf DataRecords
         AddHandler CmdCancel.Click, AddressOf DataRecords
         AddHandler CmdNew.Click, AddressOf Closebtn
-        CmdSave.Image = Database.ImageLoader.GetImageFromResources(StringTable.GetString70())
-        CmdCancel.Image = Database.ImageLoader.GetImageFromResources(StringTable.GetString71())
-        CmdNew.Image = Database.ImageLoader.GetImageFromResources(StringTable.GetString72())
-        Icon = Database.ImageLoader.GetIconFromResources(StringTable.GetString73())
+        CmdSave.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+        CmdCancel.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+        CmdNew.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+        Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
         If SelectedRow IsNot Nothing Then
             ' Convert.ToInt32 throws on a DBNull cell, so both id columns must hold values.
             currentid = Convert.ToInt32(SelectedRow.Cells(StringTable.GetString62()).Value)

@@ -46,8 +46,8 @@ Namespace veldevel
 
         Public Sub New(row As DataGridViewRow, parentForm As FrmAddInfo, ByVal sectionName As String)
             InitializeComponent()
-            Database.ffk(Me, New Button() {dgSave})
-            Database.ffl(Me, New Button() {DgCl, DgUp})
+            Database.StyleSecondaryButtons(Me, New Button() {dgSave})
+            Database.StylePrimaryButtons(Me, New Button() {DgCl, DgUp})
             _addInfoForm = parentForm
             _row = row
             SelectedRow = row
@@ -116,15 +116,15 @@ Namespace veldevel
 
         Private Sub FrmPro_Load(sender As Object, e As EventArgs)
             Text = StringTable.GetString2824()
-            DgCl.Image = Database.ImageLoader.fgl(StringTable.GetString70())
-            DgUp.Image = Database.ImageLoader.fgl(StringTable.GetString71())
-            dgEx.Image = Database.ImageLoader.fgl(StringTable.GetString72())
-            dgSave.Image = Database.ImageLoader.fgl(StringTable.CachedString1063())
-            Icon = Database.ImageLoader.fgm(StringTable.GetString73())
+            DgCl.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
+            DgUp.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
+            dgEx.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
+            dgSave.Image = Database.ImageLoader.LoadImage(StringTable.CachedString1063())
+            Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
 
             ' The lookup uses the id set in the constructor. The edit branch below re-reads it
             ' from the same cell.
-            MyFirDetails = Database.ffl(_recordId)
+            MyFirDetails = Database.GetFirDetailsById(_recordId)
             If _row IsNot Nothing Then
 
                 _recordId = Convert.ToInt32(_row.Cells(StringTable.GetString763()).Value) ' ID
@@ -152,8 +152,8 @@ Namespace veldevel
 
             End If
 
-            Database.ffk(pagstext)
-            Database.ffk(infoContentSum)
+            Database.ConfigureRichTextBox(pagstext)
+            Database.ConfigureRichTextBox(infoContentSum)
 
             ' The items must exist before SelectDefaultPaperSize sets SelectedIndex, because an
             ' index past the item count throws. Index 0 is the same string as the _paperSize
@@ -202,8 +202,8 @@ Namespace veldevel
         Private Sub FillComboBox(query As String, target As ComboBox)
             Try
                 target.Items.Clear()
-                Database.ffk()
-                Using command1 As New SQLiteCommand(query, Database.fdf)
+                Database.OpenConnection()
+                Using command1 As New SQLiteCommand(query, Database.Connection)
                     Using specimenReader As SQLiteDataReader = command1.ExecuteReader()
                         While specimenReader.Read()
                             Dim data As String = specimenReader(0).ToString()
@@ -221,7 +221,7 @@ Namespace veldevel
 
             Finally
                 ' The connection is closed here on both success and failure.
-                If Database.fdf IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
+                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
 
                     Database.fdf.Close()
                 End If
@@ -278,9 +278,9 @@ Namespace veldevel
         End Sub
         Private Sub FillRichTextBox(query As String, target As RichTextBox)
             Try
-                Database.ffk()
+                Database.OpenConnection()
                 target.Clear()
-                Using cmd As New SQLiteCommand(query, Database.fdf)
+                Using cmd As New SQLiteCommand(query, Database.Connection)
                     Using reader As SQLiteDataReader = cmd.ExecuteReader()
                         Dim sb As New System.Text.StringBuilder()
                         Dim counter As Integer = 0
@@ -315,9 +315,9 @@ Namespace veldevel
                 Exit Sub
             End If
 
-            Database.fge()
-            Database.ffk(pagstext, MyFirDetails)
-            Database.ffk(infoContentSum, MyFirDetails)
+            Database.ResetPlaceholders()
+            Database.ReplaceFirPlaceholders(pagstext, MyFirDetails)
+            Database.ReplaceFirPlaceholders(infoContentSum, MyFirDetails)
 
 
             ReplacePlaceholders()
@@ -451,8 +451,8 @@ Namespace veldevel
         Private Sub LoadRecord(rowIndex As Integer)
 
             Try
-                Database.ffk()
-                Using command3 As New SQLiteCommand(StringTable.GetString2826(), Database.fdf)
+                Database.OpenConnection()
+                Using command3 As New SQLiteCommand(StringTable.GetString2826(), Database.Connection)
                     command3.Parameters.AddWithValue(StringTable.GetString98(), rowIndex)
                     Using specimenReader As SQLiteDataReader = command3.ExecuteReader()
                         If specimenReader.Read() Then
@@ -474,7 +474,7 @@ Namespace veldevel
             Catch ex As Exception
                 MessageBox.Show($"{StringTable.GetString87()}{ex.Message}", StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
-                If Database.fdf IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
+                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
                     Database.fdf.Close()
                 End If
             End Try
@@ -489,10 +489,10 @@ Namespace veldevel
             DgCl.Enabled = False
 
             Try
-                Database.ffk()
+                Database.OpenConnection()
                 ' Only pagstext gets token substitution; the summary is stored as shown.
                 Dim concatenatedText As String = BuildFinalText()
-                Using command1 As New SQLiteCommand(StringTable.GetString2827(), Database.fdf)
+                Using command1 As New SQLiteCommand(StringTable.GetString2827(), Database.Connection)
                     command1.Parameters.AddWithValue(StringTable.GetString2828(), comb_POSTSTATION.Text)
                     command1.Parameters.AddWithValue(StringTable.GetString2829(), concatenatedText)
                     command1.Parameters.AddWithValue(StringTable.GetString2830(), infoContentSum.Text)
@@ -508,7 +508,7 @@ Namespace veldevel
                 MessageBox.Show($"{StringTable.GetString109()}{ex.Message}", StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 DgCl.Enabled = True
-                If Database.fdf IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
+                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
                     Database.fdf.Close() ' Securely close connection in all cases
                 End If
             End Try
@@ -520,13 +520,13 @@ Namespace veldevel
         End Function
         Private Sub UpdateRecord()
             Try
-                Database.ffk()
+                Database.OpenConnection()
                 ' The row index is re-read at save time and bound together with _recordId to pick
                 ' the row to update.
                 Dim rowIndex As Integer = Convert.ToInt32(SelectedRow.Cells(StringTable.GetCachedText482()).Value)
 
 
-                Using command4 As New SQLiteCommand(StringTable.GetString2831(), Database.fdf)
+                Using command4 As New SQLiteCommand(StringTable.GetString2831(), Database.Connection)
                     command4.Parameters.AddWithValue(StringTable.GetString2828(), comb_POSTSTATION.Text)
                     ' Unlike SaveNew, this text is stored without BuildFinalText's substitution.
                     command4.Parameters.AddWithValue(StringTable.GetString2829(), pagstext.Text)
@@ -543,7 +543,7 @@ Namespace veldevel
                 MessageBox.Show($"{StringTable.GetString113()}{ex.Message}", StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Finally
-                If Database.fdf IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
+                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
                     ' Check connection state
                     Database.fdf.Close() ' Close connection safely
                 End If

@@ -26,9 +26,9 @@ Namespace veldevel
 
         Public Sub New(row As DataGridViewRow, addInfo As FrmAddInfo, mode As String)
             InitializeComponent()
-            Database.ApplyButtonStyle(Me, New Button() {btnclosetp})
-            Database.ApplyAccentButtonStyle(Me, New Button() {btnprintmove, tpbtnprintmove})
-            Database.ApplyImageButtonStyle(Me, New Button() {Button1})
+            Database.StyleSecondaryButtons(Me, New Button() {btnclosetp})
+            Database.StylePrimaryButtons(Me, New Button() {btnprintmove, tpbtnprintmove})
+            Database.StyleFeedbackButtons(Me, New Button() {Button1})
             _addInfo = addInfo
             _row = row
             SelectedRow = row
@@ -82,7 +82,7 @@ Namespace veldevel
             ' GetFirDetails runs with the _firId the constructor set, so the constructor must
             ' compute it before Load. The reassignments below come after this call and do not
             ' change which details are loaded.
-            MyFirDetails = Database.GetFirDetails(_firId)
+            MyFirDetails = Database.GetFirDetailsById(_firId)
             If _row IsNot Nothing Then
                 _firId = Convert.ToInt32(_row.Cells(StringTable.GetString775()).Value)
                 _rowId = Convert.ToInt32(_row.Cells(StringTable.GetCachedText490()).Value)
@@ -102,8 +102,8 @@ Namespace veldevel
                     cbotitle.DroppedDown = True
                 End If
             End If
-            Database.FormatRichTextBox(RichTextBoxtitle)
-            Database.FormatRichTextBox(RichTextBoxE)
+            Database.ConfigureRichTextBox(RichTextBoxtitle)
+            Database.ConfigureRichTextBox(RichTextBoxE)
             ' The insertion order fixes the indexes: 0 is CachedString1061 and 1 is
             ' CachedString1070. SelectPaperSize maps the dashboard index straight onto them.
             cbopapersize.Items.Add(StringTable.CachedString1061())
@@ -122,7 +122,7 @@ Namespace veldevel
             Me.Close()
         End Sub
         Private Sub btntitleclosetp_Click(sender As Object, e As EventArgs)
-            Database.FileLauncher.Open(StringTable.GetString246())
+            Database.FileLauncher.OpenFile(StringTable.GetString246())
         End Sub
         Private Sub LoadTitleCombo(mode As String)
             Try
@@ -247,9 +247,9 @@ Namespace veldevel
             End If
             ' Images are reset once, then added for both boxes, so repeated calls start from the
             ' same state.
-            Database.ResetImages()
-            Database.AddImagesToDocument(RichTextBoxtitle, MyFirDetails)
-            Database.AddImagesToDocument(RichTextBoxE, MyFirDetails)
+            Database.ResetPlaceholders()
+            Database.ReplaceFirPlaceholders(RichTextBoxtitle, MyFirDetails)
+            Database.ReplaceFirPlaceholders(RichTextBoxE, MyFirDetails)
             tpprintmove()
         End Sub
         Private Sub tpprintmove()

@@ -110,7 +110,7 @@ Public Class FrmWarrant
 
         ' This uses the FIRID set in the constructor, before the branch below reads it from the
         ' row again.
-        MyFirDetails = GetFirDetails(FIRID)
+        MyFirDetails = GetFirDetailsById(FIRID)
         If SrcRow IsNot Nothing Then
             FIRID = Convert.ToInt32(SrcRow.Cells(GetString873()).Value)
             DhcID = Convert.ToInt32(SrcRow.Cells(GetCachedText474()).Value) ' Set DhcID from selected row
@@ -135,8 +135,8 @@ Public Class FrmWarrant
                 CmbNCCWPPSTNNo.DroppedDown = True
             End If
         End If
-        FormatRichTextBox(RTBMockDhc)
-        FormatRichTextBox(MockDhcAddInfo)
+        ConfigureRichTextBox(RTBMockDhc)
+        ConfigureRichTextBox(MockDhcAddInfo)
         ' Items are added here, so SelectPaperSize must run after them. Index 0 is
         ' CachedString1061 and index 1 is CachedString1070.
         CmbPapersize.Items.Add(CachedString1061())
@@ -315,11 +315,11 @@ Public Class FrmWarrant
         End If
 
         ' Ensure the database is open
-        EnsureDatabase()
+        ResetPlaceholders()
 
         ' Process FIR details using RichTextBoxes
-        ApplyFirDetails(RTBMockDhc, MyFirDetails)
-        ApplyFirDetails(MockDhcAddInfo, MyFirDetails)
+        ReplaceFirPlaceholders(RTBMockDhc, MyFirDetails)
+        ReplaceFirPlaceholders(MockDhcAddInfo, MyFirDetails)
 
         ApplyAccusedValues()
 

@@ -71,8 +71,8 @@ Partial Public Class FrmWitness
     ''' </summary>
     Public Sub New(row As DataGridViewRow, addInfo As FrmAddInfo)
         InitializeComponent()
-        Database.StyleButtons(Me, New Button() {BtnEdit, CmdMinimize})
-        Database.ControlStyler.Apply(Me)
+        Database.StylePrimaryButtons(Me, New Button() {BtnEdit, CmdMinimize})
+        Database.ControlStyler.ApplyStyle(Me)
         Me.SelectedRow = row
         AssociatedDataGridViewRow = row
         AddInfoForm = addInfo

@@ -5,7 +5,7 @@ Public Class MainForm
     Sub New()
         Me.InitializeComponent()
         ' Runs after InitializeComponent, so the form is fully built when passed.
-        Database.InitializeForm(Me)
+        Database.ControlStyler.ApplyStyle(Me)
     End Sub
 End Class
 End Namespace

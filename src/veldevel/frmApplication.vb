@@ -56,9 +56,9 @@ Namespace veldevel
 
         Public Sub New(ByVal s As DataGridViewRow, ByVal [as] As FrmAddInfo, ByVal by As String)
             Me.InitializeComponent()
-            Database.ButtonSettings(Me, New Button() {BtnSaveAs})
-            Database.SmallButtonSettings(Me, New Button() {BtnViewMuak, BtnUpdate})
-            Database.NewButtonSettings(Me, New Button() {btnLargeUrduMUD})
+            Database.StyleSecondaryButtons(Me, New Button() {BtnSaveAs})
+            Database.StylePrimaryButtons(Me, New Button() {BtnViewMuak, BtnUpdate})
+            Database.StyleFeedbackButtons(Me, New Button() {btnLargeUrduMUD})
             addInfoForm = [as]
             sourceRow = s
             SelectedRow = s
@@ -275,8 +275,8 @@ Namespace veldevel
             MovingAllControls()
 
             ' Enable dragging in the rich text boxes
-            Database.EnableDragging(_documentBox)
-            Database.EnableDragging(Me, New RichTextBox() {_documentBox, rtxtUrdu})
+            Database.ConfigureRichTextBox(_documentBox)
+            Database.ConfigureScrolling(Me, New RichTextBox() {_documentBox, rtxtUrdu})
             ' Add items to the combo box
             cmbPaperSize.Items.Add(StringTable.CachedString1061())
             cmbPaperSize.Items.Add(StringTable.CachedString1070())
@@ -465,8 +465,8 @@ Namespace veldevel
             End If
             ' Order matters: FIR fields first, then the three grid maps. A value inserted by one
             ' pass that contains a later pass's placeholder is replaced by that later pass.
-            Database.ClearTemplate()
-            Database.GetFirStructure(_documentBox, MyFirDetails)
+            Database.ResetPlaceholders()
+            Database.ReplaceFirPlaceholders(_documentBox, MyFirDetails)
             ApplyDagliniValues()
             ApplyMultanValues()
             ApplyIndividualValues()
@@ -1046,7 +1046,7 @@ Namespace veldevel
             Dim lastLine As String = If(lines.Length <> 0, lines(lines.Length - 1), StringTable.GetString246())
             Dim secondLastLine As String = If(lines.Length > 1, lines(lines.Length - 2), StringTable.GetString246())
             Dim bodyText As String = String.Join(StringTable.GetCachedText634(), lines.Take(lines.Length - 2))
-            Dim userMark As String = Database.ToImageData(Database.CreateUserCode(Database.Username))
+            Dim userMark As String = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
             Dim pageTitle As String = If(paperName = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
 
             ' Form fields are encoded here. bodyText, secondLastLine, lastLine and the hidden rows
