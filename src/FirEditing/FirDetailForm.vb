@@ -83,7 +83,7 @@ Public Class FirDetailForm
         Else
             ' With no row passed, fir must not be Nothing. transId falls back to -1 when the
             ' add-info control has no selected row either.
-            transId = If(SelectedFirAddInfoUerControl.SelectedRow IsNot Nothing, Convert.ToInt32(SelectedFirAddInfoUerControl.SelectedRow.Cells("Index_No").Value), -1)
+            transId = If(SelectedFirAddInfoUerControl.SelectedRow IsNot Nothing, Convert.ToInt32(SelectedFirAddInfoUerControl.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
         End If
     End Sub
 
@@ -119,12 +119,12 @@ Public Class FirDetailForm
             IOId = Convert.ToInt32(SelectedRowAddress.Cells("IO_Id").Value)
             LoadFirDetails(MyFirDetails)
             LocAndSignImageLogs()
-            SelectedFirAddInfoUerControl.LoadAllUC()
+            SelectedFirAddInfoUerControl.RefreshFirPanel()
             SelectedFirAddInfoUerControl.LoadVichar()
         Else
-            transId = If(SelectedFirAddInfoUerControl.SelectedRow IsNot Nothing, Convert.ToInt32(SelectedFirAddInfoUerControl.SelectedRow.Cells("Index_No").Value), -1)
+            transId = If(SelectedFirAddInfoUerControl.SelectedRow IsNot Nothing, Convert.ToInt32(SelectedFirAddInfoUerControl.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
             LoadFirDetails(MyFirDetails)
-            SelectedFirAddInfoUerControl.LoadAllUC()
+            SelectedFirAddInfoUerControl.RefreshFirPanel()
             SelectedFirAddInfoUerControl.LoadVichar()
 
             If MyFirname = StringTable.GetString335() Then

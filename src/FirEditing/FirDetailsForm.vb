@@ -149,8 +149,8 @@ Partial Public Class FirDetailsForm
             FIRPanel(MyFirDetails)
             ' This runs only when the form was opened from a grid row. The add-info form must
             ' already exist here.
-            NextFrmOpen_FirAddInfo.DataGridView4()
-            NextFrmOpen_FirAddInfo.LoadFirAddInfo()
+            NextFrmOpen_FirAddInfo.RefreshFirPanel()
+            NextFrmOpen_FirAddInfo.RefreshFirPanel()
             AddLetterToPrint()
 
         Else
@@ -340,8 +340,8 @@ Partial Public Class FirDetailsForm
         Finally
             ' The shared connection is closed only if it is open, so a failed open does not throw
             ' a second time.
-            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
-                Database.InfoConnection.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
             End If
         End Try
     End Sub
@@ -589,8 +589,8 @@ Partial Public Class FirDetailsForm
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
-                Database.InfoConnection.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
             End If
         End Try
     End Sub
@@ -630,8 +630,8 @@ Partial Public Class FirDetailsForm
             MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             btndelete.Enabled = True
-            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
-                Database.InfoConnection.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
             End If
         End Try
     End Sub
@@ -672,8 +672,8 @@ Partial Public Class FirDetailsForm
 
             MessageBox.Show(StringTable.GetString113() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.Connection IsNot Nothing AndAlso Database.InfoConnection.State = ConnectionState.Open Then
-                Database.InfoConnection.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
             End If
         End Try
     End Sub

@@ -115,17 +115,17 @@ Namespace FirEditing
 
                 LoadPressTableDataSecond()
 
-                _fAddInfo.LoadDiaryFixNumberDetails()
-                _fAddInfo.LoadOfficerTableData()
-                _fAddInfo.LoadVictimsInfo()
+                _fAddInfo.LoadDaglini()
+                _fAddInfo.RefreshArrestedPanel()
+                _fAddInfo.RefreshAccusedPanel()
             Else
                 GDID = If(_fAddInfo.SelectedRow IsNot Nothing, Convert.ToInt32(_fAddInfo.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
 
                 FillCenter(MyFirDetails)
 
-                _fAddInfo.LoadDiaryFixNumberDetails()
-                _fAddInfo.LoadOfficerTableData()
-                _fAddInfo.LoadVictimsInfo()
+                _fAddInfo.LoadDaglini()
+                _fAddInfo.RefreshArrestedPanel()
+                _fAddInfo.RefreshAccusedPanel()
 
                 AddHandler ComboBox1.TextUpdate, AddressOf ComboBox1_TextUpdate
                 If _strwhatRole = StringTable.GetString311() Then

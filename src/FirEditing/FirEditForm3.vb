@@ -134,8 +134,8 @@ Namespace FirEditing
                 BatayeGayeFirId = If(Form8A.SelectedRow IsNot Nothing, Convert.ToInt32(Form8A.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
                 ShowFirDetails(MyFirDetails)
                 Dim firIdText As String = $"{StringTable.GetCachedString2225()}{BatayeGayeFirId}"
-                Form8A.zd()
-                Form8A.zh()
+                Form8A.RefreshFirPanel()
+                Form8A.RefreshArrestedPanel()
                 ' Attached to TextUpdate, so typing in the name box reopens the list.
                 AddHandler cbName.TextUpdate, AddressOf cbName_DropDown
                 If CurrentUserType = StringTable.GetString305() Then
@@ -586,8 +586,8 @@ Namespace FirEditing
             Finally
                 ' Closes the shared connection even after an error, so later callers open it
                 ' again.
-                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
-                    Database.fdf.Close()
+                If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                    Database.Connection.Close()
                 End If
             End Try
         End Sub

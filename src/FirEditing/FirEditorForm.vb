@@ -149,8 +149,8 @@ Namespace FirEditing
                 LoadCertificate(_firId)
                 DisplayFirDetails(MyFirDetails)
 
-                _addInfoForm.FillDataToDashboard()
-                _addInfoForm.LoadIntoCaseTab()
+                _addInfoForm.RefreshFirPanel()
+                _addInfoForm.RefreshFirPanel()
 
                 CenterCertificateText()
             Else

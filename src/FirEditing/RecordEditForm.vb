@@ -390,7 +390,7 @@ Public Class RecordEditForm
             ' The parent list is refreshed only after the insert succeeds.
             If successSaving Then
                 Me.DialogResult = DialogResult.OK
-                ParentFrm.LoadDataFromDatabase()
+                ParentFrm.RefreshAccusedPanel()
             End If
 
         Catch ex As Exception
@@ -470,7 +470,7 @@ Public Class RecordEditForm
             If successSaving Then
                 Me.DialogResult = DialogResult.OK
                 ' The parent list is refreshed only after the update succeeds.
-                ParentFrm.LoadDataFromDatabase()
+                ParentFrm.RefreshAccusedPanel()
             End If
 
         Catch ex As Exception

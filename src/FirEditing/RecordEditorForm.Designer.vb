@@ -82,6 +82,8 @@ Namespace FirEditing
             Me.TextBox19 = New TextBox()
             Me.scrollpanel2 = New Panel()
             Me.RichTextBox3 = New RichTextBox()
+            Me.RichTextBox16 = New ContextMenuRichTextBox() With {.Location = New Point(0, 0), .Size = New Size(556, 60)}
+            Me.TextEditor = New ContextMenuRichTextBox() With {.Location = New Point(0, 60), .Size = New Size(556, 1440)}
             Me.Label31 = New Label()
             Me.RichTextBox15 = New TextBox()
             Me.ContextMenuStrip1 = New ContextMenuStrip(Me.components)
@@ -254,6 +256,8 @@ Namespace FirEditing
             Me.scrollpanel2.AutoSize = True
             Me.scrollpanel2.BackColor = Color.LightGray
             Me.scrollpanel2.Controls.Add(Me.RichTextBox3)
+            Me.scrollpanel2.Controls.Add(Me.RichTextBox16)
+            Me.scrollpanel2.Controls.Add(Me.TextEditor)
             Me.scrollpanel2.Location = New Point(6, 312)
             Me.scrollpanel2.Name = StringTable.GetString1833()
             Me.scrollpanel2.Size = New Size(695, 1506)

@@ -55,7 +55,7 @@ Public Class ReportEditorForm
         Else
             ' Falls back to the selected row of FrmAddInfo and uses -1 when nothing is selected
             ' there. Oid is set only when a row was passed in.
-            CpId = If(FrmAddInfo.SelectedRow IsNot Nothing, Convert.ToInt32(FrmAddInfo.SelectedRow.Cells("ozw").Value), -1)
+            CpId = If(FrmAddInfo.SelectedRow IsNot Nothing, Convert.ToInt32(FrmAddInfo.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
         End If
     End Sub
 
@@ -82,10 +82,10 @@ Public Class ReportEditorForm
         ' With no row passed in, FrmAddInfo must not be Nothing, because both this block and the
         ' constructor dereference it.
         If SelectedRow1 Is Nothing Then
-            CpId = If(FrmAddInfo.SelectedRow IsNot Nothing, Convert.ToInt32(FrmAddInfo.SelectedRow.Cells("ozw").Value), -1)
+            CpId = If(FrmAddInfo.SelectedRow IsNot Nothing, Convert.ToInt32(FrmAddInfo.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
             FrmPrintPmi_Load(MyFirDetails)
-            FrmAddInfo.FormClosed_()
-            FrmAddInfo.GetPerson1()
+            FrmAddInfo.RefreshArrestedPanel()
+            FrmAddInfo.RefreshArrestedPanel()
             ' Opens the list so a template can be picked straight away.
             If mode = StringTable.GetString336() Then CmbFirBofName.DroppedDown = True
         End If
@@ -139,7 +139,7 @@ Public Class ReportEditorForm
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Closes the shared FirConn even if another caller opened it.
-            If Database.Connection IsNot Nothing AndAlso Database.FirConn.State = ConnectionState.Open Then Database.FirConn.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then Database.Connection.Close()
         End Try
     End Sub
     Private Sub AutoFilDate(s As Object, e As EventArgs, query As String)

@@ -17,6 +17,7 @@ Public Class FrmDashboard
     Friend WithEvents FirGrid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False}
     Friend WithEvents PaperCombo As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 120}
+    Friend WithEvents BtnOpen As New Button With {.Text = "Open FIR", .Width = 120}
     Private ReadOnly _tools As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 34}
 
     Public Sub New()
@@ -25,7 +26,7 @@ Public Class FrmDashboard
         StartPosition = FormStartPosition.CenterScreen
         PaperCombo.Items.AddRange(New Object() {StringTable.CachedString1061(), StringTable.CachedString1070()})
         PaperCombo.SelectedIndex = PrintSettings.PaperSizeIndex
-        _tools.Controls.AddRange(New Control() {New Label With {.Text = "Paper", .AutoSize = True, .Margin = New Padding(3, 8, 3, 0)}, PaperCombo})
+        _tools.Controls.AddRange(New Control() {New Label With {.Text = "Paper", .AutoSize = True, .Margin = New Padding(3, 8, 3, 0)}, PaperCombo, BtnOpen})
         Controls.Add(FirGrid)
         Controls.Add(_tools)
         LoadFirs()
@@ -41,6 +42,14 @@ Public Class FrmDashboard
         End Using
         table.Columns("Id").ColumnName = StringTable.GetString62()
         FirGrid.DataSource = table
+    End Sub
+
+    ''' <summary>Opens the hub for the chosen FIR.</summary>
+    Private Sub BtnOpen_Click(sender As Object, e As EventArgs) Handles BtnOpen.Click, FirGrid.CellDoubleClick
+        If FirGrid.CurrentRow IsNot Nothing Then
+            Dim hub As New FrmAddInfo(FirGrid.CurrentRow)
+            hub.Show(Me)
+        End If
     End Sub
 
     Private Sub PaperCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PaperCombo.SelectedIndexChanged

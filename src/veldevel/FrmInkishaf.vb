@@ -97,8 +97,8 @@ Public Class FrmInkishaf
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.Connection IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
-                Database.Conn.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
             End If
         End Try
     End Sub
@@ -169,8 +169,8 @@ Public Class FrmInkishaf
             MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             btnAdd.Enabled = True
-            If Database.Connection IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
-                Database.Conn.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
             End If
             If Not success Then
                 ' Resetting to None keeps a modal dialog open after a failed save.
@@ -205,8 +205,8 @@ Public Class FrmInkishaf
             Console.WriteLine(StringTable.GetString112() & ex.Message)
             MessageBox.Show(StringTable.GetString113() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Database.Connection IsNot Nothing AndAlso Database.Conn.State = ConnectionState.Open Then
-                Database.Conn.Close()
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
             End If
             If Not success Then
                 DialogResult = DialogResult.None

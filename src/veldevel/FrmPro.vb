@@ -134,15 +134,15 @@ Namespace veldevel
 
 
                 ApplyFirDetails()
-                _addInfoForm.zd()
-                _addInfoForm.zh()
+                _addInfoForm.RefreshFirPanel()
+                _addInfoForm.RefreshArrestedPanel()
             Else
                 _recordId = If(_addInfoForm.SelectedRow IsNot Nothing, Convert.ToInt32(_addInfoForm.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
 
                 ShowFirDetails(MyFirDetails)
 
-                _addInfoForm.zd()
-                _addInfoForm.zh()
+                _addInfoForm.RefreshFirPanel()
+                _addInfoForm.RefreshArrestedPanel()
 
                 ' In new-record mode, the section list opens straight away so a template is chosen
                 ' first.
@@ -221,9 +221,9 @@ Namespace veldevel
 
             Finally
                 ' The connection is closed here on both success and failure.
-                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
+                If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
 
-                    Database.fdf.Close()
+                    Database.Connection.Close()
                 End If
             End Try
 
@@ -474,8 +474,8 @@ Namespace veldevel
             Catch ex As Exception
                 MessageBox.Show($"{StringTable.GetString87()}{ex.Message}", StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
-                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
-                    Database.fdf.Close()
+                If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                    Database.Connection.Close()
                 End If
             End Try
         End Sub
@@ -508,8 +508,8 @@ Namespace veldevel
                 MessageBox.Show($"{StringTable.GetString109()}{ex.Message}", StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 DgCl.Enabled = True
-                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
-                    Database.fdf.Close() ' Securely close connection in all cases
+                If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                    Database.Connection.Close() ' Securely close connection in all cases
                 End If
             End Try
         End Sub
@@ -543,9 +543,9 @@ Namespace veldevel
                 MessageBox.Show($"{StringTable.GetString113()}{ex.Message}", StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Finally
-                If Database.Connection IsNot Nothing AndAlso Database.fdf.State = ConnectionState.Open Then
+                If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
                     ' Check connection state
-                    Database.fdf.Close() ' Close connection safely
+                    Database.Connection.Close() ' Close connection safely
                 End If
             End Try
         End Sub

@@ -89,13 +89,13 @@ Namespace veldevel
                 FillFirFields(MyFirDetails)
                 MovePictures()
                 ' _addInfo is used in both branches, so Load also requires it.
-                _addInfo.FIRInfoLoad()
-                _addInfo.ShaukiaSummaryLoad()
+                _addInfo.RefreshFirPanel()
+                _addInfo.RefreshArrestedPanel()
             Else
                 _firId = If(_addInfo.SelectedRow IsNot Nothing, Convert.ToInt32(_addInfo.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
                 FillFirFields(MyFirDetails)
-                _addInfo.FIRInfoLoad()
-                _addInfo.ShaukiaSummaryLoad()
+                _addInfo.RefreshFirPanel()
+                _addInfo.RefreshArrestedPanel()
                 If _mode = StringTable.GetString335() Then
                     ' The list opens at once so the user picks a heading first; only this mode
                     ' fills the combo.

@@ -519,7 +519,7 @@ Partial Public Class FrmWitness
                 ' On a modal form this closes the dialog after the handler returns, unless the
                 ' caller resets it.
                 Me.DialogResult = DialogResult.OK
-                AddInfoForm.LoadwitnessWithTimer()
+                AddInfoForm.LoadDaglini()
             End If
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -568,7 +568,7 @@ Partial Public Class FrmWitness
 
             If WitnessEdit Then
                 Me.DialogResult = DialogResult.OK
-                AddInfoForm.LoadwitnessWithTimer()
+                AddInfoForm.LoadDaglini()
             End If
 
         Catch ex As Exception

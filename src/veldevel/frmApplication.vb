@@ -239,8 +239,8 @@ Namespace veldevel
                 FindandShow(MyFirDetails)
                 FillTemplate()
                 addInfoForm.LoadDaglini()
-                addInfoForm.LoadMultan()
-                addInfoForm.LoadIndividuals()
+                addInfoForm.RefreshArrestedPanel()
+                addInfoForm.RefreshAccusedPanel()
                 LoadLines(StringTable.CachedString1066() & recordId.ToString(), rtxtNewAdd, rtxtSubject)
                 LoadLines(StringTable.CachedString1067() & recordId.ToString(), rtxtnewadd2, rtxtNewText2)
             Else
@@ -248,8 +248,8 @@ Namespace veldevel
 
                 FindandShow(MyFirDetails)
                 addInfoForm.LoadDaglini()
-                addInfoForm.LoadMultan()
-                addInfoForm.LoadIndividuals()
+                addInfoForm.RefreshArrestedPanel()
+                addInfoForm.RefreshAccusedPanel()
 
                 Dim firEng As String
                 Dim firUrdu As String
