@@ -31,7 +31,7 @@ Public Class FrmAddInfo
         _buttonGridMap = New Dictionary(Of Button, (DataGridView As DataGridView, Buttons As List(Of Button)))
         _panel1 = New Panel With {.Name = StringTable.GetString117(), .Dock = DockStyle.Fill, .AutoScroll = True}
         Dim vicharPanel As New Panel With {.Name = "VicharPanel", .Dock = DockStyle.Bottom, .Height = 120}
-        _grid8 = New DataGridView With {.Name = "dgvch", .Dock = DockStyle.Fill}
+        _grid8 = New DataGridView With {.Name = "dgvch", .Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
         vicharPanel.Controls.Add(_grid8)
         _gridTables.Add(_grid8, "Arrested")
         _button5 = New Button With {.Text = "MainForm", .Location = New Point(8, _nextTop), .Width = 200}
