@@ -38,7 +38,9 @@ Public Module TestSupport
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                    If f.Modal Then
-                                       Messages.Add(String.Join(" ", AllText(f)))
+                                       ' Mono's message box draws its text and keeps it in a private field.
+                                       Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                       Messages.Add(String.Join(" ", AllText(f)) & If(text Is Nothing, "", " " & CStr(text.GetValue(f))))
                                        f.DialogResult = result
                                        f.Close()
                                    End If

@@ -271,10 +271,17 @@ Public Module Database
     End Class
 
     Public Class FileLauncher
-        ''' <summary>Opens a document or program with the system's handler; a failure is shown as a warning.</summary>
+        ''' <summary>
+        ''' Opens a document or program with the system's handler (xdg-open on Linux, which Mono's shell
+        ''' execute does not reach); a failure is shown as a warning.
+        ''' </summary>
         Public Shared Sub OpenFile(file As String)
             Try
-                Process.Start(New ProcessStartInfo(file) With {.UseShellExecute = True})
+                If Environment.OSVersion.Platform = PlatformID.Unix Then
+                    Process.Start("xdg-open", """" & file & """")
+                Else
+                    Process.Start(New ProcessStartInfo(file) With {.UseShellExecute = True})
+                End If
             Catch ex As Exception
                 MessageService.ShowWarning(ex.Message)
             End Try
