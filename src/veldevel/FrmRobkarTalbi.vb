@@ -378,7 +378,7 @@ Namespace veldevel
             Dim isEnglish As Boolean = If(cbopapersize?.SelectedItem?.ToString(), StringTable.CachedString1061()) = StringTable.CachedString1070()
             ' Every control value is HTML-encoded before it goes into the template. The header
             ' fields are emitted twice, once for the top section and once for the bottom.
-            Return StringTable.GetCachedString3048() & HttpUtility.HtmlEncode(Label26.Text) &
+            Return StringTable.GetCachedString3048() & If(isEnglish, StringTable.CachedString1125(), StringTable.CachedString1124()) & HttpUtility.HtmlEncode(Label26.Text) &
                 StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(Label32.Text) &
                 StringTable.GetCachedString3049() & HttpUtility.HtmlEncode(Label74.Text) &
                 StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(TextBox26.Text) &
@@ -401,7 +401,7 @@ Namespace veldevel
                 StringTable.GetCachedString2294() & HttpUtility.HtmlEncode(Label3.Text) &
                 StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(TextBox4.Text) &
                 StringTable.GetCachedString2294() & HttpUtility.HtmlEncode(Label49.Text) &
-                StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(TextBox5.Text) &
+                StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(TextBox3.Text) &
                 StringTable.GetCachedString2294() & HttpUtility.HtmlEncode(Label27.Text) &
                 StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(TextBox22.Text) &
                 StringTable.HtmlBeforeWriter() & HttpUtility.HtmlEncode(Label76.Text) &

@@ -55,7 +55,6 @@ Public Class FrmWarrant
         AddHandler BtnUpdate.Click, AddressOf BtnUpdate_Click
         AddHandler BtnPreview.Click, Sub(sender, e) SaveHtmlAndPrintPreview()
         AddHandler BtnCancel.Click, AddressOf Cancel_Click
-        AddHandler BtnFeedbk.Click, AddressOf btnfeedbk_Click
 
         ' A row means an existing record is being edited. Without one, FIRID comes from AddInfo's
         ' selected row, or is -1 when there is none.
@@ -669,7 +668,7 @@ Public Class FrmWarrant
             HttpUtility.HtmlEncode(Label7.Text) & GetCachedString2293() &
             HttpUtility.HtmlEncode(TxtDate.Text) & GetCachedString2294() &
             HttpUtility.HtmlEncode(Label5.Text) & GetCachedString2293() &
-            HttpUtility.HtmlEncode(TxtOffence.Text) & GetCachedString3263() &
+            HttpUtility.HtmlEncode(MockTxtOffence.Text) & GetCachedString3263() &
             HttpUtility.HtmlEncode(Label3.Text) & GetCachedString3264() &
             HttpUtility.HtmlEncode(LblkeepSafe.Text) & GetCachedString2293() &
             HttpUtility.HtmlEncode(Label4.Text) & GetCachedString2294() &
