@@ -175,7 +175,7 @@ Public Class RobkarWarrantTests
             Dim owner = f.Owner
             Field(Of RichTextBox)(f, "RTBMockDhc").Text = "text"
             Answer(Sub() Field(Of Button)(f, If(edit, "BtnUpdate", "BtnSubmit")).PerformClick())
-            Assert.Equal({StringTable.GetString88() & " OK"}, Messages)
+            Assert.StartsWith(StringTable.GetString88() & " OK " & If(edit, StringTable.GetString113(), StringTable.GetString109()), Assert.Single(Messages))
             Assert.True(Field(Of Button)(f, "BtnSubmit").Enabled)
             If Not f.IsDisposed Then f.Close()
             CType(owner.Owner, Form).Close()

@@ -7,8 +7,11 @@ Public Module TestSupport
     ''' <summary>The texts of the message boxes that Answer closed.</summary>
     Public ReadOnly Messages As New List(Of String)
 
-    ''' <summary>Deletes the data folder, so the next use creates the case database anew, and runs the SQL on it.</summary>
+    ''' <summary>Closes the open windows and deletes the data folder, so the next use creates the case database anew, and runs the SQL on it.</summary>
     Public Sub FreshDatabase(Optional sql As String = "")
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
         FirEditing.Database.Connection.Close()
         FirEditing.Database.Connection = Nothing
         Data.SQLite.SQLiteConnection.ClearAllPools()

@@ -185,6 +185,7 @@ Public Module Database
     ''' </summary>
     Public Class ImageLoader
         Private Shared Function FindFile(name As String) As String
+            If String.IsNullOrEmpty(name) Then Return Nothing
             Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images")
             For Each candidate In {name, name & ".png", name & ".ico"}
                 Dim file As String = Path.Combine(folder, candidate)

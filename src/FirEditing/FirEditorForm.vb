@@ -85,6 +85,7 @@ Namespace FirEditing
             RemoveHandler btn_search.Click, AddressOf btn_search_Click
             AddHandler btn_search.Click, AddressOf btn_search_Click
 
+            RemoveHandler Button_Print_Preview.Click, AddressOf Button_Print_Preview_Click
             AddHandler Button_Print_Preview.Click, AddressOf Button_Print_Preview_Click
             ' Btn_Save exports the HTML report. It does not write to the database.
             AddHandler Btn_Save.Click, Sub(sender As Object, e As EventArgs) ExportReport()

@@ -715,13 +715,13 @@ Public Class SpecimenEditorForm
         ' line. Empty lines stay as empty entries and keep their place in the join.
         Dim lines As String() = ContentBox.Text.Split(New Char() {ControlChars.Lf}, StringSplitOptions.None).Select(AddressOf EncodeLine).ToArray()
         Dim body As String = String.Join(StringTable.GetCachedText634(), lines.Take(lines.Length))
-        AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
+        Dim userMark As String = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
         Dim pageStyle As String = If(paperFormat = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
         Return StringTable.GetCachedString3220() &
             If(paperFormat = StringTable.CachedString1070(), StringTable.CachedString1127(), StringTable.CachedString1061()) &
             StringTable.GetString1435() &
             pageStyle &
-            StringTable.GetCachedString3221() &
+            StringTable.GetCachedString3221() & userMark &
             body &
             StringTable.GetCachedString3222()
     End Function

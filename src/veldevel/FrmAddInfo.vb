@@ -82,6 +82,7 @@ Public Class FrmAddInfo
         If gridName IsNot Nothing Then
             grid = New DataGridView With {.Name = gridName, .Location = New Point(8, _nextTop + 30), .Size = New Size(930, 110),
                 .ReadOnly = True, .AllowUserToAddRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False}
+            AddHandler grid.CellFormatting, AddressOf Grid_CellFormatting
             _panel1.Controls.Add(grid)
             _gridTables.Add(grid, editor)
             If open IsNot Nothing Then
@@ -120,8 +121,38 @@ Public Class FrmAddInfo
                 a.Fill(table)
             End Using
         End Using
+        ' An open editor holds a row of this grid and reads its cells by name; rebinding unchanged
+        ' rows would take that row out of the grid.
+        Dim shown = TryCast(grid.DataSource, DataTable)
+        If shown IsNot Nothing AndAlso shown.Rows.Count = table.Rows.Count AndAlso Enumerable.Range(0, table.Rows.Count).All(
+            Function(i) shown.Rows(i).ItemArray.SequenceEqual(table.Rows(i).ItemArray, New SameValue())) Then Return
         grid.DataSource = table
+        ' Mono's grid makes no column for a picture (Byte()) field, and paints an empty one as an error.
+        For Each c As DataColumn In table.Columns
+            If c.DataType Is GetType(Byte()) AndAlso Not grid.Columns.Contains(c.ColumnName) Then
+                grid.Columns.Add(New DataGridViewImageColumn With {.Name = c.ColumnName, .DataPropertyName = c.ColumnName})
+            End If
+        Next
     End Sub
+
+    Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+        If TypeOf CType(sender, DataGridView).Columns(e.ColumnIndex) Is DataGridViewImageColumn AndAlso IsDBNull(e.Value) Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
+
+    Private NotInheritable Class SameValue
+        Implements IEqualityComparer(Of Object)
+
+        Public Shadows Function Equals(a As Object, b As Object) As Boolean Implements IEqualityComparer(Of Object).Equals
+            Return Object.Equals(a, b) OrElse (TypeOf a Is Byte() AndAlso TypeOf b Is Byte() AndAlso CType(a, Byte()).SequenceEqual(CType(b, Byte())))
+        End Function
+
+        Public Shadows Function GetHashCode(o As Object) As Integer Implements IEqualityComparer(Of Object).GetHashCode
+            Return 0
+        End Function
+    End Class
 
     ''' <summary>Reloads every grid.</summary>
     Public Sub RefreshFirPanel()

@@ -9,7 +9,6 @@ Imports FirEditing
 
 Namespace veldevel
 Partial Public Class FrmChalan
-    Inherits Form
     Implements IMessageFilter
 
     Private _components As IContainer
@@ -39,10 +38,10 @@ Partial Public Class FrmChalan
         Dim address As String = If(_useAltFieldsCheck.Checked, _altAddressBox.Text, _addressBox.Text)
         Dim contact As String = If(_useAltFieldsCheck.Checked, _altContactTextBox.Text, _contactTextBox.Text)
         Dim code As String = If(_useAltFieldsCheck.Checked, _altCodeBox.Text, _codeBox.Text)
-        Dim userImage As Bitmap = Database.LoadUserImage(Database.Username)
+        Dim userImage As Bitmap = Database.LoadUserLogo(Database.Username)
 
         Dim rawLines As String() = _itemsBox.Text.Split(New Char() {ControlChars.Lf}, StringSplitOptions.None)
-        Dim encodedLines As String() = rawLines.Select(Function(line) EncodeField(line)).ToArray()
+        Dim encodedLines As String() = rawLines.Select(Function(line) SanitizeText(line)).ToArray()
 
         ' Only the last seven item lines become labelled rows. Any earlier lines are joined into
         ' one leading block.
@@ -67,7 +66,7 @@ Partial Public Class FrmChalan
             rows.Append($"{StringTable.GetString1702()}{rowLabel}{StringTable.GetString1703()}{rowText}{StringTable.GetCachedText541()}")
         Next
 
-        Dim imageBase64 As String = Database.ImageToBase64(userImage)
+        Dim imageBase64 As String = Database.ToBase64(userImage)
         ' If nothing is selected in the mode combo, the default layout name decides the header
         ' title.
         Dim headerTitle As String = If(layoutName = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
@@ -113,16 +112,6 @@ Partial Public Class FrmChalan
             StringTable.GetString1796()
     End Function
 
-    Private Function EncodeField(value As String) As String
-        ' Empty lines return an empty string, which the row loop treats as blank.
-        If String.IsNullOrEmpty(value) Then
-            Return String.Empty
-        End If
-        ' The regex replacements run before encoding and the Replace calls after it. Their output
-        ' is inserted as-is, so the order must stay.
-        Return HttpUtility.HtmlEncode(Regex.Replace(Regex.Replace(value, StringTable.CachedString1148(), StringTable.CachedString1149()), StringTable.CachedString1150(), StringTable.CachedString1151())).Replace(StringTable.CachedString1152(), StringTable.CachedString1153()).Replace(StringTable.CachedString1154(), StringTable.CachedString1155()).Replace(StringTable.CachedString1156(), StringTable.CachedString1157()).Replace(StringTable.CachedString1158(), StringTable.CachedString1159())
-    End Function
-
     Public Sub PrintReport()
         Try
             Dim html As String = BuildReportHtml()
@@ -137,15 +126,54 @@ Partial Public Class FrmChalan
         End Try
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' The designer creates TxtViolNameMrokti where the alternate code box belongs (beside _codeBox).
+        _altCodeBox = TxtViolNameMrokti
+        KeyPreview = True
+        AddHandler Load, AddressOf InitializeForm
+        ' The wheel filter is registered only while the form is open.
+        AddHandler Load, Sub(sender As Object, e As EventArgs) Application.AddMessageFilter(Me)
+        AddHandler FormClosed, Sub(sender As Object, e As FormClosedEventArgs) Application.RemoveMessageFilter(Me)
+        ' SaveAsClick's message caption is this button's Text (GetCachedText518).
+        AddHandler BtnCurrentMonthStatistics.Click, AddressOf SaveAsClick
+    End Sub
+
     Private Sub InitializeForm(sender As Object, e As EventArgs)
         SetupForm()
         LoadOptions()
         LoadFields()
     End Sub
 
+    Private Sub SetupForm()
+        ' The alternate boxes lie over their partners; the check box decides which set shows.
+        Dim useAlt As Boolean = _useAltFieldsCheck.Checked
+        _altAddressBox.Visible = useAlt
+        _altContactTextBox.Visible = useAlt
+        _altCodeBox.Visible = useAlt
+        _addressBox.Visible = Not useAlt
+        _contactTextBox.Visible = Not useAlt
+        _codeBox.Visible = Not useAlt
+    End Sub
+
+    Private Sub LoadOptions()
+        ' The two paper sizes; the dashboard's choice is selected.
+        _modeCombo.Items.Clear()
+        _modeCombo.Items.Add(StringTable.CachedString1061())
+        _modeCombo.Items.Add(StringTable.CachedString1070())
+        _modeCombo.SelectedIndex = FrmDashboard.PrintSettings.PaperSizeIndex
+    End Sub
+
+    Private Sub LoadFields()
+        ' No record reaches this form, so the read-only boxes a record would fill start empty.
+        For Each box As TextBox In New TextBox() {_codeBox, _cityBox, _extraBox, TxtCopyDate, TxtNotSchedNumEng, TxtNotSchedNumMrokti}
+            box.Text = String.Empty
+        Next
+    End Sub
+
     Private Sub OpenFolderClick(sender As Object, e As EventArgs)
         ' This only shows the data folder path in a message; nothing is opened.
-        Database.MessageService.Show(StringTable.GetString1797() & Database.GetDataFolder())
+        Database.MessageService.ShowInfo(StringTable.GetString1797() & Database.GetDataFolder())
     End Sub
 
     Private Sub SaveAsClick(sender As Object, e As EventArgs)
@@ -249,6 +277,52 @@ Partial Public Class FrmChalan
         End If
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
+
+    ' Zoom of the designed layout (1 = as designed) and the zoom the controls are drawn at.
+    Private _zoomFactor As Single = 1.0F
+    Private _appliedZoom As Single = 1.0F
+
+    Private Sub ZoomBy(factor As Single)
+        ' Zooming in stops at 1.5 times the designed size.
+        Dim newZoom As Single = _zoomFactor * factor
+        If newZoom < 1.0F OrElse newZoom > 1.5F Then
+            Return
+        End If
+        _zoomFactor = newZoom
+    End Sub
+
+    Private Sub ApplyZoom()
+        Dim factor As Single = _zoomFactor / _appliedZoom
+        If Math.Abs(factor - 1.0F) < 0.001F Then
+            Return
+        End If
+        SuspendLayout()
+        Try
+            ScaleControls(Me, factor)
+        Finally
+            ResumeLayout(True)
+        End Try
+        _appliedZoom = _zoomFactor
+    End Sub
+
+    Private Sub ZoomOut()
+        ' As the sister's zoom-out key: back to the designed size.
+        _zoomFactor = 1.0F
+        ApplyZoom()
+    End Sub
+
+    Private Shared Sub ScaleControls(parent As Control, factor As Single)
+        For Each child As Control In parent.Controls
+            child.Font = New Font(child.Font.FontFamily, child.Font.Size * factor, child.Font.Style)
+            child.Width = CInt(Math.Truncate(child.Width * factor))
+            child.Height = CInt(Math.Truncate(child.Height * factor))
+            child.Left = CInt(Math.Truncate(child.Left * factor))
+            child.Top = CInt(Math.Truncate(child.Top * factor))
+            If child.HasChildren Then
+                ScaleControls(child, factor)
+            End If
+        Next
+    End Sub
 
     Private Shared Function GetWheelDelta(ByRef m As Message) As Integer
         ' WM_MOUSEWHEEL carries the wheel delta in the high word of WParam. Masking to 16 bits

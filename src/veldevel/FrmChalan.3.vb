@@ -8,11 +8,6 @@ Imports App.Strings
 
 Namespace veldevel
 Partial Public Class FrmChalan
-    Inherits Form
-
-    <DllImport("user32.dll", CharSet:=CharSet.Auto)>
-    Private Shared Function SendMessage(ByVal p0 As System.IntPtr, ByVal p1 As Integer, ByVal p2 As System.IntPtr, ByVal p3 As System.IntPtr) As System.IntPtr
-    End Function
 
     Private Shared Sub AppendSegment(s As String, ByRef state As JsonBuilderState)
         ' The comma goes before every segment except the first, so IsFirst must start True.
@@ -110,31 +105,6 @@ Partial Public Class FrmChalan
         Next
     End Function
 
-    Private Shared Iterator Function WrapLines(txt As IEnumerable(Of String), length As Integer) As IEnumerable(Of String)
-        For Each a In txt
-            Dim s1 = If(a, String.Empty)
-            s1 = s1.Replace(StringTable.GetCachedText632(), StringTable.GetString246())
-            If String.IsNullOrWhiteSpace(s1) Then
-                Yield String.Empty
-                Continue For
-            End If
-            Dim b = s1.Trim()
-            Dim index As Integer
-            ' length must be positive. With 0 the cut is empty and b never shrinks.
-            While b.Length > length
-                index = b.LastIndexOf(" "c, length)
-                ' The break is the last space at or before index length, but if it would leave a
-                ' piece shorter than max(10, length\2), the text is hard-cut at length instead.
-                ' For example, with length 40 and the last space at 12, the piece is cut at 40;
-                ' with no space at all, LastIndexOf returns -1 and the same cut applies.
-                If index < Math.Max(10, length \ 2) Then index = length
-                Yield b.Substring(0, index).TrimEnd()
-                b = b.Substring(index).TrimStart()
-            End While
-            If b.Length > 0 Then Yield b
-        Next
-    End Function
-
     Private Shared Iterator Function ChunkLines(source As IEnumerable(Of String), length As Integer) As IEnumerable(Of String)
         For Each a In source
             Dim s = If(a, String.Empty)
@@ -145,8 +115,13 @@ Partial Public Class FrmChalan
             End If
             Dim b = s.Trim()
             Dim index As Integer
+            ' length must be positive. With 0 the cut is empty and b never shrinks.
             While b.Length > length
                 index = b.LastIndexOf(" "c, length)
+                ' The break is the last space at or before index length, but if it would leave a
+                ' piece shorter than max(10, length\2), the text is hard-cut at length instead.
+                ' For example, with length 40 and the last space at 12, the piece is cut at 40;
+                ' with no space at all, LastIndexOf returns -1 and the same cut applies.
                 If index < Math.Max(10, length \ 2) Then index = length
                 Yield b.Substring(0, index).TrimEnd()
                 b = b.Substring(index).TrimStart()

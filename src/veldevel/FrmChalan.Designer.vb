@@ -733,7 +733,6 @@ Partial Class FrmChalan
         _chalanNoBox.Font = New Font(StringTable.GetString0(), 15.75F, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Point)
         _chalanNoBox.Location = New Point(62, 4)
         _chalanNoBox.Name = StringTable.GetString1849()
-        _chalanNoBox.PlaceholderText = StringTable.GetString1850()
         _chalanNoBox.Size = New Size(283, 43)
         _chalanNoBox.TabIndex = 64
         ' 
@@ -857,7 +856,6 @@ Partial Class FrmChalan
         TxtViolName.Font = New Font(StringTable.GetString0(), 9.75F, FontStyle.Regular, GraphicsUnit.Point)
         TxtViolName.Location = New Point(960, 49)
         TxtViolName.Name = StringTable.GetString1864()
-        TxtViolName.PlaceholderText = StringTable.GetString864()
         TxtViolName.Size = New Size(70, 30)
         TxtViolName.TabIndex = 65
         TxtViolName.TextAlign = HorizontalAlignment.Center
@@ -995,7 +993,6 @@ Partial Class FrmChalan
         txtTargetChalanNo.Font = New Font(StringTable.GetString0(), 9.75F, FontStyle.Regular, GraphicsUnit.Point)
         txtTargetChalanNo.Location = New Point(915, 49)
         txtTargetChalanNo.Name = StringTable.GetString1872()
-        txtTargetChalanNo.PlaceholderText = StringTable.GetString864()
         txtTargetChalanNo.Size = New Size(71, 30)
         txtTargetChalanNo.TabIndex = 97
         txtTargetChalanNo.TextAlign = HorizontalAlignment.Center

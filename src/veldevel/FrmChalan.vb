@@ -7,8 +7,6 @@ Imports FirEditing
 
 Namespace veldevel
 Partial Public Class FrmChalan
-    Inherits System.Windows.Forms.Form
-    Implements IMessageFilter
 
     Private _chalanNoLabel As Label
     Private _codeBox As TextBox
@@ -38,10 +36,46 @@ Partial Public Class FrmChalan
     Private _altAddressBox As TextBox
     Private _altCodeBox As TextBox
     Private _altContactTextBox As TextBox
-
-	<DllImport("user32.dll", CharSet:=CharSet.Auto)>
-	Private Shared Function SendMessage(ByVal p0 As IntPtr, ByVal p1 As Integer, ByVal p2 As IntPtr, ByVal p3 As IntPtr) As IntPtr
-	End Function
+    Private Panel1 As Panel
+    Private Panel2 As Panel
+    Private Panel4 As Panel
+    Private Panel5 As Panel
+    Private Panel7 As Panel
+    Private Panel8 As Panel
+    Private Panel9 As Panel
+    Private Panel10 As Panel
+    Private TxtViolNameMrokti As TextBox
+    Private TxtCopyDate As TextBox
+    Private TxtNotSchedNumEng As TextBox
+    Private TxtNotSchedNumMrokti As TextBox
+    Private TxtViolName As TextBox
+    Private txtTargetChalanNo As TextBox
+    Private LblTnkhaahSummaryValue As Label
+    Private LblCopyDateEng As Label
+    Private LblDriver As Label
+    Private LblPaidYes As Label
+    Private LblPaidNo As Label
+    Private LblPaidMatbuaa As Label
+    Private LblIsPaid As Label
+    Private LblTamzehcopy As Label
+    Private BtnSearchByChassis As Button
+    Private BtnSearchByEngine As Button
+    Private BtnSearchByChassEng As Button
+    Private BtnPrevChalan As Button
+    Private BtnNextChalan As Button
+    Private BtnDescNo As Button
+    Private BtnAscNo As Button
+    Private BtnFirstChalan As Button
+    Private BtnLastChalan As Button
+    Private BtnClearNewViolChal As Button
+    Private BtnDraftedViols As Button
+    Private BtnNewViolationChan As Button
+    Private BtnCurrentMonthStatistics As Button
+    Private BtnPartiescomPay As Button
+    Private BtnShowDetails As Button
+    Private CmEngPubnote As ContextMenuStrip
+    Private PrintPreviewDialog1 As PrintPreviewDialog
+    Private PrintDocument1 As Printing.PrintDocument
 
 	Private Function BuildPagedHtml(ByVal firstPageCount As Integer) As String
 		' A missing combo or an empty selection falls back to CachedString1061 as the mode.
@@ -425,39 +459,6 @@ Partial Public Class FrmChalan
 
     Private Shared Function IsPlainLine(ByVal line As String) As Boolean
         Return Not line.Contains(vbTab) AndAlso line.Length = line.TrimStart().Length
-    End Function
-
-	''' <summary>
-	''' This produces the same output as JoinParagraphs; change both together.
-	''' </summary>
-	Private Shared Function FormatParagraphs(ByVal lines As IEnumerable(Of String)) As String
-		Dim builder As New StringBuilder()
-		Dim hasContent As Boolean = False
-		builder.Append(StringTable.GetString1726())
-        Dim paragraph As List(Of String) = New List(Of String)()
-        For Each line As String In lines
-            If String.IsNullOrWhiteSpace(line) Then
-                If paragraph.Count > 0 Then
-                    hasContent = True
-                    builder.Append(StringTable.GetString1727())
-                    builder.Append(String.Join(StringTable.GetString1728(), paragraph))
-                    builder.Append(StringTable.GetString1729())
-                    paragraph.Clear()
-                End If
-                builder.Append(StringTable.GetString1730())
-            Else
-                paragraph.Add(line.Trim())
-            End If
-        Next
-        If paragraph.Count > 0 Then
-            hasContent = True
-            builder.Append(StringTable.GetString1727())
-            builder.Append(String.Join(StringTable.GetString1728(), paragraph))
-            builder.Append(StringTable.GetString1729())
-        End If
-        builder.Append(StringTable.GetCachedText541())
-        If Not hasContent Then Return String.Empty
-        Return builder.ToString()
     End Function
 
     Public Sub ExportPlainText()

@@ -18,6 +18,8 @@ Public Class FrmDashboard
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False}
     Friend WithEvents PaperCombo As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 120}
     Friend WithEvents BtnOpen As New Button With {.Text = "Open FIR", .Width = 120}
+    Friend WithEvents BtnChalan As New Button With {.Text = "FrmChalan", .Width = 120}
+    Friend WithEvents BtnZextmix As New Button With {.Text = "Zextmix", .Width = 120}
     Private ReadOnly _tools As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 34}
 
     Public Sub New()
@@ -26,7 +28,7 @@ Public Class FrmDashboard
         StartPosition = FormStartPosition.CenterScreen
         PaperCombo.Items.AddRange(New Object() {StringTable.CachedString1061(), StringTable.CachedString1070()})
         PaperCombo.SelectedIndex = PrintSettings.PaperSizeIndex
-        _tools.Controls.AddRange(New Control() {New Label With {.Text = "Paper", .AutoSize = True, .Margin = New Padding(3, 8, 3, 0)}, PaperCombo, BtnOpen})
+        _tools.Controls.AddRange(New Control() {New Label With {.Text = "Paper", .AutoSize = True, .Margin = New Padding(3, 8, 3, 0)}, PaperCombo, BtnOpen, BtnChalan, BtnZextmix})
         Controls.Add(FirGrid)
         Controls.Add(_tools)
         LoadFirs()
@@ -50,6 +52,14 @@ Public Class FrmDashboard
             Dim hub As New FrmAddInfo(FirGrid.CurrentRow)
             hub.Show(Me)
         End If
+    End Sub
+
+    Private Sub BtnChalan_Click(sender As Object, e As EventArgs) Handles BtnChalan.Click
+        Call New FrmChalan().Show(Me)
+    End Sub
+
+    Private Sub BtnZextmix_Click(sender As Object, e As EventArgs) Handles BtnZextmix.Click
+        Call New Zextmix().Show(Me)
     End Sub
 
     Private Sub PaperCombo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PaperCombo.SelectedIndexChanged
