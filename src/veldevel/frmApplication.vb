@@ -93,7 +93,6 @@ Namespace veldevel
             AddHandler btnNext.Click, AddressOf btnNext_Click
 
             AddHandler btnSmallUrduMUD.Click, AddressOf btnSmallUrduMUD_Click
-            AddHandler btnLargeUrduMUD.Click, AddressOf btnLargeUrduMUD_Click
             AddHandler BtnSaveAs.Click, Sub(sender As Object, e As EventArgs) OpenReportInBrowser()
             AddHandler btnLargeUrduMTB.Click, AddressOf btnLargeUrduMTB_Click
             AddHandler BtnClose.Click, AddressOf BtnClose_Click
