@@ -12,10 +12,6 @@ Public Class FirDetailTests
         "INSERT INTO FrmMobileIMEI (FirId, GetString62, GetString344, GetString349, GetString1044, GetString1045) VALUES (1, 1, 1, 'K1', 'Nokia', '3567');" &
         "INSERT INTO FirDetailForm VALUES (1, 1, 3); INSERT INTO FirDetailsForm VALUES (1, 1, 3); INSERT INTO FirEditorForm VALUES (1, 1, 3);"
 
-    Private Shared Function Slot(key As String) As String
-        Return StringTable.CachedString1084() & key & StringTable.GetCachedText522()
-    End Function
-
     ''' <summary>Opens the hub with the dashboard's paper size and shows the editor its Add (row Nothing) or Edit button makes.</summary>
     Private Shared Function Open(Of T As Form)(edit As Boolean, Optional paper As Integer = 0) As T
         FreshDatabase(Seed)

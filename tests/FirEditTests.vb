@@ -13,10 +13,6 @@ Public Class FirEditTests
         "INSERT INTO FrmHamrahi (FirId, GetCachedText363, GetString1036) VALUES (1, 'V1', 'Honda');" &
         "INSERT INTO FirEditForm VALUES (1, 1, 3); INSERT INTO FirEditForm2 VALUES (1, 1, 3);"
 
-    Private Shared Function Slot(key As String) As String
-        Return StringTable.CachedString1084() & key & StringTable.GetCachedText522()
-    End Function
-
     ''' <summary>Opens the hub with the dashboard's paper size and shows the editor its Add (row Nothing) or Edit button makes.</summary>
     Private Shared Function Open(Of T As Form)(edit As Boolean, Optional paper As Integer = 0) As T
         FreshDatabase(Seed)

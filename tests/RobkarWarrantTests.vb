@@ -10,11 +10,6 @@ Public Class RobkarWarrantTests
         "INSERT INTO RecordEditForm (FirId, GetString253, GetString254, GetCachedText390, GetString261, GetString264, GetString265, GetString266) VALUES (1, 1, 1, 'P1', 'Nasir', 'Nasu', '55/2025', 'Old');" &
         "INSERT INTO FrmRobkarTalbi VALUES (1, 1, 3); INSERT INTO FrmWarrant VALUES (1, 1, 3);"
 
-    ''' <summary>A placeholder of a hub grid row, as the templates write it.</summary>
-    Private Shared Function Slot(key As String) As String
-        Return StringTable.CachedString1084() & key & StringTable.GetCachedText522()
-    End Function
-
     ''' <summary>Opens the hub, picks the dashboard's paper size, and shows the editor the hub's Add (row Nothing) or Edit button makes.</summary>
     Private Shared Function Open(Of T As Form)(edit As Boolean, Optional paper As Integer = 0) As T
         FreshDatabase(Seed)

@@ -68,4 +68,8 @@ Public Module TestSupport
         If f IsNot Nothing Then Return CType(f.GetValue(o), T)
         Return CType(o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase).GetValue(o), T)
     End Function
+    ''' <summary>A placeholder of a hub grid row, as the templates write it.</summary>
+    Public Function Slot(key As String) As String
+        Return App.Strings.StringTable.CachedString1084() & key & App.Strings.StringTable.GetCachedText522()
+    End Function
 End Module
