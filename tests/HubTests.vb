@@ -71,6 +71,19 @@ Public Class HubTests
     End Sub
 
     <Fact>
+    Public Sub TheMainFormsTitledButtonsOpenTheirEditorsForTheHubsFir()
+        FreshDatabase(Seed)
+        Dim hub = OpenHub()
+        hub.Controls(StringTable.GetString117()).Controls.OfType(Of Button)().Single(Function(b) b.Text = "MainForm").PerformClick()
+        Dim palette = Application.OpenForms.OfType(Of FirEditing.MainForm)().Single()
+        For Each pair In {(palette.ButtonRow1Col2, StringTable.GetString22()), (palette.ButtonRow4Col5, StringTable.GetString34())}
+            Answer(Sub() pair.Item1.PerformClick())
+            Assert.Contains(Messages, Function(m) m.StartsWith(pair.Item2 & " ") AndAlso m.Contains("101/2026"))
+        Next
+        hub.Owner.Close()
+    End Sub
+
+    <Fact>
     Public Sub TheFirLoaderGivesNothingForAnUnknownId()
         FreshDatabase(Seed)
         Assert.Null(Database.GetFirDetailsById(-1))
