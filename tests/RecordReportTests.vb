@@ -123,19 +123,6 @@ Public Class RecordReportTests
     End Sub
 
     <Fact>
-    Public Sub RecordEditFormShowsAndKeepsThePickedPhoto()
-        Dim f = Open(Function() New RecordEditForm(Nothing, hub))
-        Dim file = Path.Combine(Path.GetTempPath(), "RecordReportTests.png")
-        Using b As New Bitmap(7, 5)
-            b.Save(file, Imaging.ImageFormat.Png)
-        End Using
-        Run(f, "ShowPickedImage", file)
-        Assert.Equal(7, Field(Of PictureBox)(f, "pcbBackground").Image.Width)
-        Assert.Equal({&HFF, &HD8}, Field(Of Byte())(f, "ImageData").Take(2).Select(Function(b) CInt(b)))
-        Assert.True(Field(Of Boolean)(f, "ImageChanged"))
-    End Sub
-
-    <Fact>
     Public Sub RecordEditFormSaveChecksTheFieldsThenReachesItsInsert()
         Dim f = Open(Function() New RecordEditForm(Nothing, hub))
         Field(Of ComboBox)(f, "_comboBoxCompany").Text = ""

@@ -504,30 +504,23 @@ Public Class RecordEditForm
 
             ' Menampilkan dialog "Buka" kepada pengguna untuk memilih file
             If openFileDialog.ShowDialog() = DialogResult.OK Then ' Jika pengguna memilih file, DialogResult.OK akan dikembalikan
-                ShowPickedImage(openFileDialog.FileName)
+                Try
+                    ' Menampilkan file yang dipilih di kotak gambar
+                    pcbBackground.Image = Image.FromFile(openFileDialog.FileName)
+
+                    ' Mengubah gambar menjadi array bita untuk disimpan di database
+                    Using imageStream As New MemoryStream()
+                        pcbBackground.Image.Save(imageStream, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        ImageData = imageStream.ToArray()
+                    End Using
+                    Me.ImageChanged = True
+
+                Catch ex As Exception
+                    ' Jika terjadi kesalahan, tampilkan pesan kesalahan
+                    MessageBox.Show(StringTable.GetString116() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
             End If
         End Using
-    End Sub
-
-    ''' <summary>
-    ''' The part of the upload after the dialog: shows the picked file and keeps it as JPEG bytes.
-    ''' </summary>
-    Private Sub ShowPickedImage(ByVal fileName As String)
-        Try
-            ' Menampilkan file yang dipilih di kotak gambar
-            pcbBackground.Image = Image.FromFile(fileName)
-
-            ' Mengubah gambar menjadi array bita untuk disimpan di database
-            Using imageStream As New MemoryStream()
-                pcbBackground.Image.Save(imageStream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                ImageData = imageStream.ToArray()
-            End Using
-            Me.ImageChanged = True
-
-        Catch ex As Exception
-            ' Jika terjadi kesalahan, tampilkan pesan kesalahan
-            MessageBox.Show(StringTable.GetString116() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
     End Sub
 
     Private Sub TextBoxComma_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
