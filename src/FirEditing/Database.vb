@@ -123,6 +123,7 @@ Public Module Database
             End Using
         End Using
     End Function
+
     ''' <summary>The colours every form is styled with.</summary>
     Public ReadOnly Property Theme As New ThemeColors With {
         .AppBackColor = Color.WhiteSmoke, .PanelBackColor = Color.White, .TextForeColor = Color.Black,
