@@ -44,23 +44,6 @@ Public Class AppProTests
         Return Field(Of Control)(f, name).Text
     End Function
 
-    Private Shared Sub Click(f As Form, button As String)
-        Answer(Sub() Field(Of Button)(f, button).PerformClick())
-    End Sub
-
-    ''' <summary>A hub-grid placeholder as the forms spell it.</summary>
-    Private Shared Function Key(k As String) As String
-        Return StringTable.CachedString1084() & k & StringTable.GetCachedText522()
-    End Function
-
-    ''' <summary>Clicks the export button and returns the written file.</summary>
-    Private Shared Function Export(f As Form, button As String, file As String) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), file)
-        IO.File.Delete(path)
-        Click(f, button)
-        Return IO.File.ReadAllText(path)
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
         FrmDashboard.PrintSettings.PaperSizeIndex = 0
         _hub?.Owner.Close()
@@ -78,8 +61,8 @@ Public Class AppProTests
     <Fact>
     Public Sub AppFillButtonPutsTheFirAndTheHubGridsInTheDocument()
         Dim f = App()
-        f._documentBox.Text = StringTable.CachedString1106() & " " & Key(StringTable.CachedString1085() & "w") & " " &
-            Key(StringTable.CachedString1087() & "a") & " " & Key(StringTable.CachedString1088() & "i")
+        f._documentBox.Text = StringTable.CachedString1106() & " " & Slot(StringTable.CachedString1085() & "w") & " " &
+            Slot(StringTable.CachedString1087() & "a") & " " & Slot(StringTable.CachedString1088() & "i")
         Click(f, "btnLargeUrduMUD")
         Assert.Equal("101/2026 Ahmed Bashir Karim" & StringTable.CachedString1089() & "Rahim", f._documentBox.Text)
     End Sub
@@ -161,7 +144,7 @@ Public Class AppProTests
     <Fact>
     Public Sub ProEditLoadPutsTheFirAndTheArrestedGridInThePages()
         Dim f = Pro(True, Sub(p)
-                              Field(Of RichTextBox)(p, "pagstext").Text = StringTable.CachedString1106() & " " & Key(StringTable.CachedString1087() & "a")
+                              Field(Of RichTextBox)(p, "pagstext").Text = StringTable.CachedString1106() & " " & Slot(StringTable.CachedString1087() & "a")
                               Field(Of RichTextBox)(p, "infoContentSum").Text = StringTable.CachedString1107()
                           End Sub)
         Assert.Equal("101/2026 " & StringTable.GetString1461() & "Bashir" & StringTable.GetString1461(), Txt(f, "pagstext"))

@@ -38,21 +38,10 @@ Public Class FirDetailTests
         dashboard.Close()
     End Sub
 
-    Private Shared Sub Click(f As Form, button As String)
-        Answer(Sub() Field(Of Button)(f, button).PerformClick())
-    End Sub
-
     ''' <summary>Runs a hidden button's handler as its click would.</summary>
     Private Shared Sub Handler(f As Form, name As String)
         Answer(Sub() f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty}))
     End Sub
-
-    Private Shared Function Export(f As Form, button As String, file As String) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), file)
-        IO.File.Delete(path)
-        Click(f, button)
-        Return IO.File.ReadAllText(path)
-    End Function
 
     Private Shared Function Box(f As Form, name As String) As Control
         Return Field(Of Control)(f, name)

@@ -30,14 +30,6 @@ Public Class RobkarWarrantTests
         f.Owner.Owner.Close()
     End Sub
 
-    ''' <summary>Clicks the export button and returns the page written to the temp folder.</summary>
-    Private Shared Function Export(f As Form, button As String, file As String) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), file)
-        IO.File.Delete(path)
-        Answer(Sub() Field(Of Button)(f, button).PerformClick())
-        Return IO.File.ReadAllText(path)
-    End Function
-
     <Fact>
     Public Sub RobkarFillsTheFirBoxesAndButton1FillsThePlaceholders()
         Dim f = Open(Of FrmRobkarTalbi)(False)

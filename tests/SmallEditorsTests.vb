@@ -39,10 +39,6 @@ Public Class SmallEditorsTests
         Return f
     End Function
 
-    Private Shared Sub Click(f As Form, button As String)
-        Answer(Sub() Field(Of Button)(f, button).PerformClick())
-    End Sub
-
     Private Shared Function Boxes(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is ComboBox OrElse TypeOf x Is TextBoxBase, {x}, Boxes(x)))
     End Function

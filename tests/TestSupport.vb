@@ -72,4 +72,16 @@ Public Module TestSupport
     Public Function Slot(key As String) As String
         Return App.Strings.StringTable.CachedString1084() & key & App.Strings.StringTable.GetCachedText522()
     End Function
+    ''' <summary>Clicks the form's button, answering what it opens.</summary>
+    Public Sub Click(f As Form, button As String)
+        Answer(Sub() Field(Of Button)(f, button).PerformClick())
+    End Sub
+
+    ''' <summary>Clicks the export button and returns the page it wrote to the temp folder.</summary>
+    Public Function Export(f As Form, button As String, file As String) As String
+        Dim page As String = Path.Combine(Path.GetTempPath(), file)
+        IO.File.Delete(page)
+        Click(f, button)
+        Return IO.File.ReadAllText(page)
+    End Function
 End Module
