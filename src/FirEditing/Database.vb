@@ -45,7 +45,7 @@ Public Module Database
     ''' <summary>
     ''' The case database file; the first call creates it from schema.sql beside the program.
     ''' </summary>
-    Public ReadOnly Property CaseDatabasePath As String
+    Private ReadOnly Property CaseDatabasePath As String
         Get
             Dim file As String = Path.Combine(GetDataFolder(), "case.db")
             If Not IO.File.Exists(file) Then

@@ -150,7 +150,6 @@ Partial Public Class FirDetailsForm
             ' This runs only when the form was opened from a grid row. The add-info form must
             ' already exist here.
             NextFrmOpen_FirAddInfo.RefreshFirPanel()
-            NextFrmOpen_FirAddInfo.RefreshFirPanel()
             AddLetterToPrint()
 
         Else

@@ -151,7 +151,6 @@ Namespace FirEditing
                 DisplayFirDetails(MyFirDetails)
 
                 _addInfoForm.RefreshFirPanel()
-                _addInfoForm.RefreshFirPanel()
 
                 CenterCertificateText()
             Else

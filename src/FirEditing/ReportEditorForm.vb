@@ -85,7 +85,6 @@ Public Class ReportEditorForm
             CpId = If(FrmAddInfo.SelectedRow IsNot Nothing, Convert.ToInt32(FrmAddInfo.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
             FrmPrintPmi_Load(MyFirDetails)
             FrmAddInfo.RefreshArrestedPanel()
-            FrmAddInfo.RefreshArrestedPanel()
             ' Opens the list so a template can be picked straight away.
             If mode = StringTable.GetString336() Then CmbFirBofName.DroppedDown = True
         End If

@@ -27,8 +27,6 @@ Public Class FrmAddInfo
     End Property
 
     Private Sub InitializeComponent()
-        _components = New System.ComponentModel.Container()
-        _buttonGridMap = New Dictionary(Of Button, (DataGridView As DataGridView, Buttons As List(Of Button)))
         _panel1 = New Panel With {.Name = StringTable.GetString117(), .Dock = DockStyle.Fill, .AutoScroll = True}
         Dim vicharPanel As New Panel With {.Name = "VicharPanel", .Dock = DockStyle.Bottom, .Height = 120}
         _grid8 = New DataGridView With {.Name = "dgvch", .Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
@@ -91,7 +89,6 @@ Public Class FrmAddInfo
                                                  If grid.CurrentRow IsNot Nothing Then OpenEditor(open(grid.CurrentRow))
                                              End Sub
                 _panel1.Controls.Add(editButton)
-                _buttonGridMap.Add(addButton, (grid, New List(Of Button) From {addButton, editButton}))
             End If
             _nextTop += 110
         End If
