@@ -78,11 +78,6 @@ Public Class RecordReportTests
         Return Say(Sub() Field(Of Button)(f, button).PerformClick())
     End Function
 
-    ''' <summary>The placeholder the editors replace for a key.</summary>
-    Private Shared Function P(key As String) As String
-        Return StringTable.CachedString1084() & key & StringTable.GetCachedText522()
-    End Function
-
     Private Function Grid(name As String) As DataGridView
         Return HubTests.HubGrid(hub, name)
     End Function
@@ -145,9 +140,9 @@ Public Class RecordReportTests
     <Fact>
     Public Sub RecordEditorFormFillsTheFirAndTheHubGridsIntoTheText()
         Dim f = NewRecordEditor()
-        f.TextEditor.Text = String.Join(" ", StringTable.CachedString1106(), P(StringTable.CachedString1085() & "w"), P(StringTable.CachedString1087() & "a"),
-            P(StringTable.CachedString1087() & "a" & StringTable.CachedString1090()), P(StringTable.GetCachedString3348() & "v"), P(StringTable.GetString1670() & "m"),
-            P(StringTable.GetString1427() & "c"), P(StringTable.GetString1427() & "c" & StringTable.GetString1428()))
+        f.TextEditor.Text = String.Join(" ", StringTable.CachedString1106(), Slot(StringTable.CachedString1085() & "w"), Slot(StringTable.CachedString1087() & "a"),
+            Slot(StringTable.CachedString1087() & "a" & StringTable.CachedString1090()), Slot(StringTable.GetCachedString3348() & "v"), Slot(StringTable.GetString1670() & "m"),
+            Slot(StringTable.GetString1427() & "c"), Slot(StringTable.GetString1427() & "c" & StringTable.GetString1428()))
         Assert.Equal("", Click(f, "cancel"))
         Assert.Equal("101/2026 Ahmed Bashir" & StringTable.CachedString1089() & "Khan 500 Car LEA-1 Rs 900 Theft 379", f.TextEditor.Text)
     End Sub
@@ -213,8 +208,8 @@ Public Class RecordReportTests
     <Fact>
     Public Sub ReportEditorFormFillsTheFirAndArrestedPlaceholders()
         Dim f = Open(Function() New ReportEditorForm(Nothing, hub, StringTable.GetString336()))
-        Field(Of RichTextBox)(f, "RichTextBox6").Text = StringTable.CachedString1107() & " " & P(StringTable.CachedString1087() & "a")
-        Field(Of RichTextBox)(f, "Filemore").Text = P(StringTable.CachedString1087() & "a") & " " & P(StringTable.CachedString1087() & "a" & StringTable.KeySuffixB())
+        Field(Of RichTextBox)(f, "RichTextBox6").Text = StringTable.CachedString1107() & " " & Slot(StringTable.CachedString1087() & "a")
+        Field(Of RichTextBox)(f, "Filemore").Text = Slot(StringTable.CachedString1087() & "a") & " " & Slot(StringTable.CachedString1087() & "a" & StringTable.KeySuffixB())
         Assert.Equal("", Click(f, "BtnEdit"))
         Assert.Equal("Saddar Bashir", Field(Of RichTextBox)(f, "RichTextBox6").Text)
         Assert.Equal("Kasur" & StringTable.CachedString1089() & "son of Umar Kasur", Field(Of RichTextBox)(f, "Filemore").Text)
@@ -253,7 +248,7 @@ Public Class RecordReportTests
     <Fact>
     Public Sub SpecimenEditorFormFillsTheFirAndGridPlaceholders()
         Dim f = Open(Function() New SpecimenEditorForm(Nothing, hub, StringTable.GetString307()))
-        f.ContentBox.Text = StringTable.CachedString1110() & " " & P(StringTable.CachedString1085() & "w") & " " & P(StringTable.CachedString1087() & "a")
+        f.ContentBox.Text = StringTable.CachedString1110() & " " & Slot(StringTable.CachedString1085() & "w") & " " & Slot(StringTable.CachedString1087() & "a")
         Assert.Equal("", Click(f, "button28"))
         Assert.Equal("Lahore Ahmed Bashir", f.ContentBox.Text)
     End Sub
