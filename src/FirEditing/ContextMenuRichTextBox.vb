@@ -33,9 +33,9 @@ Partial Public Class ContextMenuRichTextBox
             Else
                 MyBase.WndProc(m)
                 If m.Msg = WM_RBUTTONUP AndAlso _owner.ContextMenuStrip IsNot Nothing Then
-                    Dim lValue As Integer = CInt(m.LParam)
-                    Dim iX As Integer = CShort(lValue And &HFFFF)
-                    Dim iY As Integer = CShort(lValue >> 16 And &HFFFF)
+                    Dim lValue As Long = m.LParam.ToInt64()
+                    Dim iX As Integer = CInt((lValue << 48) >> 48)
+                    Dim iY As Integer = CInt((lValue << 32) >> 48)
                     _owner.Focus()
                     CType(_owner.ContextMenuStrip, ToolStripDropDown).Show(_owner, New Point(iX, iY))
                 End If
@@ -83,11 +83,11 @@ Partial Public Class ContextMenuRichTextBox
             ' menu opens.
             MyBase.WndProc(m)
             If m.Msg = WM_RBUTTONUP AndAlso Me.ContextMenuStrip IsNot Nothing Then
-                Dim lValue As Integer = CInt(m.LParam)
+                Dim lValue As Long = m.LParam.ToInt64()
                 ' Low word is X, high word Y, in client coordinates; LParam &H00C80064 gives X
                 ' 100, Y 200.
-                Dim iX As Integer = CShort(lValue And &HFFFF)
-                Dim iY As Integer = CShort(lValue >> 16 And &HFFFF)
+                Dim iX As Integer = CInt((lValue << 48) >> 48)
+                Dim iY As Integer = CInt((lValue << 32) >> 48)
                 ' Focus comes first so menu commands act on this box.
                 MyBase.Focus()
                 CType(Me.ContextMenuStrip, ToolStripDropDown).Show(Me, New Point(iX, iY))
