@@ -439,7 +439,6 @@ Public Class FirDetailForm
             StringTable.HtmlSegmentE() & System.Web.HttpUtility.HtmlEncode(LblStationSuffix.Text) &
             StringTable.HtmlSegmentF() & System.Web.HttpUtility.HtmlEncode(LblDateLine.Text) &
             StringTable.HtmlSegmentG() & System.Web.HttpUtility.HtmlEncode(LblSubject.Text) &
-            StringTable.HtmlSegmentF() & System.Web.HttpUtility.HtmlEncode(LblDateLine.Text) &
             StringTable.HtmlSegmentH() & System.Web.HttpUtility.HtmlEncode(LblMudai.Text) &
             StringTable.GetCachedString2293() & System.Web.HttpUtility.HtmlEncode(TxtMudai.Text) &
             StringTable.HtmlSegmentI() & System.Web.HttpUtility.HtmlEncode(LblFirNo.Text) &
