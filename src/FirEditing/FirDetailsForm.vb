@@ -584,7 +584,7 @@ Partial Public Class FirDetailsForm
                     AddLetterToPrint()
                 End Using
             End Using
-            RichTextSortForPrint(Nothing, Nothing, etTxtNarrative)
+            RichTextSortForPrint(etTxtFinalReport, etTxtProceedings, etTxtNarrative)
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
