@@ -163,7 +163,6 @@ Namespace FirEditing
         Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
                 Originald2()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -172,7 +171,6 @@ Namespace FirEditing
         Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
                 FindChangedGdddetails()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -181,7 +179,6 @@ Namespace FirEditing
         Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
                 SaveNewDayricommand()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1073() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -738,10 +735,12 @@ Namespace FirEditing
             FontComboBox.DropDownStyle = ComboBoxStyle.DropDownList
             FontComboBox.Items.Clear()
 
-            For Each family As FontFamily In (New InstalledFontCollection()).Families.OrderBy(Function(f) f.Name,
-                StringComparer.CurrentCultureIgnoreCase)
-                FontComboBox.Items.Add(family.Name)
-            Next
+            Using installedFonts As New InstalledFontCollection()
+                For Each family As FontFamily In installedFonts.Families.OrderBy(Function(f) f.Name,
+                    StringComparer.CurrentCultureIgnoreCase)
+                    FontComboBox.Items.Add(family.Name)
+                Next
+            End Using
 
             ' Panel font first, then the editor font, then the default
             Dim desiredFont As String = Panel4?.Font?.FontFamily?.Name
