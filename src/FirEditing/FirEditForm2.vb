@@ -41,6 +41,7 @@ Partial Public Class FirEditForm2
 	Private notEditableControls As Dictionary(Of Control, Boolean) = New Dictionary(Of Control, Boolean)
 	Private btnOpenThroughMainForm As DataGridViewRow
 	Private currentId As String = StringTable.CachedString1061()
+	Private lastWriteFailed As Boolean
 
 	Public Sub New(ByVal row As DataGridViewRow, ByVal frmMain As FrmAddInfo)
 
@@ -207,7 +208,7 @@ Partial Public Class FirEditForm2
 	Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs)
 		Try
 			btnSave_Click()
-			Me.DialogResult = DialogResult.OK
+			If Not lastWriteFailed Then Me.DialogResult = DialogResult.OK
 		Catch ex As Exception
 			MessageBox.Show(StringTable.CachedString1071() & ex.Message,
 						StringTable.GetString88(),
@@ -219,7 +220,7 @@ Partial Public Class FirEditForm2
 	Private Sub btnUpdate_Click(ByVal sender As Object, ByVal e As EventArgs)
 		Try
 			btnUpdate_Click()
-			Me.DialogResult = DialogResult.OK
+			If Not lastWriteFailed Then Me.DialogResult = DialogResult.OK
 		Catch ex As Exception
 			MessageBox.Show(StringTable.CachedString1072() & ex.Message,
 						StringTable.GetString88(),
@@ -457,6 +458,7 @@ Partial Public Class FirEditForm2
 	Private Sub btnSave_Click()
 		' Disabled during the insert to block repeat clicks; Finally re-enables it on every path.
 		btnSave.Enabled = False
+		lastWriteFailed = False
 		Try
 			Database.OpenConnection()
 			' The saved text has its tokens replaced by field values. Update stores txt_TRUTH
@@ -471,6 +473,7 @@ Partial Public Class FirEditForm2
 			fmain.ReloadDataGridView()
 			Me.Close()
 		Catch ex As Exception
+			lastWriteFailed = True
 			MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		Finally
 			btnSave.Enabled = True
@@ -489,6 +492,7 @@ Partial Public Class FirEditForm2
 	End Function
 
 	Private Sub btnUpdate_Click()
+		lastWriteFailed = False
 		Try
 			Database.OpenConnection()
 			' The crime id is read again from SelectedRow, which is set only when the form was
@@ -504,6 +508,7 @@ Partial Public Class FirEditForm2
 			Me.Close()
 		Catch exp As Exception
 			Console.WriteLine(StringTable.GetString112() & exp.Message)
+			lastWriteFailed = True
 			MessageBox.Show(StringTable.GetString113() & exp.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		Finally
 			If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then Database.Connection.Close()
