@@ -174,8 +174,6 @@ Namespace FirEditing
             Try
                 SaveData()
 
-                DialogResult = DialogResult.OK
-
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -184,7 +182,6 @@ Namespace FirEditing
         Private Sub UpdateClick(sender As Object, e As EventArgs)
             Try
                 UpdateData()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -194,7 +191,6 @@ Namespace FirEditing
             Try
                 DeleteData()
 
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1073() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
