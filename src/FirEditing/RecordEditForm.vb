@@ -162,11 +162,11 @@ Public Class RecordEditForm
         Dim pb As PictureBox = CType(sender, PictureBox)
         If pb.Image Is Nothing Then
             Dim Teks As String = StringTable.GetString78()
-            Dim textFont As New Font(StringTable.GetString79(), 12.0F, FontStyle.Bold)
-            Dim brush As Brush = New SolidBrush(Color.Gray)
-            Dim TextSize As SizeF = e.Graphics.MeasureString(Teks, textFont)
-            Dim pointf As New PointF((pb.Width - TextSize.Width) / 2.0F, (pb.Height - TextSize.Height) / 2.0F)
-            e.Graphics.DrawString(Teks, textFont, brush, pointf)
+            Using textFont As New Font(StringTable.GetString79(), 12.0F, FontStyle.Bold), brush As Brush = New SolidBrush(Color.Gray)
+                Dim TextSize As SizeF = e.Graphics.MeasureString(Teks, textFont)
+                Dim pointf As New PointF((pb.Width - TextSize.Width) / 2.0F, (pb.Height - TextSize.Height) / 2.0F)
+                e.Graphics.DrawString(Teks, textFont, brush, pointf)
+            End Using
         End If
     End Sub
 
@@ -506,7 +506,11 @@ Public Class RecordEditForm
             If openFileDialog.ShowDialog() = DialogResult.OK Then ' Jika pengguna memilih file, DialogResult.OK akan dikembalikan
                 Try
                     ' Menampilkan file yang dipilih di kotak gambar
-                    pcbBackground.Image = Image.FromFile(openFileDialog.FileName)
+                    Dim previousImage As Image = pcbBackground.Image
+                    Using loadedImage As Image = Image.FromFile(openFileDialog.FileName)
+                        pcbBackground.Image = New Bitmap(loadedImage)
+                    End Using
+                    If previousImage IsNot Nothing Then previousImage.Dispose()
 
                     ' Mengubah gambar menjadi array bita untuk disimpan di database
                     Using imageStream As New MemoryStream()
