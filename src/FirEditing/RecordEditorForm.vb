@@ -240,7 +240,6 @@ Namespace FirEditing
 
             Try
                 SaveMyFir()
-                Me.DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -257,7 +256,6 @@ Namespace FirEditing
 
             Try
                 DeleteMyFir()
-                Me.DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1073() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
