@@ -239,7 +239,6 @@ Public Class SpecimenEditorForm
 
         Try
             UpdateRecord()
-            DialogResult = DialogResult.OK
         Catch ex As Exception
             MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -250,7 +249,6 @@ Public Class SpecimenEditorForm
 
         Try
             DeleteRecord()
-            DialogResult = DialogResult.OK
         Catch ex As Exception
             MessageBox.Show(StringTable.CachedString1073() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
