@@ -122,6 +122,7 @@ Partial Public Class FrmChalan
 		' The logo is written into the HTML text itself as Base64, so the saved page does not
 		' depend on a separate image file.
 		Dim logoBase64 As String = Database.ToBase64(logo)
+		logo?.Dispose()
 		' The mode alone picks this value; it goes right after the GetString1704 opening.
 		Dim mimeType As String = If(mode = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
 		' Each multi-line box is HtmlEncoded before its Replace, so user text is escaped while the
@@ -288,6 +289,7 @@ Partial Public Class FrmChalan
 		' SanitizeHtmlStrict, and IsPlainLine picks each line's class.
 		Dim itemsHtml As String = RenderItems(_itemsBox.Text.Split(New Char() {ControlChars.Lf}, StringSplitOptions.None), AddressOf SanitizeHtmlStrict)
 		Dim logoBase64 As String = Database.ToBase64(logo)
+		logo?.Dispose()
 		Dim headerStyle As String = If(mode = StringTable.CachedString1070(), StringTable.GetString1743(), StringTable.GetString1742())
 		Dim docStyle As String = If(mode = StringTable.CachedString1070(), StringTable.GetString1744(), StringTable.CachedString1124())
 		Dim html As String = StringTable.GetString1745() & docStyle &
