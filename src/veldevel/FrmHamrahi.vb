@@ -151,7 +151,6 @@ Public Class FrmHamrahi
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs)
         UpdateHamrahi()
-        DialogResult = DialogResult.OK
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs)
@@ -171,7 +170,6 @@ Public Class FrmHamrahi
 
     Private Sub btnOk_Click(sender As Object, e As EventArgs)
         InsertHamrahi()
-        DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>
@@ -247,6 +245,7 @@ Public Class FrmHamrahi
                 command.ExecuteNonQuery()
             End Using
 
+            DialogResult = DialogResult.OK
             _addInfoForm.Update_()
             Me.Close()
         Catch ex As Exception
