@@ -43,13 +43,12 @@ Public Class FrmInkishaf
         btnEdit.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
         btnCancel.Image = Database.ImageLoader.LoadImage(StringTable.GetString72())
         Icon = Database.ImageLoader.LoadIcon(StringTable.GetString73())
-        ' This clears the box, including the designer's default text. In edit mode LoadResultText
-        ' then fills it again, replacing the text loaded in the constructor.
-        rTextBoxLoadData()
-        Me.Text = StringTable.GetFormTitle()
-        If selectedRowData IsNot Nothing Then
-            LoadResultText()
+        ' In add mode this clears the box, including the designer's default text. In edit mode
+        ' the text loaded in the constructor is kept.
+        If selectedRowData Is Nothing Then
+            rTextBoxLoadData()
         End If
+        Me.Text = StringTable.GetFormTitle()
         Console.WriteLine(StringTable.GetString77())
     End Sub
     Private Sub rTextBoxLoadData()
@@ -139,6 +138,10 @@ Public Class FrmInkishaf
             End Using
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString87() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then
+                Database.Connection.Close()
+            End If
         End Try
     End Sub
     Private Sub AddRow()
