@@ -70,12 +70,12 @@ Public Class FrmMobileIMEI
 
     Private Sub MobileDataEditor(s As Object, e As EventArgs)
         DataClose()
-        DialogResult = DialogResult.OK
+        If DialogResult <> DialogResult.None Then DialogResult = DialogResult.OK
     End Sub
 
     Private Sub DataRecords(s As Object, e As EventArgs)
         DataRecords()
-        DialogResult = DialogResult.OK
+        If DialogResult <> DialogResult.None Then DialogResult = DialogResult.OK
     End Sub
 
     Private Sub MobileIMEIRecords()
