@@ -165,7 +165,6 @@ Namespace veldevel
         Private Sub DgCl_Click(sender As Object, e As EventArgs)
             Try
                 SaveNew()
-                DialogResult = System.Windows.Forms.DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -173,7 +172,6 @@ Namespace veldevel
         Private Sub DgUp_Click(sender As Object, e As EventArgs)
             Try
                 UpdateRecord()
-                DialogResult = System.Windows.Forms.DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
