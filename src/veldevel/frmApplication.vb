@@ -295,7 +295,6 @@ Namespace veldevel
         Private Sub BtnViewMuak_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
                 UpdateRecord()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -318,7 +317,6 @@ Namespace veldevel
         Private Sub btnNext_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
                 UpdateByName()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -330,7 +328,6 @@ Namespace veldevel
         Private Sub btnPrevious_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
                 SaveAsNew()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -342,7 +339,6 @@ Namespace veldevel
         Private Sub btnSmallUrduMUD_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
                 DeleteRecord()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1073() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
