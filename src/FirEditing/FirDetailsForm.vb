@@ -208,7 +208,6 @@ Partial Public Class FirDetailsForm
     Private Sub Save_Click(s As Object, e As EventArgs)
         Try
             UpdateFir()
-            Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Catch ex As Exception
             MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -216,7 +215,6 @@ Partial Public Class FirDetailsForm
     Private Sub Savetable_Click(s As Object, e As EventArgs)
         Try
             UpdateAddInfo()
-            Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Catch ex As Exception
             MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -213,7 +213,6 @@ Namespace FirEditing
         Private Sub btn_Add_Click(sender As Object, e As EventArgs)
             Try
                 InsertCertificate()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -225,7 +224,6 @@ Namespace FirEditing
         Private Sub btn_search_Click(sender As Object, e As EventArgs)
             Try
                 UpdateCertificate()
-                DialogResult = DialogResult.OK
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

@@ -158,7 +158,6 @@ Public Class FrmWarrant
     Private Sub Submit_Click(sender As Object, e As EventArgs)
         Try
             Addkhyalat()
-            DialogResult = DialogResult.OK
         Catch ex As Exception
             MessageBox.Show(CachedString1071() & ex.Message, GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -167,7 +166,6 @@ Public Class FrmWarrant
     Private Sub BtnUpdate_Click(sender As Object, e As EventArgs)
         Try
             UpdateKhyalat()
-            DialogResult = DialogResult.OK
         Catch ex As Exception
             MessageBox.Show(CachedString1072() & ex.Message, GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
