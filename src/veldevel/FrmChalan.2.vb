@@ -67,6 +67,7 @@ Partial Public Class FrmChalan
         Next
 
         Dim imageBase64 As String = Database.ToBase64(userImage)
+        userImage?.Dispose()
         ' If nothing is selected in the mode combo, the default layout name decides the header
         ' title.
         Dim headerTitle As String = If(layoutName = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
