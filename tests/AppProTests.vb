@@ -130,6 +130,7 @@ Public Class AppProTests
         Dim f = App(edit)
         Click(f, button)
         Assert.Contains(Messages, Function(m) m.Contains(message & "SQL logic error"))
+        Assert.Equal(DialogResult.None, f.DialogResult)
     End Sub
 
     ' ---- FrmPro ----
@@ -192,5 +193,6 @@ Public Class AppProTests
         Dim f = Pro(edit)
         Click(f, button)
         Assert.Contains(Messages, Function(m) m.Contains(message & "SQL logic error"))
+        Assert.Equal(DialogResult.None, f.DialogResult)
     End Sub
 End Class

@@ -117,7 +117,7 @@ Public Class FirEditTests
             Click(f, b)
             Assert.Single(Messages)
             Assert.StartsWith(StringTable.GetString88(), Messages(0))
-            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal(DialogResult.None, f.DialogResult)
             Done(f)
         Next
     End Sub
@@ -177,7 +177,7 @@ Public Class FirEditTests
             Click(f, If(edit, "btnUPdate", "btnSave"))
             Assert.Single(Messages)
             Assert.StartsWith(StringTable.GetString88(), Messages(0))
-            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal(DialogResult.None, f.DialogResult)
             Done(f)
         Next
     End Sub
@@ -228,6 +228,7 @@ Public Class FirEditTests
             Click(f, b)
             Assert.Single(Messages)
             Assert.StartsWith(StringTable.GetString88(), Messages(0))
+            Assert.Equal(DialogResult.None, f.DialogResult)
             Done(f)
         Next
     End Sub

@@ -189,10 +189,9 @@ Public Class RecordReportTests
         Assert.StartsWith(StringTable.GetString88() & ":" & StringTable.GetString109(), Click(f, "TextPrint"))
         Assert.Equal(DialogResult.None, f.DialogResult)
         Assert.StartsWith(StringTable.GetString88() & ":" & StringTable.GetString109(), Click(f, "Print"))
-        Assert.Equal(DialogResult.OK, f.DialogResult)
-        f.DialogResult = DialogResult.None
+        Assert.Equal(DialogResult.None, f.DialogResult)
         Assert.StartsWith(StringTable.GetString88() & ":" & StringTable.GetCachedText355(), Click(f, "Gheader"))
-        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Assert.Equal(DialogResult.None, f.DialogResult)
     End Sub
 
     <Fact>
@@ -279,10 +278,9 @@ Public Class RecordReportTests
         Assert.StartsWith(StringTable.GetString88() & ":" & StringTable.GetString109(), Click(f, "label13"))
         Assert.Equal(DialogResult.None, f.DialogResult)
         Assert.StartsWith(StringTable.GetString88() & ":" & StringTable.GetString109(), Click(f, "BtnBack"))
-        Assert.Equal(DialogResult.OK, f.DialogResult)
-        f.DialogResult = DialogResult.None
+        Assert.Equal(DialogResult.None, f.DialogResult)
         Assert.StartsWith(StringTable.GetString88() & ":" & StringTable.GetCachedText355(), Click(f, "button27"))
-        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Assert.Equal(DialogResult.None, f.DialogResult)
     End Sub
 
     <Fact>

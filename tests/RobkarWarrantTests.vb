@@ -164,6 +164,7 @@ Public Class RobkarWarrantTests
             Answer(Sub() Field(Of Button)(f, If(edit, "BtnUpdate", "BtnSubmit")).PerformClick())
             Assert.StartsWith(StringTable.GetString88() & " OK " & If(edit, StringTable.GetString113(), StringTable.GetString109()), Assert.Single(Messages))
             Assert.True(Field(Of Button)(f, "BtnSubmit").Enabled)
+            Assert.Equal(DialogResult.None, f.DialogResult)
             If Not f.IsDisposed Then f.Close()
             CType(owner.Owner, Form).Close()
         Next

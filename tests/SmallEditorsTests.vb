@@ -70,27 +70,27 @@ Public Class SmallEditorsTests
         Assert.False(f.Visible)
     End Sub
 
-    ''' <summary>Every save whose hidden query fails shows its own error; those with a success flag stay open with the input, the others close with OK as written.</summary>
+    ''' <summary>Every save whose hidden query fails shows its own error and stays open with the input.</summary>
     <Theory>
-    <InlineData("FrmWitness", False, "BtnEdit", "GetString109", False)>
-    <InlineData("FrmWitness", False, "BtnContinue", "GetString109", False)>
-    <InlineData("FrmWitness", True, "CmdMinimize", "GetString113", False)>
-    <InlineData("FrmHamrahi", False, "btnAdd", "GetString109", True)>
-    <InlineData("FrmHamrahi", False, "btnCancel", "GetString109", False)>
-    <InlineData("FrmHamrahi", True, "btnOk", "GetString113", True)>
-    <InlineData("FrmMobileIMEI", False, "CmdSave", "GetString109", True)>
-    <InlineData("FrmMobileIMEI", True, "CmdCancel", "GetString113", True)>
-    <InlineData("FrmInkishaf", False, "btnAdd", "GetString109", False)>
-    <InlineData("FrmInkishaf", True, "btnEdit", "GetString113", False)>
-    Public Sub AFailedSaveShowsItsError(editor As String, edit As Boolean, button As String, message As String, closes As Boolean)
+    <InlineData("FrmWitness", False, "BtnEdit", "GetString109")>
+    <InlineData("FrmWitness", False, "BtnContinue", "GetString109")>
+    <InlineData("FrmWitness", True, "CmdMinimize", "GetString113")>
+    <InlineData("FrmHamrahi", False, "btnAdd", "GetString109")>
+    <InlineData("FrmHamrahi", False, "btnCancel", "GetString109")>
+    <InlineData("FrmHamrahi", True, "btnOk", "GetString113")>
+    <InlineData("FrmMobileIMEI", False, "CmdSave", "GetString109")>
+    <InlineData("FrmMobileIMEI", True, "CmdCancel", "GetString113")>
+    <InlineData("FrmInkishaf", False, "btnAdd", "GetString109")>
+    <InlineData("FrmInkishaf", True, "btnEdit", "GetString113")>
+    Public Sub AFailedSaveShowsItsError(editor As String, edit As Boolean, button As String, message As String)
         Dim f = Open(editor, edit)
         For Each b In Boxes(f)
             b.Text = "Typed"
         Next
         Click(f, button)
         Assert.Contains(Messages, Function(m) m.Contains(message) AndAlso m.Contains("syntax error"))
-        Assert.Equal(If(closes, DialogResult.OK, DialogResult.None), f.DialogResult)
-        If Not closes Then Assert.True(f.Visible)
+        Assert.Equal(DialogResult.None, f.DialogResult)
+        Assert.True(f.Visible)
         Assert.All(Boxes(f), Sub(b) Assert.Equal("Typed", b.Text))
     End Sub
 
