@@ -150,11 +150,11 @@ Public Class FrmHamrahi
     End Sub
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs)
-        UpdateHamrahi()
+        InsertHamrahi()
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs)
-        UpdateHamrahi()
+        InsertHamrahi()
         If DialogResult = DialogResult.OK Then
             ClearInputs()
             DialogResult = DialogResult.None
@@ -169,7 +169,7 @@ Public Class FrmHamrahi
     End Sub
 
     Private Sub btnOk_Click(sender As Object, e As EventArgs)
-        InsertHamrahi()
+        UpdateHamrahi()
     End Sub
 
     ''' <summary>
@@ -197,7 +197,7 @@ Public Class FrmHamrahi
         End Try
     End Sub
 
-    Private Sub UpdateHamrahi()
+    Private Sub InsertHamrahi()
         ' The button stays disabled while the write runs, which blocks repeat clicks. The Finally
         ' block always enables it again.
         btnAdd.Enabled = False
@@ -231,7 +231,7 @@ Public Class FrmHamrahi
     ''' Needs SelectedRow. If it is Nothing, the resulting exception is caught and shown like any
     ''' database error.
     ''' </summary>
-    Private Sub InsertHamrahi()
+    Private Sub UpdateHamrahi()
         Try
             Database.OpenConnection()
 
