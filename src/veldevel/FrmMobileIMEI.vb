@@ -17,10 +17,10 @@ Public Class FrmMobileIMEI
         newrow = s
         frm1 = fr2
         RowInsert()
-        RemoveHandler CmdSave.Click, AddressOf MobileDataEditor
-        AddHandler CmdSave.Click, AddressOf MobileDataEditor
-        RemoveHandler CmdCancel.Click, AddressOf DataRecords
-        AddHandler CmdCancel.Click, AddressOf DataRecords
+        RemoveHandler CmdSave.Click, AddressOf CmdSave_Click
+        AddHandler CmdSave.Click, AddressOf CmdSave_Click
+        RemoveHandler CmdCancel.Click, AddressOf CmdCancel_Click
+        AddHandler CmdCancel.Click, AddressOf CmdCancel_Click
         AddHandler CmdNew.Click, AddressOf Closebtn
         CmdSave.Image = Database.ImageLoader.LoadImage(StringTable.GetString70())
         CmdCancel.Image = Database.ImageLoader.LoadImage(StringTable.GetString71())
@@ -55,11 +55,11 @@ Public Class FrmMobileIMEI
         Else
             CmdSave.Visible = False
             CmdCancel.Visible = True
-            MobileDataEditor()
+            FillFromRow()
         End If
     End Sub
 
-    Private Sub MobileDataEditor()
+    Private Sub FillFromRow()
         If newrow IsNot Nothing Then
             ' Value.ToString() throws if a cell value is Nothing; a DBNull value gives an empty
             ' box.
@@ -68,13 +68,13 @@ Public Class FrmMobileIMEI
         End If
     End Sub
 
-    Private Sub MobileDataEditor(s As Object, e As EventArgs)
-        DataClose()
+    Private Sub CmdSave_Click(s As Object, e As EventArgs)
+        InsertRecord()
         If DialogResult <> DialogResult.None Then DialogResult = DialogResult.OK
     End Sub
 
-    Private Sub DataRecords(s As Object, e As EventArgs)
-        DataRecords()
+    Private Sub CmdCancel_Click(s As Object, e As EventArgs)
+        UpdateRecord()
         If DialogResult <> DialogResult.None Then DialogResult = DialogResult.OK
     End Sub
 
@@ -99,7 +99,7 @@ Public Class FrmMobileIMEI
         End Try
     End Sub
 
-    Private Sub DataClose()
+    Private Sub InsertRecord()
         ' Disabled during the write to block repeat clicks; Finally re-enables it on success or
         ' failure.
         CmdSave.Enabled = False
@@ -131,7 +131,7 @@ Public Class FrmMobileIMEI
         End Try
     End Sub
 
-    Private Sub DataRecords()
+    Private Sub UpdateRecord()
         Try
             Database.OpenConnection()
             ' Read fresh from SelectedRow; this path is reachable only when a row was passed in,
