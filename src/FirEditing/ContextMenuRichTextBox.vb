@@ -37,7 +37,7 @@ Partial Public Class ContextMenuRichTextBox
                     Dim iX As Integer = CInt((lValue << 48) >> 48)
                     Dim iY As Integer = CInt((lValue << 32) >> 48)
                     _owner.Focus()
-                    CType(_owner.ContextMenuStrip, ToolStripDropDown).Show(_owner, New Point(iX, iY))
+                    _owner.ContextMenuStrip.Show(_owner, New Point(iX, iY))
                 End If
             End If
         End Sub
@@ -90,7 +90,7 @@ Partial Public Class ContextMenuRichTextBox
                 Dim iY As Integer = CInt((lValue << 32) >> 48)
                 ' Focus comes first so menu commands act on this box.
                 MyBase.Focus()
-                CType(Me.ContextMenuStrip, ToolStripDropDown).Show(Me, New Point(iX, iY))
+                Me.ContextMenuStrip.Show(Me, New Point(iX, iY))
             End If
         End If
     End Sub
