@@ -61,22 +61,22 @@ Namespace FirEditing
         Private Shared Function SendMessage(ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
         End Function
 
-        Public Sub New(ByVal s As DataGridViewRow, ByVal [as] As veldevel.FrmAddInfo, ByVal by As String)
+        Public Sub New(ByVal s As DataGridViewRow, ByVal addInfo As veldevel.FrmAddInfo, ByVal sectionName As String)
             InitializeComponent()
             AddHandler Me.Load, AddressOf Form1_Load
             Me.KeyPreview = True
             Database.StyleFeedbackButtons(Me, New Button() {cancel})
             Database.StylePrimaryButtons(Me, New Button() {next1})
-            addInfoForm = [as]
+            addInfoForm = addInfo
             selectedFirRow = s
             Me.SelectedRow = s
-            maintext = by
+            maintext = sectionName
 
-            AddHandler ComboBox2.SelectedIndexChanged, Sub(sender As Object, e As EventArgs) UpdateFirDetails(sender, e, by)
+            AddHandler ComboBox2.SelectedIndexChanged, Sub(sender As Object, e As EventArgs) UpdateFirDetails(sender, e, sectionName)
             If maintext = StringTable.GetString306() Then
-                PopulateTextBoxDetailsByCombo(by)
+                PopulateTextBoxDetailsByCombo(sectionName)
             End If
-            AddComboBoxTextUpdateEventListener()
+            ConfigureButtons()
             RemoveHandler Print.Click, AddressOf Print_Click
             AddHandler Print.Click, AddressOf Print_Click
             RemoveHandler TextPrint.Click, AddressOf TextPrint_Click
@@ -93,7 +93,7 @@ Namespace FirEditing
                 selectedRowIndex = If(addInfoForm.SelectedRow IsNot Nothing, Convert.ToInt32(addInfoForm.SelectedRow.Cells(StringTable.GetString62()).Value), -1)
 
             End If
-            maintext = by
+            maintext = sectionName
 
             TextEditor.WordWrap = True
             TextEditor.ScrollBars = RichTextBoxScrollBars.None
@@ -465,41 +465,41 @@ Namespace FirEditing
             ComboBox2.DroppedDown = True
         End Sub
 
-        Private Sub UpdateFirDetails(ByVal s As Object, ByVal [as] As EventArgs, ByVal by As String)
+        Private Sub UpdateFirDetails(ByVal s As Object, ByVal e As EventArgs, ByVal sectionName As String)
             Dim selectedOption As String = TryCast(s, ComboBox)?.SelectedItem?.ToString()
 
             If Not String.IsNullOrEmpty(selectedOption) Then
 
                 ' Call the method with the selected Fir number
-                SearchFIR(by, selectedOption, RichTextBox16, TextEditor)
+                LoadTemplate(sectionName, selectedOption, RichTextBox16, TextEditor)
                 Return
             End If
             ' Handle the case where the selected item is not a valid option
             MessageBox.Show(StringTable.CachedString1076(), StringTable.GetString347(), MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Sub
-        Private Sub SearchFIR(ByVal s As String, ByVal [as] As String, ByVal by As RichTextBox, ByVal [do] As RichTextBox)
+        Private Sub LoadTemplate(ByVal sectionName As String, ByVal templateName As String, ByVal titleBox As RichTextBox, ByVal bodyBox As RichTextBox)
             Try
 
                 Using setupconnection As New SQLiteConnection(Database.SpecimenConnectionString)
                     setupconnection.Open()
-                    Using setupcommand As New SQLiteCommand(StringTable.CachedString1077() & s & StringTable.CachedString1078(), setupconnection)
-                        setupcommand.Parameters.AddWithValue(StringTable.GetString277(), [as])
+                    Using setupcommand As New SQLiteCommand(StringTable.CachedString1077() & sectionName & StringTable.CachedString1078(), setupconnection)
+                        setupcommand.Parameters.AddWithValue(StringTable.GetString277(), templateName)
                         ' Execute the command and get a data reader
                         Using setupreader As SQLiteDataReader = setupcommand.ExecuteReader()
                             ' Assuming you only want the first result
                             If setupreader.Read() Then
-                                by.Text = If(setupreader(StringTable.GetString271())?.ToString(), String.Empty)
-                                [do].Text = If(setupreader(StringTable.GetString272())?.ToString(), String.Empty)
+                                titleBox.Text = If(setupreader(StringTable.GetString271())?.ToString(), String.Empty)
+                                bodyBox.Text = If(setupreader(StringTable.GetString272())?.ToString(), String.Empty)
                             Else
                                 ' Handle the case where no records are found
-                                MessageBox.Show(StringTable.CachedString1079() & s & StringTable.CachedString1080())
+                                MessageBox.Show(StringTable.CachedString1079() & sectionName & StringTable.CachedString1080())
                             End If
                             AdjustSpecificRichTextBoxWithChars()
                         End Using
                     End Using
                 End Using
             Catch ex As Exception
-                MessageBox.Show(StringTable.CachedString1081() & s & StringTable.CachedString1082() & ex.Message)
+                MessageBox.Show(StringTable.CachedString1081() & sectionName & StringTable.CachedString1082() & ex.Message)
             End Try
         End Sub
         Private Sub SearchDataInDatabaseX()
@@ -717,7 +717,7 @@ Namespace FirEditing
             End Try
             Return result
         End Function
-        Private Sub AddComboBoxTextUpdateEventListener()
+        Private Sub ConfigureButtons()
             If selectedFirRow Is Nothing Then
 
                 ComboBox2.Visible = True
@@ -734,15 +734,15 @@ Namespace FirEditing
             cancel.Visible = True
             Me.loadrecords()
         End Sub
-        Private Sub LoadComboItems(ByVal s As String, ByVal [as] As ComboBox)
+        Private Sub LoadComboItems(ByVal query As String, ByVal comboBox As ComboBox)
             Try
                 Database.OpenConnection()
-                Using command As New SQLiteCommand(s, Database.Connection)
+                Using command As New SQLiteCommand(query, Database.Connection)
                     Using reader As SQLiteDataReader = command.ExecuteReader()
                         While reader.Read()
                             Dim item As String = reader(0).ToString()
                             If Not String.IsNullOrWhiteSpace(item) Then
-                                [as].Items.Add(item)
+                                comboBox.Items.Add(item)
                             End If
                         End While
                     End Using
@@ -853,13 +853,13 @@ Namespace FirEditing
 
             Try
 
-                Using concccconfircdt As New SQLiteConnection(Database.SpecimenConnectionString)
-                    concccconfircdt.Open()
+                Using connection As New SQLiteConnection(Database.SpecimenConnectionString)
+                    connection.Open()
 
-                    Using cmdeleteMY As New SQLiteCommand(StringTable.GetCachedString3354(), concccconfircdt)
+                    Using deleteCommand As New SQLiteCommand(StringTable.GetCachedString3354(), connection)
 
-                        cmdeleteMY.Parameters.AddWithValue(StringTable.GetString277(), ComboBox2.Text)
-                        If cmdeleteMY.ExecuteNonQuery() > 0 Then
+                        deleteCommand.Parameters.AddWithValue(StringTable.GetString277(), ComboBox2.Text)
+                        If deleteCommand.ExecuteNonQuery() > 0 Then
                             ' Show a success message after deleting the record
                             Database.MessageService.ShowInfo(StringTable.GetCachedString3355())
                             Me.DialogResult = DialogResult.OK
