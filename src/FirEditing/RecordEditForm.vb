@@ -30,13 +30,13 @@ Public Class RecordEditForm
     ''' is given, LoadDataFromDatabase_Sub then overwrites them with the stored record, if one is
     ''' found.
     ''' </summary>
-    Public Sub New(ByVal DgvSelectedItemId As DataGridViewRow, ByVal ActForm As veldevel.FrmAddInfo)
+    Public Sub New(ByVal row As DataGridViewRow, ByVal addInfo As veldevel.FrmAddInfo)
         InitializeComponent()
         Database.StylePrimaryButtons(Me, New Button() {btnFrmSimpan, btnUpdateformact})
-        SelectedRow = DgvSelectedItemId
-        globalSelectedRow = DgvSelectedItemId
+        SelectedRow = row
+        globalSelectedRow = row
 
-        ParentFrm = ActForm
+        ParentFrm = addInfo
 
         AddHandler pcbBackground.Paint, AddressOf pcbBackground_Paint
 

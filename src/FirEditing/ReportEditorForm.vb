@@ -25,23 +25,23 @@ Public Class ReportEditorForm
     Private ReadOnly defaultPaperSize As String = StringTable.CachedString1061()
 
 
-    Public Sub New(s As DataGridViewRow, asd As veldevel.FrmAddInfo, By1 As String)
+    Public Sub New(s As DataGridViewRow, addInfo As veldevel.FrmAddInfo, sectionName As String)
         InitializeComponent()
         Database.StyleSecondaryButtons(Me, {BtnClose})
         Database.StylePrimaryButtons(Me, {BtnPreview, BtnPrintFIR})
         Database.StylePrimaryButtons(Me, {BtnEdit})
-        Me.FrmAddInfo = asd
+        Me.FrmAddInfo = addInfo
         Me.SelectedRow1 = s
         SelectedRow = s
-        mode = By1
-        ' The lambda captures By1, so every selection re-runs the template query with the same
+        mode = sectionName
+        ' The lambda captures sectionName, so every selection re-runs the template query with the same
         ' fragment.
-        AddHandler CmbFirBofName.SelectedIndexChanged, Sub(sender As Object, e As EventArgs) AutoFilDate(sender, e, By1)
+        AddHandler CmbFirBofName.SelectedIndexChanged, Sub(sender As Object, e As EventArgs) AutoFilDate(sender, e, sectionName)
         AddHandler Load, AddressOf FrmPrintPmi_Load
         If mode = StringTable.GetString336() Then
             ' FetchData only adds items and selects none, so it does not raise
             ' SelectedIndexChanged here.
-            FetchData(By1)
+            FetchData(sectionName)
         End If
         EditControls()
         AddHandler BtnEdit.Click, AddressOf BtnEdit_Click

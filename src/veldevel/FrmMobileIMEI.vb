@@ -9,13 +9,13 @@ Public Class FrmMobileIMEI
     Private newrow As DataGridViewRow
     Private currentid As Integer, Mcountid As Integer
 
-    Public Sub New(s As DataGridViewRow, ByVal fr2 As FrmAddInfo)
+    Public Sub New(s As DataGridViewRow, ByVal addInfo As FrmAddInfo)
         Me.InitializeComponent()
         Database.StylePrimaryButtons(Me, {CmdSave, CmdCancel})
         Text = StringTable.GetString2728()
         SelectedRow = s
         newrow = s
-        frm1 = fr2
+        frm1 = addInfo
         RowInsert()
         RemoveHandler CmdSave.Click, AddressOf CmdSave_Click
         AddHandler CmdSave.Click, AddressOf CmdSave_Click

@@ -54,25 +54,25 @@ Namespace veldevel
 
         Public Property SelectedRow As DataGridViewRow
 
-        Public Sub New(ByVal s As DataGridViewRow, ByVal [as] As FrmAddInfo, ByVal by As String)
+        Public Sub New(ByVal s As DataGridViewRow, ByVal addInfo As FrmAddInfo, ByVal sectionName As String)
             Me.InitializeComponent()
             Database.StyleSecondaryButtons(Me, New Button() {BtnSaveAs})
             Database.StylePrimaryButtons(Me, New Button() {BtnViewMuak, BtnUpdate})
             Database.StyleFeedbackButtons(Me, New Button() {btnLargeUrduMUD})
-            addInfoForm = [as]
+            addInfoForm = addInfo
             sourceRow = s
             SelectedRow = s
-            Me.formMode = by
+            Me.formMode = sectionName
 
             ' The lambda captures the constructor's mode, so lookups use the table for this form's
             ' mode. A handler added through a lambda cannot be removed with RemoveHandler.
-            AddHandler cmbMaddahName.SelectedIndexChanged, Sub(sender As Object, e As EventArgs) cmbMaddahName_SelectedIndexChanged(sender, e, by)
+            AddHandler cmbMaddahName.SelectedIndexChanged, Sub(sender As Object, e As EventArgs) cmbMaddahName_SelectedIndexChanged(sender, e, sectionName)
             AddHandler Me.Load, AddressOf FrmApplication_Load
 
             ' The name list is filled only in the mode matching GetString320; in any other mode
             ' the combo stays empty.
             If Me.formMode = StringTable.GetString320() Then
-                FillDescriptionCombo(by)
+                FillDescriptionCombo(sectionName)
             End If
 
             ' Sets button visibility before any data is shown, keyed on whether a source row was
@@ -753,25 +753,25 @@ Namespace veldevel
             Allign(rtxtUrdu)
         End Sub
 
-        Private Sub AdjustNew(ByVal s As RichTextBox, ByVal [as] As RichTextBox)
+        Private Sub AdjustNew(ByVal firstBox As RichTextBox, ByVal secondBox As RichTextBox)
             ' Check if the RichTextBox is not null
-            If s Is Nothing Then
+            If firstBox Is Nothing Then
                 Return
             End If
 
             ' Measure the text height
-            Dim preferredHeight As Integer = TextRenderer.MeasureText(s.Text, s.Font, New Size(s.Width, Integer.MaxValue)).Height
+            Dim preferredHeight As Integer = TextRenderer.MeasureText(firstBox.Text, firstBox.Font, New Size(firstBox.Width, Integer.MaxValue)).Height
 
             ' Define a maximum height to avoid extreme values
             Dim maxHeight As Integer = 1000
 
             ' Set the RichTextBox height, but ensure it does not exceed a reasonable limit
-            s.Height = Math.Min(preferredHeight, maxHeight)
+            firstBox.Height = Math.Min(preferredHeight, maxHeight)
 
-            ' Repeat the same for [as] RichTextBox
-            If [as] IsNot Nothing Then
-                preferredHeight = TextRenderer.MeasureText([as].Text, [as].Font, New Size([as].Width, Integer.MaxValue)).Height
-                [as].Height = Math.Min(preferredHeight, maxHeight)
+            ' Repeat the same for the second box
+            If secondBox IsNot Nothing Then
+                preferredHeight = TextRenderer.MeasureText(secondBox.Text, secondBox.Font, New Size(secondBox.Width, Integer.MaxValue)).Height
+                secondBox.Height = Math.Min(preferredHeight, maxHeight)
             End If
         End Sub
 
