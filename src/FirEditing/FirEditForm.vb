@@ -162,7 +162,7 @@ Namespace FirEditing
 
         Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
-                Originald2()
+                UpdateByName()
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1071() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -170,7 +170,7 @@ Namespace FirEditing
 
         Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
-                FindChangedGdddetails()
+                SaveAsNew()
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1072() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -178,7 +178,7 @@ Namespace FirEditing
 
         Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs)
             Try
-                SaveNewDayricommand()
+                DeleteRecord()
             Catch ex As Exception
                 MessageBox.Show(StringTable.CachedString1073() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -629,7 +629,7 @@ Namespace FirEditing
 
 #Region "Save Other Edited Data On GDD Table"
 
-        Private Sub FindChangedGdddetails()
+        Private Sub SaveAsNew()
             Try
                 Using myConnection As New SQLiteConnection(Database.SpecimenConnectionString)
                     myConnection.Open()
@@ -657,7 +657,7 @@ Namespace FirEditing
             End Try
         End Sub
 
-        Private Sub Originald2()
+        Private Sub UpdateByName()
             Try
                 Using myConnection As New SQLiteConnection(Database.SpecimenConnectionString)
                     myConnection.Open()
@@ -688,9 +688,9 @@ Namespace FirEditing
 
 #End Region
 
-#Region "SaveNewDayricommand"
+#Region "DeleteRecord"
 
-        Private Sub SaveNewDayricommand()
+        Private Sub DeleteRecord()
             Try
                 Using myConnection As New SQLiteConnection(Database.SpecimenConnectionString)
                     myConnection.Open()
