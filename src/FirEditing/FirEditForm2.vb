@@ -527,13 +527,13 @@ Partial Public Class FirEditForm2
 		' The font size, position and paper text each switch on the second paper size and default
 		' to the first.
 		Dim fontSize As String = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.GetCachedString2354(), StringTable.GetCachedString2353())
-		Dim position As String = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
+		Dim pageSizeCss As String = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
 		Dim textPaper As String = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.GetCachedString2356(), StringTable.GetCachedString2355())
 		' Every field taken from the form is HTML-encoded. GetDividerData is appended as-is
 		' because it encodes each cell itself, and encoding again would double-escape.
 		Return StringTable.GetCachedString2357() &
 			If(selectedPaperSize = StringTable.CachedString1070(), StringTable.CachedString1127(), StringTable.CachedString1061()) &
-			StringTable.GetCachedString2358() & position &
+			StringTable.GetCachedString2358() & pageSizeCss &
 			StringTable.GetCachedString2359() & fontSize &
 			StringTable.GetCachedString2360() & fontSize &
 			StringTable.GetCachedString2361() & textPaper &

@@ -645,19 +645,19 @@ Namespace FirEditing
 
         Private Sub SaveData()
             Try
-                Using CrtConA = New SQLiteConnection(Database.SpecimenConnectionString)
+                Using connection = New SQLiteConnection(Database.SpecimenConnectionString)
 
-                    CrtConA.Open()
+                    connection.Open()
 
                     Dim replacedContent = GetVariableReplacedContent()
 
-                    Using CrtCmdA = New SQLiteCommand(StringTable.jsb(), CrtConA)
-                        CrtCmdA.Parameters.AddWithValue(StringTable.GetString277(), cbName.Text)
-                        CrtCmdA.Parameters.AddWithValue(StringTable.GetString278(), ResultTextTriple.Text)
-                        CrtCmdA.Parameters.AddWithValue(StringTable.GetString282(), _summaryTextBox.Text)
-                        CrtCmdA.Parameters.AddWithValue(StringTable.GetString281(), _notesTextBox.Text)
-                        CrtCmdA.Parameters.AddWithValue(StringTable.GetString279(), replacedContent)
-                        CrtCmdA.ExecuteNonQuery()
+                    Using insertCommand = New SQLiteCommand(StringTable.jsb(), connection)
+                        insertCommand.Parameters.AddWithValue(StringTable.GetString277(), cbName.Text)
+                        insertCommand.Parameters.AddWithValue(StringTable.GetString278(), ResultTextTriple.Text)
+                        insertCommand.Parameters.AddWithValue(StringTable.GetString282(), _summaryTextBox.Text)
+                        insertCommand.Parameters.AddWithValue(StringTable.GetString281(), _notesTextBox.Text)
+                        insertCommand.Parameters.AddWithValue(StringTable.GetString279(), replacedContent)
+                        insertCommand.ExecuteNonQuery()
 
                         MessageBox.Show(StringTable.jsc(), StringTable.CachedString1117(), MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -743,17 +743,17 @@ Namespace FirEditing
             Dim ucLines = ConvertTextToUrdu(If(_bodyTextBox.Text, StringTable.GetString246()).Replace(StringTable.GetCachedText631(), StringTable.GetCachedText633()).Replace(StringTable.GetCachedText632(), StringTable.GetCachedText633()).Split(New Char() {Chr(10)}, StringSplitOptions.None), AddressOf ConvertAndReplaceText)
 
             ' Sanitize Input Text
-            Dim userDisplayName = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
+            Dim userMark = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
 
             ' Prepare watermark text based on paper size
-            Dim watermarkText = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
+            Dim pageSizeCss = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
 
             ' Every value typed into the form is HTML-encoded before it enters the markup. In the
             ' notes, GetCachedText633 is replaced only after encoding, so the inserted text stays
             ' as markup. The order of the pieces here is their order in the page.
-            Dim LogoText = $"{StringTable.jsh()}{watermarkText}{StringTable.jsi()}{HttpUtility.HtmlEncode(lblThana.Text)}{StringTable.CachedString1130()}{HttpUtility.HtmlEncode(txtPS.Text)}{StringTable.CachedString1131()}{userDisplayName}{StringTable.CachedString1132()}{HttpUtility.HtmlEncode(lblCity.Text)}{StringTable.CachedString1130()}{HttpUtility.HtmlEncode(txtDistrict.Text)}{StringTable.jsj()}{HttpUtility.HtmlEncode(txtMudai.Text)}{StringTable.jsk()}{HttpUtility.HtmlEncode(_summaryTextBox.Text)}{StringTable.jsl()}{HttpUtility.HtmlEncode(Label7.Text)}{StringTable.GetCachedString2247()}{HttpUtility.HtmlEncode(_notesTextBox.Text).Replace(StringTable.GetCachedText633(), StringTable.GetCachedText634())}{StringTable.GetCachedString2248()}{HttpUtility.HtmlEncode(ResultTextTriple.Text)}{StringTable.CachedString1140()}{ucLines}{StringTable.jsm()}"
+            Dim html = $"{StringTable.jsh()}{pageSizeCss}{StringTable.jsi()}{HttpUtility.HtmlEncode(lblThana.Text)}{StringTable.CachedString1130()}{HttpUtility.HtmlEncode(txtPS.Text)}{StringTable.CachedString1131()}{userMark}{StringTable.CachedString1132()}{HttpUtility.HtmlEncode(lblCity.Text)}{StringTable.CachedString1130()}{HttpUtility.HtmlEncode(txtDistrict.Text)}{StringTable.jsj()}{HttpUtility.HtmlEncode(txtMudai.Text)}{StringTable.jsk()}{HttpUtility.HtmlEncode(_summaryTextBox.Text)}{StringTable.jsl()}{HttpUtility.HtmlEncode(Label7.Text)}{StringTable.GetCachedString2247()}{HttpUtility.HtmlEncode(_notesTextBox.Text).Replace(StringTable.GetCachedText633(), StringTable.GetCachedText634())}{StringTable.GetCachedString2248()}{HttpUtility.HtmlEncode(ResultTextTriple.Text)}{StringTable.CachedString1140()}{ucLines}{StringTable.jsm()}"
 
-            Return LogoText
+            Return html
 
         End Function
 

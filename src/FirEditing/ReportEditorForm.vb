@@ -142,9 +142,9 @@ Public Class ReportEditorForm
         End Try
     End Sub
     Private Sub AutoFilDate(s As Object, e As EventArgs, query As String)
-        Dim ddd = TryCast(s, ComboBox)?.SelectedItem?.ToString()
-        If Not String.IsNullOrEmpty(ddd) Then
-            AutoFilDate(query, ddd, FileDate, RichTextBox6, Sign2, Filemore)
+        Dim selectedName = TryCast(s, ComboBox)?.SelectedItem?.ToString()
+        If Not String.IsNullOrEmpty(selectedName) Then
+            AutoFilDate(query, selectedName, FileDate, RichTextBox6, Sign2, Filemore)
             ApplyFirDetails()
             ' This second call still runs when ApplyFirDetails returns early because there are no
             ' details or both boxes are empty, so the person placeholders are filled either way.

@@ -70,9 +70,9 @@ Partial Public Class FrmChalan
         userImage?.Dispose()
         ' If nothing is selected in the mode combo, the default layout name decides the header
         ' title.
-        Dim headerTitle As String = If(layoutName = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
+        Dim pageSizeCss As String = If(layoutName = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
 
-        Return StringTable.GetString1778() & headerTitle &
+        Return StringTable.GetString1778() & pageSizeCss &
             StringTable.GetString1779() & HttpUtility.HtmlEncode(_chalanNoLabel.Text) &
             StringTable.CachedString1130() & HttpUtility.HtmlEncode(_chalanNoBox.Text) &
             StringTable.GetString1706() & imageBase64 &

@@ -124,10 +124,10 @@ Partial Public Class FrmChalan
 		Dim logoBase64 As String = Database.ToBase64(logo)
 		logo?.Dispose()
 		' The mode alone picks this value; it goes right after the GetString1704 opening.
-		Dim mimeType As String = If(mode = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
+		Dim pageSizeCss As String = If(mode = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
 		' Each multi-line box is HtmlEncoded before its Replace, so user text is escaped while the
 		' text the Replace inserts stays as markup.
-		Return StringTable.GetString1704() & mimeType &
+		Return StringTable.GetString1704() & pageSizeCss &
 			StringTable.GetString1705() & System.Web.HttpUtility.HtmlEncode(_chalanNoLabel.Text) &
 			StringTable.CachedString1130() & System.Web.HttpUtility.HtmlEncode(_chalanNoBox.Text) &
 			StringTable.GetString1706() & logoBase64 &

@@ -354,10 +354,10 @@ Namespace veldevel
                 If _addInfoForm IsNot Nothing Then
                     Dim panelMain = TryCast(_addInfoForm.Controls(StringTable.GetString117()), Panel)
                     If panelMain IsNot Nothing Then
-                        Dim wcpage = TryCast(panelMain.Controls(StringTable.GetCachedText657()), DataGridView)
+                        Dim arrestedGrid = TryCast(panelMain.Controls(StringTable.GetCachedText657()), DataGridView)
 
-                        If wcpage IsNot Nothing Then
-                            For Each row As DataGridViewRow In wcpage.Rows
+                        If arrestedGrid IsNot Nothing Then
+                            For Each row As DataGridViewRow In arrestedGrid.Rows
                                 Dim cellName As DataGridViewCell = row.Cells(StringTable.GetCachedText385())
                                 Dim cellValue As DataGridViewCell = row.Cells(StringTable.GetString89())
                                 Dim cellMalkhana = row.Cells(StringTable.GetString90())

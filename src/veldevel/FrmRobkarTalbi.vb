@@ -375,10 +375,10 @@ Namespace veldevel
         End Function
         Private Function GenerateHtml() As String
             ' With no paper size selected, it falls back to CachedString1061.
-            Dim isEnglish As Boolean = If(cbopapersize?.SelectedItem?.ToString(), StringTable.CachedString1061()) = StringTable.CachedString1070()
+            Dim isA4 As Boolean = If(cbopapersize?.SelectedItem?.ToString(), StringTable.CachedString1061()) = StringTable.CachedString1070()
             ' Every control value is HTML-encoded before it goes into the template. The header
             ' fields are emitted twice, once for the top section and once for the bottom.
-            Return StringTable.GetCachedString3048() & If(isEnglish, StringTable.CachedString1125(), StringTable.CachedString1124()) & HttpUtility.HtmlEncode(Label26.Text) &
+            Return StringTable.GetCachedString3048() & If(isA4, StringTable.CachedString1125(), StringTable.CachedString1124()) & HttpUtility.HtmlEncode(Label26.Text) &
                 StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(Label32.Text) &
                 StringTable.GetCachedString3049() & HttpUtility.HtmlEncode(Label74.Text) &
                 StringTable.GetCachedString2293() & HttpUtility.HtmlEncode(TextBox26.Text) &

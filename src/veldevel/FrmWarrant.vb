@@ -187,8 +187,8 @@ Public Class FrmWarrant
                 Using command As SQLite.SQLiteCommand = New SQLite.SQLiteCommand(query, connection)
                     Using reader As SQLite.SQLiteDataReader = command.ExecuteReader()
                         While reader.Read()
-                            Dim stCC_PP_TName As String = reader(GetString270()).ToString()
-                            CmbNCCWPPSTNNo.Items.Add(stCC_PP_TName)
+                            Dim templateName As String = reader(GetString270()).ToString()
+                            CmbNCCWPPSTNNo.Items.Add(templateName)
                         End While
                     End Using
                 End Using
@@ -586,13 +586,13 @@ Public Class FrmWarrant
     Private Sub UpdateKhyalat()
         Try
             OpenConnection()
-            Dim myFir As Integer = Convert.ToInt32(SelectedRow.Cells(GetCachedText474()).Value)
+            Dim recordId As Integer = Convert.ToInt32(SelectedRow.Cells(GetCachedText474()).Value)
             Using Cmd As New SQLite.SQLiteCommand(GetCachedString3259(), Connection)
                 Cmd.Parameters.AddWithValue(GetCachedString3256(), CmbNCCWPPSTNNo.Text)
                 Cmd.Parameters.AddWithValue(GetCachedString3257(), RTBMockDhc.Text)
                 Cmd.Parameters.AddWithValue(GetCachedString3258(), MockDhcAddInfo.Text)
                 Cmd.Parameters.AddWithValue(GetString108(), FIRID)
-                Cmd.Parameters.AddWithValue(GetString98(), myFir)
+                Cmd.Parameters.AddWithValue(GetString98(), recordId)
                 Cmd.ExecuteNonQuery()
             End Using
 

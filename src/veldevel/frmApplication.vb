@@ -1042,14 +1042,14 @@ Namespace veldevel
             Dim secondLastLine As String = If(lines.Length > 1, lines(lines.Length - 2), StringTable.GetString246())
             Dim bodyText As String = String.Join(StringTable.GetCachedText634(), lines.Take(lines.Length - 2))
             Dim userMark As String = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
-            Dim pageTitle As String = If(paperName = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
+            Dim pageSizeCss As String = If(paperName = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
 
             ' Form fields are encoded here. bodyText, secondLastLine, lastLine and the hidden rows
             ' arrive already encoded, and encoding them again would show entity text in the
             ' browser.
             Dim html As String = StringTable.CachedString1126() &
                 If(paperName = StringTable.CachedString1070(), StringTable.CachedString1127(), StringTable.CachedString1061()) &
-                StringTable.CachedString1128() & pageTitle &
+                StringTable.CachedString1128() & pageSizeCss &
                 StringTable.CachedString1129() & HttpUtility.HtmlEncode(lblPolice.Text) &
                 StringTable.CachedString1130() & HttpUtility.HtmlEncode(txtFirName.Text) &
                 StringTable.CachedString1131() & userMark &
