@@ -397,7 +397,7 @@ Partial Public Class FrmWitness
         End If
     End Sub
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs)
-        BtnEditClick()
+        InsertWitness()
         If Me.DialogResult = DialogResult.OK Then
             Me.Close()
         End If
@@ -431,7 +431,7 @@ Partial Public Class FrmWitness
     ''' the modal form from closing.
     ''' </summary>
     Private Sub BtnContinue_Click(sender As Object, e As EventArgs)
-        BtnEditClick()
+        InsertWitness()
         If Me.DialogResult = DialogResult.OK Then
             Me.DialogResult = DialogResult.None
             ClearWitnessForm()
@@ -485,7 +485,7 @@ Partial Public Class FrmWitness
     ''' Add-mode save. Name, father, CNIC and mobile are required. Address, region and city may be
     ''' blank.
     ''' </summary>
-    Private Sub BtnEditClick()
+    Private Sub InsertWitness()
         ' Disabled during the save to block a second click. It is re-enabled on the validation
         ' exit and in Finally.
         BtnEdit.Enabled = False
@@ -581,7 +581,7 @@ Partial Public Class FrmWitness
 
             If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then Database.Connection.Close()
 
-            ' As in BtnEditClick, a failed update leaves the form open.
+            ' As in InsertWitness, a failed update leaves the form open.
             If Not WitnessEdit Then Me.DialogResult = DialogResult.None
 
         End Try
