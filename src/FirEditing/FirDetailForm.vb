@@ -139,7 +139,7 @@ Public Class FirDetailForm
     End Sub
     Public Sub SelectPaperSizeItem()
         ' Indexes 0 and 1 match the add order A4, A5 in Load. Any other value leaves nothing
-        ' selected, and GetSocialMediaMessage then falls back to "A4".
+        ' selected, and BuildHtmlPage then falls back to "A4".
         If FrmDashboard.PrintSettings.PaperSizeIndex = 0 Then
             CmbPaperSize.SelectedIndex = 0
 
@@ -425,7 +425,7 @@ Public Class FirDetailForm
         ' Replacements apply in order (FIR number, station, date), each on the previous result.
         Return RtxVicharKinava.Text.Replace(StringTable.CachedString1106(), TxtFirNumber.Text).Replace(StringTable.CachedString1107(), CmbPolStationName.Text).Replace(StringTable.CachedString1108(), Fir0New.Text)
     End Function
-    Private Function GetSocialMediaMessage() As String
+    Private Function BuildHtmlPage() As String
 
         Dim englishLanguageContent As Boolean = If(CmbPaperSize?.SelectedItem?.ToString(), "A4") = "A5"
 
@@ -482,7 +482,7 @@ Public Class FirDetailForm
             ' The page is written to one fixed name in the temp folder and overwritten each time.
             ' UseShellExecute must be True on .NET 6 to open a non-executable file in its default
             ' browser.
-            Dim htmlContent As String = GetSocialMediaMessage()
+            Dim htmlContent As String = BuildHtmlPage()
             ' Create a temporary file path
             Dim tempHTMLFilePath As String = Path.Combine(Path.GetTempPath(), StringTable.TempHtmlFileName())
 

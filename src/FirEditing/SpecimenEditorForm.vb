@@ -380,7 +380,7 @@ Public Class SpecimenEditorForm
     ''' placeholders from the first grid, then from the second, so text inserted by an earlier step
     ''' can be matched by a later one.
     ''' </summary>
-    Private Sub SaveRecord()
+    Private Sub ApplyPlaceholders()
 
         If MyFirDetails Is Nothing OrElse String.IsNullOrEmpty(ContentBox.Text) Then
             MessageBox.Show(StringTable.CachedString1083())
@@ -764,7 +764,7 @@ Public Class SpecimenEditorForm
 #Region "Toolstripmenuitems"
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        SaveRecord()
+        ApplyPlaceholders()
     End Sub
 
 #End Region

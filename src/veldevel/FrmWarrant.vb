@@ -117,7 +117,7 @@ Public Class FrmWarrant
             Dhc_Sincho_Load(MyFirDetails)
             ' The text boxes are filled first, then placeholders in the loaded text are replaced
             ' from MyFirDetails and the person grids.
-            btn_Update_Click()
+            ApplyPlaceholders()
             AddInfo.RefreshFirPanel()
             AddInfo.RefreshArrestedPanel()
             AddInfo.RefreshAccusedPanel()
@@ -233,7 +233,7 @@ Public Class FrmWarrant
         Dim selectedItemText As String = TryCast(sender, ComboBox)?.SelectedItem?.ToString()
         If Not String.IsNullOrEmpty(selectedItemText) Then
             LoadDetails(typeName, selectedItemText, RTBMockDhc, MockDhcAddInfo)
-            btn_Update_Click()
+            ApplyPlaceholders()
             UpdateRtbCases()
         Else
             MessageBox.Show(CachedString1076(), GetString347(), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -257,7 +257,7 @@ Public Class FrmWarrant
                             MessageBox.Show(CachedString1079() & typeName & CachedString1080())
                         End If
                         LblNotesinfo()
-                        btn_Update_Click()
+                        ApplyPlaceholders()
                         UpdateRtbCases()
                     End Using
                 End Using
@@ -305,7 +305,7 @@ Public Class FrmWarrant
     ''' Nothing is replaced without FIR details or when both templates are empty. FIR values go into
     ''' both boxes, accused values next, then arrested values.
     ''' </summary>
-    Private Sub btn_Update_Click()
+    Private Sub ApplyPlaceholders()
         If MyFirDetails Is Nothing OrElse (String.IsNullOrEmpty(RTBMockDhc.Text) AndAlso String.IsNullOrEmpty(MockDhcAddInfo.Text)) Then
             MessageBox.Show(CachedString1083())
             Return
@@ -724,7 +724,7 @@ Public Class FrmWarrant
     End Sub
 
     Private Sub btnfeedbk_Click(sender As Object, e As EventArgs) Handles BtnFeedbk.Click
-        btn_Update_Click()
+        ApplyPlaceholders()
     End Sub
 End Class
 End Namespace
