@@ -645,7 +645,7 @@ Namespace FirEditing
                         myCommand.Parameters.AddWithValue(StringTable.GetString282(), _detailsTextBox.Text)
                         myCommand.ExecuteNonQuery()
                         MessageBox.Show(StringTable.GetCachedString2188(), StringTable.CachedString1117(), MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        ' Set DialogResult and close the form regardless
+                        ' Set DialogResult and close the form
                         DialogResult = DialogResult.OK
                         Close()
                     End Using
@@ -673,7 +673,7 @@ Namespace FirEditing
                         myCommand.Parameters.AddWithValue(StringTable.GetString282(), _detailsTextBox.Text)
                         If myCommand.ExecuteNonQuery() > 0 Then
                             MessageBox.Show(StringTable.GetCachedString2190(), StringTable.CachedString1117(), MessageBoxButtons.OK, MessageBoxIcon.Information)
-                            ' Set DialogResult and close the form regardless
+                            ' Set DialogResult and close the form
                             DialogResult = DialogResult.OK
                             Close()
                         Else
@@ -698,7 +698,7 @@ Namespace FirEditing
                         myCommand.Parameters.AddWithValue(StringTable.GetString277(), ComboBox1.Text)
                         If myCommand.ExecuteNonQuery() > 0 Then
                             Database.MessageService.ShowInfo(StringTable.GetCachedString2192())
-                            ' Set DialogResult and close the form regardless
+                            ' Set DialogResult and close the form
                             DialogResult = DialogResult.OK
                             Close()
                         Else
