@@ -463,9 +463,9 @@ Partial Public Class FirEditForm2
 			Database.OpenConnection()
 			' The saved text has its tokens replaced by field values. Update stores txt_TRUTH
 			' unchanged.
-			Dim Query As String = FetchQueryData()
+			Dim finalText As String = BuildFinalText()
 			Using cmd = New SQLiteCommand(StringTable.GetCachedString2351(), Database.Connection)
-				cmd.Parameters.AddWithValue(StringTable.GetString279(), Query)
+				cmd.Parameters.AddWithValue(StringTable.GetString279(), finalText)
 				cmd.Parameters.AddWithValue(StringTable.GetString108(), rowIndexFromMainForm)
 				cmd.ExecuteNonQuery()
 			End Using
@@ -481,7 +481,7 @@ Partial Public Class FirEditForm2
 		End Try
 	End Sub
 
-	Private Function FetchQueryData() As String
+	Private Function BuildFinalText() As String
 		' Replacements run in sequence. Text inserted by an earlier Replace is scanned by the
 		' later ones.
 		Return txt_TRUTH.Text.Replace(StringTable.CachedString1106(),

@@ -52,7 +52,7 @@ Namespace FirEditing
             End Set
         End Property
 
-        Public Sub New(gridRow As DataGridViewRow, addInfoForm As FrmAddInfo, userType As String)
+        Public Sub New(gridRow As DataGridViewRow, addInfoForm As FrmAddInfo, sectionName As String)
             InitializeComponent()
             Database.StyleSecondaryButtons(Me, New Button() {btnCancel})
             Database.StylePrimaryButtons(Me, New Button() {btnDel, CancelBtn})
@@ -60,15 +60,15 @@ Namespace FirEditing
             Form8A = addInfoForm
             BatayeGayeRow = gridRow
             SelectedRow = gridRow
-            CurrentUserType = userType
-            ' The lambda adapts the event signature and passes the constructor's userType to every
+            CurrentUserType = sectionName
+            ' The lambda adapts the event signature and passes the constructor's sectionName to every
             ' selection change.
-            AddHandler cbName.SelectedIndexChanged, Sub(sender, e) cbName_SelectedIndexChanged(sender, e, userType)
+            AddHandler cbName.SelectedIndexChanged, Sub(sender, e) cbName_SelectedIndexChanged(sender, e, sectionName)
             AddHandler Load, AddressOf RecommendationEditor_Load
             ' Template titles are loaded only for the user type that equals GetString305. The load
             ' handler opens the list for that same type.
             If CurrentUserType = StringTable.GetString305() Then
-                LoadSpecimenTitle(userType)
+                LoadSpecimenTitle(sectionName)
             End If
 
             configureButtons()
@@ -242,10 +242,10 @@ Namespace FirEditing
         ''' A sender that is not a ComboBox, or no selected item, gives Nothing. Both cases show the
         ''' warning instead of loading.
         ''' </summary>
-        Private Sub cbName_SelectedIndexChanged(sender As Object, e As EventArgs, userType As String)
+        Private Sub cbName_SelectedIndexChanged(sender As Object, e As EventArgs, sectionName As String)
             Dim selectedPrefix As String = TryCast(sender, ComboBox)?.SelectedItem?.ToString()
             If Not String.IsNullOrEmpty(selectedPrefix) Then
-                LoadSpecimenContent(userType, selectedPrefix, ResultTextTriple, _bodyTextBox)
+                LoadSpecimenContent(sectionName, selectedPrefix, ResultTextTriple, _bodyTextBox)
             Else
                 MessageBox.Show(StringTable.CachedString1076(), StringTable.GetString347(), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If

@@ -35,7 +35,7 @@ Namespace veldevel
             _mode = mode
             ' The lambda captures the constructor's mode, so the heading lookup always uses the
             ' mode the form was opened with.
-            AddHandler cbotitle.SelectedIndexChanged, Sub(sender, e) ValkResultLoad(sender, e, mode)
+            AddHandler cbotitle.SelectedIndexChanged, Sub(sender, e) cbotitle_SelectedIndexChanged(sender, e, mode)
             AddHandler Me.Load, AddressOf FrmRobkarTalbi_Load
             If _mode = StringTable.GetString335() Then
                 LoadTitleCombo(mode)
@@ -169,19 +169,19 @@ Namespace veldevel
                 End If
             End Try
         End Sub
-        Private Sub ValkResultLoad(ByVal sender As Object, ByVal e As EventArgs, ByVal mode As String)
+        Private Sub cbotitle_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs, ByVal mode As String)
             ' TryCast and ?. make a non-combo sender or an empty selection end up in the warning
             ' branch.
             Dim selectedHead As String = TryCast(sender, ComboBox)?.SelectedItem?.ToString()
             If Not String.IsNullOrEmpty(selectedHead) Then
-                ValkResultLoadE(mode, selectedHead, RichTextBoxtitle, RichTextBoxE)
+                LoadHeadingTexts(mode, selectedHead, RichTextBoxtitle, RichTextBoxE)
                 MovePictures()
-                tpprintmove()
+                ReplaceAccusedPlaceholders()
             Else
                 MessageBox.Show(StringTable.CachedString1076(), StringTable.GetString347(), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         End Sub
-        Private Sub ValkResultLoadE(ByVal mode As String, ByVal selectedHead As String, ByVal topRich As RichTextBox, ByVal bottomRich As RichTextBox)
+        Private Sub LoadHeadingTexts(ByVal mode As String, ByVal selectedHead As String, ByVal topRich As RichTextBox, ByVal bottomRich As RichTextBox)
             Try
                 Using connection = New SQLiteConnection(Database.SpecimenConnectionString)
                     connection.Open()
@@ -201,7 +201,7 @@ Namespace veldevel
                             ' text.
                             ShareText()
                             MovePictures()
-                            tpprintmove()
+                            ReplaceAccusedPlaceholders()
                         End Using
                     End Using
                 End Using
@@ -250,9 +250,9 @@ Namespace veldevel
             Database.ResetPlaceholders()
             Database.ReplaceFirPlaceholders(RichTextBoxtitle, MyFirDetails)
             Database.ReplaceFirPlaceholders(RichTextBoxE, MyFirDetails)
-            tpprintmove()
+            ReplaceAccusedPlaceholders()
         End Sub
-        Private Sub tpprintmove()
+        Private Sub ReplaceAccusedPlaceholders()
             Dim dic As Dictionary(Of String, String) = GetAccusedDictionary()
             If dic.Count > 0 Then
                 For Each kvp As KeyValuePair(Of String, String) In dic
