@@ -41,7 +41,6 @@ Partial Public Class FirEditForm2
 	Private notEditableControls As Dictionary(Of Control, Boolean) = New Dictionary(Of Control, Boolean)
 	Private btnOpenThroughMainForm As DataGridViewRow
 	Private currentId As String = StringTable.CachedString1061()
-	Private lastWriteFailed As Boolean
 
 	Public Sub New(ByVal row As DataGridViewRow, ByVal frmMain As FrmAddInfo)
 
@@ -208,7 +207,6 @@ Partial Public Class FirEditForm2
 	Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs)
 		Try
 			btnSave_Click()
-			If Not lastWriteFailed Then Me.DialogResult = DialogResult.OK
 		Catch ex As Exception
 			MessageBox.Show(StringTable.CachedString1071() & ex.Message,
 						StringTable.GetString88(),
@@ -220,7 +218,6 @@ Partial Public Class FirEditForm2
 	Private Sub btnUpdate_Click(ByVal sender As Object, ByVal e As EventArgs)
 		Try
 			btnUpdate_Click()
-			If Not lastWriteFailed Then Me.DialogResult = DialogResult.OK
 		Catch ex As Exception
 			MessageBox.Show(StringTable.CachedString1072() & ex.Message,
 						StringTable.GetString88(),
@@ -458,7 +455,6 @@ Partial Public Class FirEditForm2
 	Private Sub btnSave_Click()
 		' Disabled during the insert to block repeat clicks; Finally re-enables it on every path.
 		btnSave.Enabled = False
-		lastWriteFailed = False
 		Try
 			Database.OpenConnection()
 			' The saved text has its tokens replaced by field values. Update stores txt_TRUTH
@@ -473,7 +469,6 @@ Partial Public Class FirEditForm2
 			fmain.ReloadDataGridView()
 			Me.Close()
 		Catch ex As Exception
-			lastWriteFailed = True
 			MessageBox.Show(StringTable.GetString109() & ex.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		Finally
 			btnSave.Enabled = True
@@ -492,7 +487,6 @@ Partial Public Class FirEditForm2
 	End Function
 
 	Private Sub btnUpdate_Click()
-		lastWriteFailed = False
 		Try
 			Database.OpenConnection()
 			' The crime id is read again from SelectedRow, which is set only when the form was
@@ -504,11 +498,11 @@ Partial Public Class FirEditForm2
 				cmd.Parameters.AddWithValue(StringTable.GetString98(), wadiGardanIds)
 				cmd.ExecuteNonQuery()
 			End Using
+			Me.DialogResult = DialogResult.OK
 			fmain.ReloadDataGridView()
 			Me.Close()
 		Catch exp As Exception
 			Console.WriteLine(StringTable.GetString112() & exp.Message)
-			lastWriteFailed = True
 			MessageBox.Show(StringTable.GetString113() & exp.Message, StringTable.GetString88(), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		Finally
 			If Database.Connection IsNot Nothing AndAlso Database.Connection.State = ConnectionState.Open Then Database.Connection.Close()

@@ -70,12 +70,10 @@ Public Class FrmMobileIMEI
 
     Private Sub CmdSave_Click(s As Object, e As EventArgs)
         InsertRecord()
-        If DialogResult <> DialogResult.None Then DialogResult = DialogResult.OK
     End Sub
 
     Private Sub CmdCancel_Click(s As Object, e As EventArgs)
         UpdateRecord()
-        If DialogResult <> DialogResult.None Then DialogResult = DialogResult.OK
     End Sub
 
     Private Sub MobileIMEIRecords()
@@ -144,6 +142,7 @@ Public Class FrmMobileIMEI
                 cmd.ExecuteNonQuery()
             End Using
 
+            DialogResult = DialogResult.OK
             frm1.UpdateRecords()
             Close()
         Catch ex As Exception
