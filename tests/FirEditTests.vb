@@ -147,12 +147,12 @@ Public Class FirEditTests
     End Sub
 
     <Fact>
-    Public Sub Edit2ExportsTheStatementOnce()
+    Public Sub Edit2ExportsTheStatementOnceThenTheStationAddress()
         Dim f = Open(Of FirEditForm2)(True)
         Box(f, "txt_TRUTH").Text = "the statement"
         Dim html = Export(f, "btnPrint", StringTable.GetCachedString2379())
         Assert.Single(Text.RegularExpressions.Regex.Matches(html, "the statement"))
-        Assert.Contains("the statement" & StringTable.GetCachedString2366() & StringTable.GetCachedString2367(), html)
+        Assert.Contains("the statement" & StringTable.GetCachedString2366() & "Mall Road" & StringTable.GetCachedString2367(), html)
         Done(f)
     End Sub
 

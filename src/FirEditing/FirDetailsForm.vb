@@ -802,10 +802,10 @@ Partial Public Class FirDetailsForm
             StringTable.GetString1443() & HttpUtility.HtmlEncode(ettxtspecificallocalname.Text).Replace(StringTable.GetCachedText633(), StringTable.GetCachedText634()) &
             StringTable.GetString1443() & HttpUtility.HtmlEncode(etTxtFinalReport.Text).Replace(StringTable.GetCachedText633(), StringTable.GetCachedText634()) &
             StringTable.GetString1542() & HttpUtility.HtmlEncode(lblAge.Text) &
-            StringTable.GetString1543() & HttpUtility.HtmlEncode(lblInitialReport.Text) &
+            StringTable.GetString1543() & HttpUtility.HtmlEncode(lblDOB.Text) &
             StringTable.GetString1441() & HttpUtility.HtmlEncode(lblFather.Text) &
-            StringTable.GetString1441() & HttpUtility.HtmlEncode(lblProceedingsDone.Text) &
-            StringTable.GetString1441() & HttpUtility.HtmlEncode(lblspecificallocal.Text) &
+            StringTable.GetString1441() & HttpUtility.HtmlEncode(lblNAtionality.Text) &
+            StringTable.GetString1441() & HttpUtility.HtmlEncode(lblphone.Text) &
             StringTable.GetString1442() & HttpUtility.HtmlEncode(etTxtDOB.Text).Replace(StringTable.GetCachedText633(), StringTable.GetCachedText634()) &
             StringTable.GetString1443() & HttpUtility.HtmlEncode(etTxtFather.Text).Replace(StringTable.GetCachedText633(), StringTable.GetCachedText634()) &
             StringTable.GetString1443() & HttpUtility.HtmlEncode(etTxtNationality.Text).Replace(StringTable.GetCachedText633(), StringTable.GetCachedText634()) &

@@ -539,7 +539,7 @@ Partial Public Class FirEditForm2
 			StringTable.GetCachedString2366() & HttpUtility.HtmlEncode(txt_IDATE.Text) &
 			StringTable.GetCachedString2366() & HttpUtility.HtmlEncode(txt_OFFENCE.Text) &
 			StringTable.GetCachedString2366() & HttpUtility.HtmlEncode(txt_TRUTH.Text) &
-			StringTable.GetCachedString2366() &
+			StringTable.GetCachedString2366() & HttpUtility.HtmlEncode(Txt_PS_Address.Text) &
 			StringTable.GetCachedString2367() & HttpUtility.HtmlEncode(txt_MUDAI.Text) &
 			StringTable.GetCachedString2368() & HttpUtility.HtmlEncode(ACUSD_MOBILE.Text) &
 			StringTable.GetCachedString2369() & GetDividerData() &
