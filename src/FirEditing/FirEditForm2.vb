@@ -518,7 +518,7 @@ Partial Public Class FirEditForm2
 		Dim selectedPaperSize As String = If(cmb_PaperSize?.SelectedItem?.ToString(), StringTable.CachedString1061())
 		' Only the transformed username is written into the page, never the plain name.
 		Dim hashedUsername As String = AppHelpers.Encrypt256(AppHelpers.ComputeSHA256(Database.Username))
-		' The font size, position and paper text each switch on the second paper size and default
+		' The font size, page CSS and paper text each switch on the second paper size and default
 		' to the first.
 		Dim fontSize As String = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.GetCachedString2354(), StringTable.GetCachedString2353())
 		Dim pageSizeCss As String = If(selectedPaperSize = StringTable.CachedString1070(), StringTable.CachedString1125(), StringTable.CachedString1124())
